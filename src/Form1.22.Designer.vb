@@ -1,0 +1,55 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Ch4Address4Tone2MaskedTextBox As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents Ch4Address4Tone1MaskedTextBox As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents Ch4Address3Tone2MaskedTextBox As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents Ch4Address3Tone1MaskedTextBox As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents Ch4Address2Tone2MaskedTextBox As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents Ch4Address2Tone1MaskedTextBox As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents Ch4Address1Tone2MaskedTextBox As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents Ch4Address1Tone1MaskedTextBox As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents Ch4Address15Cadence As System.Windows.Forms.ComboBox
+    Friend WithEvents Ch4Address15Priority As System.Windows.Forms.CheckBox
+    Friend WithEvents Ch4Address15OffDuty As System.Windows.Forms.CheckBox
+    Friend WithEvents Ch4Address15TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Label269 As System.Windows.Forms.Label
+    Friend WithEvents Ch4Address14Cadence As System.Windows.Forms.ComboBox
+    Friend WithEvents Ch4Address14Priority As System.Windows.Forms.CheckBox
+    Friend WithEvents Ch4Address14OffDuty As System.Windows.Forms.CheckBox
+    Friend WithEvents Ch4Address14TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Label270 As System.Windows.Forms.Label
+    Friend WithEvents Ch4Address13Cadence As System.Windows.Forms.ComboBox
+    Friend WithEvents Ch4Address13Priority As System.Windows.Forms.CheckBox
+    Friend WithEvents Ch4Address13OffDuty As System.Windows.Forms.CheckBox
+    Friend WithEvents Ch4Address13TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Label271 As System.Windows.Forms.Label
+    Friend WithEvents Ch4Address12Cadence As System.Windows.Forms.ComboBox
+    Friend WithEvents Ch4Address12Priority As System.Windows.Forms.CheckBox
+    Friend WithEvents Ch4Address12OffDuty As System.Windows.Forms.CheckBox
+    Friend WithEvents Ch4Address12TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Label272 As System.Windows.Forms.Label
+    Friend WithEvents Ch4Address11Cadence As System.Windows.Forms.ComboBox
+    Friend WithEvents Ch4Address11Priority As System.Windows.Forms.CheckBox
+    Friend WithEvents Ch4Address11OffDuty As System.Windows.Forms.CheckBox
+    Friend WithEvents Ch4Address11TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Label273 As System.Windows.Forms.Label
+    Friend WithEvents Ch4Address10Cadence As System.Windows.Forms.ComboBox
+    Friend WithEvents Ch4Address10Priority As System.Windows.Forms.CheckBox
+    Friend WithEvents Ch4Address10OffDuty As System.Windows.Forms.CheckBox
+    Friend WithEvents Label274 As System.Windows.Forms.Label
+    Friend WithEvents Ch4Address10TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Label275 As System.Windows.Forms.Label
+    Friend WithEvents Ch4Address9Cadence As System.Windows.Forms.ComboBox
+    Friend WithEvents Ch4Address9Priority As System.Windows.Forms.CheckBox
+    Friend WithEvents Ch4Address9OffDuty As System.Windows.Forms.CheckBox
+    Friend WithEvents Label276 As System.Windows.Forms.Label
+    Friend WithEvents Ch4Address9TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Label277 As System.Windows.Forms.Label
+    Friend WithEvents Ch4Address8Cadence As System.Windows.Forms.ComboBox
+    Friend WithEvents Ch4Address8Priority As System.Windows.Forms.CheckBox
+    Friend WithEvents Ch4Address8OffDuty As System.Windows.Forms.CheckBox
+    Friend WithEvents Label278 As System.Windows.Forms.Label
+    Friend WithEvents Ch4Address8TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Label279 As System.Windows.Forms.Label
+End Class

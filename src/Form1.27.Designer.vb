@@ -1,0 +1,56 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label144 As System.Windows.Forms.Label
+    Friend WithEvents Label152 As System.Windows.Forms.Label
+    Friend WithEvents Label151 As System.Windows.Forms.Label
+    Friend WithEvents Label153 As System.Windows.Forms.Label
+    Friend WithEvents Label157 As System.Windows.Forms.Label
+    Friend WithEvents Label154 As System.Windows.Forms.Label
+    Friend WithEvents Label156 As System.Windows.Forms.Label
+    Friend WithEvents Label155 As System.Windows.Forms.Label
+    Friend WithEvents Label161 As System.Windows.Forms.Label
+    Friend WithEvents Label160 As System.Windows.Forms.Label
+    Friend WithEvents Label159 As System.Windows.Forms.Label
+    Friend WithEvents ResetLabel As System.Windows.Forms.Label
+    Friend WithEvents ScanLabel As System.Windows.Forms.Label
+    Friend WithEvents Label162 As System.Windows.Forms.Label
+    Friend WithEvents BatterySavingLabel As System.Windows.Forms.Label
+    Friend WithEvents PrivateOptionLabel As System.Windows.Forms.Label
+    Friend WithEvents AlertLabel As System.Windows.Forms.Label
+    Friend WithEvents TestFrequencyLabel As System.Windows.Forms.Label
+    Friend WithEvents LcdContrastLabel As System.Windows.Forms.Label
+    Friend WithEvents LowBatteryLabel As System.Windows.Forms.Label
+    Friend WithEvents ProgressBar1 As System.Windows.Forms.ProgressBar
+    Friend WithEvents Ch1Address15Yes As System.Windows.Forms.CheckBox
+    Friend WithEvents Ch1Address14Yes As System.Windows.Forms.CheckBox
+    Friend WithEvents Ch1Address13Yes As System.Windows.Forms.CheckBox
+    Friend WithEvents Ch1Address12Yes As System.Windows.Forms.CheckBox
+    Friend WithEvents Ch1Address11Yes As System.Windows.Forms.CheckBox
+    Friend WithEvents Ch1Address10Yes As System.Windows.Forms.CheckBox
+    Friend WithEvents Ch1Address9Yes As System.Windows.Forms.CheckBox
+    Friend WithEvents Ch1Address8Yes As System.Windows.Forms.CheckBox
+    Friend WithEvents Ch1Address7Yes As System.Windows.Forms.CheckBox
+    Friend WithEvents Ch1Address6Yes As System.Windows.Forms.CheckBox
+    Friend WithEvents Ch1Address5Yes As System.Windows.Forms.CheckBox
+    Friend WithEvents Ch1Address4Yes As System.Windows.Forms.CheckBox
+    Friend WithEvents Ch1Address3Yes As System.Windows.Forms.CheckBox
+    Friend WithEvents Ch1Address2Yes As System.Windows.Forms.CheckBox
+    Friend WithEvents Ch1Address1Yes As System.Windows.Forms.CheckBox
+    Friend WithEvents Label141 As System.Windows.Forms.Label
+    Friend WithEvents Ch2Address15Yes As System.Windows.Forms.CheckBox
+    Friend WithEvents Ch2Address14Yes As System.Windows.Forms.CheckBox
+    Friend WithEvents Ch2Address13Yes As System.Windows.Forms.CheckBox
+    Friend WithEvents Ch2Address12Yes As System.Windows.Forms.CheckBox
+    Friend WithEvents Ch2Address11Yes As System.Windows.Forms.CheckBox
+    Friend WithEvents Ch2Address10Yes As System.Windows.Forms.CheckBox
+    Friend WithEvents Ch2Address9Yes As System.Windows.Forms.CheckBox
+    Friend WithEvents Ch2Address8Yes As System.Windows.Forms.CheckBox
+    Friend WithEvents Ch2Address7Yes As System.Windows.Forms.CheckBox
+    Friend WithEvents Ch2Address6Yes As System.Windows.Forms.CheckBox
+    Friend WithEvents Ch2Address5Yes As System.Windows.Forms.CheckBox
+    Friend WithEvents Ch2Address4Yes As System.Windows.Forms.CheckBox
+    Friend WithEvents Ch2Address3Yes As System.Windows.Forms.CheckBox
+    Friend WithEvents Ch2Address2Yes As System.Windows.Forms.CheckBox
+    Friend WithEvents Ch2Address1Yes As System.Windows.Forms.CheckBox
+End Class

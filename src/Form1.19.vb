@@ -6,12 +6,6 @@ Imports System
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' Single bounds for every channel 2 tone, compared inclusively. Zero is exempt from this
-    ''' range.
-    ''' </summary>
-    Public Const ToneFrequencyMinimum As Single = 280.0
-    Public Const ToneFrequencyMaximum As Single = 3400.0
 
 
 

@@ -1,12 +1,6 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' Inclusive bounds checked by every tone handler below. For example, 280.0 and 3400.0 pass,
-    ''' while 279.9 and 3400.1 set the range error.
-    ''' </summary>
-    Public Const ToneFrequencyMinimum As Single = 280.0
-    Public Const ToneFrequencyMaximum As Single = 3400.0
 
 
 

@@ -47,6 +47,22 @@ Partial Public Class Form1
             End If
     End Sub
 
+    Private Sub RegulatePriorityScanChannel()
+        ' Priority scan needs at least one channel; channel 1 is the fallback SpoolDataBuffer writes.
+        If Not (PriorityScanCh1.Checked Or PriorityScanCh2.Checked Or PriorityScanCh3.Checked Or _
+                PriorityScanCh4.Checked Or PriorityScanCh5.Checked) Then
+            PriorityScanCh1.CheckState = CheckState.Checked
+        End If
+    End Sub
+
+    Private Sub RegulateChannelScanChannel()
+        ' Channel scan needs at least one channel; channel 1 is the fallback SpoolDataBuffer writes.
+        If Not (ChannelScanCh1.Checked Or ChannelScanCh2.Checked Or ChannelScanCh3.Checked Or _
+                ChannelScanCh4.Checked Or ChannelScanCh5.Checked) Then
+            ChannelScanCh1.CheckState = CheckState.Checked
+        End If
+    End Sub
+
 '2008.10.09 
 Private Sub Ch4Frequency_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Ch4Frequency.Validating
     ' Checks channel 4's frequency against the band chosen in Ch4Band and against the VHF or UHF

@@ -6,11 +6,6 @@ Imports System.IO.Ports
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' Besides being offsets, these two constants also serve as the values 128 and 256 in the flag
-    ''' and tone arithmetic.
-    ''' </summary>
-    Public Const SerialNumberLocation = 128, SetVersionLocation = 256
 
     Sub SpoolDataBufferInHex(ByVal DataBufferLocation As Integer, ByVal DataLengthInByte As Byte, ByVal SpoolDataMemory As String)
         Dim i As Integer

@@ -447,4 +447,48 @@ Partial Public Class Form1
 
     End Sub
 
+    ''' <summary>
+    ''' Fills PrintText: the model name and serial number, then each page the current model shows,
+    ''' one setting a line with the text of its label and its value.
+    ''' </summary>
+    Private Sub BuildPrintText()
+        PrintText = "Model Name: " & ModelName.Text & vbCrLf & "Serial Number: " & SerialNumber.Text & vbCrLf
+        For Each Page As TabPage In TabControl2.TabPages
+            PrintText = PrintText & vbCrLf & "[" & Page.Text & "]" & vbCrLf
+            Dim Settings As New List(Of Control)
+            For Each Setting As Control In Page.Controls
+                If TypeOf Setting Is ComboBox OrElse TypeOf Setting Is CheckBox OrElse _
+                    (TypeOf Setting Is TextBoxBase AndAlso Not TypeOf Setting Is RichTextBox) Then Settings.Add(Setting)
+            Next
+            Settings.Sort(Function(a, b) If(a.Top = b.Top, a.Left - b.Left, a.Top - b.Top))
+            For Each Setting As Control In Settings
+                Dim Value As String = Setting.Text
+                If TypeOf Setting Is CheckBox Then Value = If(CType(Setting, CheckBox).Checked, "Yes", "No")
+                PrintText = PrintText & SettingLabel(Page, Setting) & ": " & Value & vbCrLf
+            Next
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The nearest label on the setting's row to its left, with the nearest column label above it.
+    ''' </summary>
+    Private Function SettingLabel(ByVal Page As TabPage, ByVal Setting As Control) As String
+        Dim RowLabel As Control = Nothing, ColumnLabel As Control = Nothing
+        For Each Item As Control In Page.Controls
+            If Not TypeOf Item Is Label OrElse Item.Text.Trim() = "" Then Continue For
+            If Item.Right <= Setting.Left + 4 AndAlso Item.Bottom > Setting.Top AndAlso Item.Top < Setting.Bottom Then
+                If RowLabel Is Nothing OrElse Item.Left > RowLabel.Left Then RowLabel = Item
+            ElseIf Item.Bottom <= Setting.Top + 4 AndAlso Item.Left < Setting.Right AndAlso Item.Right > Setting.Left Then
+                If ColumnLabel Is Nothing OrElse Item.Top > ColumnLabel.Top Then ColumnLabel = Item
+            End If
+        Next
+        Dim Text As String = Setting.Text
+        If TypeOf Setting Is CheckBox AndAlso Text <> "" Then Return Text
+        Text = ""
+        If RowLabel IsNot Nothing Then Text = RowLabel.Text.Trim()
+        If ColumnLabel IsNot Nothing Then Text = Trim(Text & " " & ColumnLabel.Text.Trim())
+        If Text = "" Then Text = Setting.Name
+        Return Text
+    End Function
+
 End Class

@@ -8,7 +8,7 @@ Partial Public Class Form1
     ''' fields are never cleared here, so turning channel 2 back on shows the earlier entries again.
     ''' </summary>
     Private Sub Ch2Yes_CheckStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
-    Handles Ch2Yes.CheckStateChanged
+    Handles Ch2Yes.CheckedChanged
 
         ' Checked is also True when CheckState is Indeterminate, so that state takes the enabling
         ' branch.

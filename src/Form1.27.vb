@@ -63,6 +63,67 @@ Partial Public Class Form1
         End If
     End Sub
 
+    ''' <summary>
+    ''' The scan table's boxes never tick themselves (AutoCheck is off): a click on a box of a channel
+    ''' that is on moves F1 or F2 to that channel, or toggles its scan; a channel that is off keeps its boxes.
+    ''' </summary>
+    Private Sub F1ChannelCh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+    Handles F1ChannelCh1.Click, F1ChannelCh2.Click, F1ChannelCh3.Click, F1ChannelCh4.Click, F1ChannelCh5.Click
+        Dim Boxes As CheckBox() = {F1ChannelCh1, F1ChannelCh2, F1ChannelCh3, F1ChannelCh4, F1ChannelCh5}
+        If Not ChannelIsOn(Array.IndexOf(Boxes, sender)) Then Exit Sub
+        For Each Box As CheckBox In Boxes
+            Box.Checked = Box Is sender
+        Next
+    End Sub
+
+    Private Sub F2ChannelCh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+    Handles F2ChannelCh1.Click, F2ChannelCh2.Click, F2ChannelCh3.Click, F2ChannelCh4.Click, F2ChannelCh5.Click
+        Dim Boxes As CheckBox() = {F2ChannelCh1, F2ChannelCh2, F2ChannelCh3, F2ChannelCh4, F2ChannelCh5}
+        If Not ChannelIsOn(Array.IndexOf(Boxes, sender)) Then Exit Sub
+        For Each Box As CheckBox In Boxes
+            Box.Checked = Box Is sender
+        Next
+    End Sub
+
+    Private Sub PriorityScanCh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+    Handles PriorityScanCh1.Click, PriorityScanCh2.Click, PriorityScanCh3.Click, PriorityScanCh4.Click, PriorityScanCh5.Click
+        If ChannelIsOn(Array.IndexOf(New CheckBox() {PriorityScanCh1, PriorityScanCh2, PriorityScanCh3, PriorityScanCh4, PriorityScanCh5}, sender)) Then
+            sender.Checked = Not sender.Checked
+        End If
+        RegulatePriorityScanChannel()
+    End Sub
+
+    Private Sub ChannelScanCh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+    Handles ChannelScanCh1.Click, ChannelScanCh2.Click, ChannelScanCh3.Click, ChannelScanCh4.Click, ChannelScanCh5.Click
+        If ChannelIsOn(Array.IndexOf(New CheckBox() {ChannelScanCh1, ChannelScanCh2, ChannelScanCh3, ChannelScanCh4, ChannelScanCh5}, sender)) Then
+            sender.Checked = Not sender.Checked
+        End If
+        RegulateChannelScanChannel()
+    End Sub
+
+    Private Function ChannelIsOn(ByVal Index As Integer) As Boolean
+        ' Channel 1 (index 0) is always on; channels 2 to 5 follow their Yes boxes.
+        Return Index = 0 OrElse New CheckBox() {Nothing, Ch2Yes, Ch3Yes, Ch4Yes, Ch5Yes}(Index).Checked
+    End Function
+
+    Private Sub TwoToneAddressOrSpecialTextComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+    Handles TwoToneAddressOrSpecialTextComboBox.SelectedIndexChanged
+        ' The address text boxes of the channels that are on are white only in Special Text mode.
+        If TwoToneAddressOrSpecialTextComboBox.Text = "Special Text" Then
+            Ch1TextBoxBackColorWhite()
+            If Ch2Yes.Checked = True Then Ch2TextBoxBackColorWhite() Else Ch2TextBoxbackColorLightGray()
+            If Ch3Yes.Checked = True Then Ch3TextBoxBackColorWhite() Else Ch3TextBoxBackColorLightGray()
+            If Ch4Yes.Checked = True Then Ch4TextBoxBackColorWhite() Else Ch4TextBoxBackColorLightGray()
+            If Ch5Yes.Checked = True Then Ch5TextBoxBackColorWhite() Else Ch5TextBoxBackColorLightGray()
+        Else
+            Ch1TextBoxBackColorLightGray()
+            Ch2TextBoxbackColorLightGray()
+            Ch3TextBoxBackColorLightGray()
+            Ch4TextBoxBackColorLightGray()
+            Ch5TextBoxBackColorLightGray()
+        End If
+    End Sub
+
 '2008.10.09 
 Private Sub Ch4Frequency_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Ch4Frequency.Validating
     ' Checks channel 4's frequency against the band chosen in Ch4Band and against the VHF or UHF

@@ -342,6 +342,48 @@ Partial Public Class Form1
         End If
     End Sub
 
+    Private Sub YesButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles YesButton.Click
+        ' VHF/UHF digit, spacing letter (the current one until a spacing is picked), the four-digit
+        ' model and the band letter make the name.
+        Dim Spacing As String = Mid(ChannelSpacing.Text & Mid(ModelName.Text, 7, 1), 1, 1)
+        OldModelName = ModelName.Text
+        If J10Version = True Then
+            ModelName.Text = "A" & Mid(VHFOrUHF.Text, 1, 1) & "A1WD" & Spacing & Mid(ModelID.Text, 1, 4) & Mid(Band.Text, 1, 1)
+        Else
+            ModelName.Text = "A" & Mid(VHFOrUHF.Text, 1, 1) & "A1WD" & Spacing & Mid(J100ModelID.Text, 1, 4) & Mid(Band.Text, 1, 1)
+        End If
+    End Sub
+
+    Private Sub ModelID_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ModelID.SelectedIndexChanged, J100ModelID.SelectedIndexChanged
+        ' The TabPages routines write the model back into these combos; that echo is skipped.
+        If DisableModelIDSelectedIndexChangeOnce = True Then Exit Sub
+        YesButton_Click(sender, e)
+    End Sub
+
+    Private Sub ModelName_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ModelName.TextChanged
+        ' Characters 8 to 11 name the model; its routine rearranges the pages from OldModelName.
+        DisableModelIDSelectedIndexChangeOnce = True
+        Select Case Mid(ModelName.Text, 8, 4)
+            Case "2124" : TabPages2124()
+            Case "2125" : TabPages2125()
+            Case "2132" : TabPages2132()
+            Case "2133" : TabPages2133()
+            Case "2142" : TabPages2142()
+            Case "2152"
+                ' 2152 is 2133 with the Voice Record page.
+                TabPages2133()
+                If TabControl2.TabPages.Contains(VoiceRecordTabPage) = False Then
+                    TabControl2.TabPages.Insert(8, VoiceRecordTabPage)
+                End If
+                ModelID.SelectedIndex = 5
+            Case "7124" : TabPages7124()
+            Case "7125" : TabPages7125()
+            Case "7132" : TabPages7132()
+            Case "7142" : TabPages7142()
+        End Select
+        DisableModelIDSelectedIndexChangeOnce = False
+    End Sub
+
     Private Sub position1Function_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles position1Function.SelectedIndexChanged
 
         ' Mid is 1-based, so this reads the character after the leading F. "F1 Monitor" gives 1

@@ -1,0 +1,24 @@
+<Collection("Forms")>
+Public Class ModelTests
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Finish()
+    End Sub
+
+    <Fact>
+    Public Sub SetModelNameRearrangesThePages()
+        Dim Main As Form1 = Start(False)
+        Main.VHFOrUHF.Text = "3:VHF"
+        Main.Band.Text = "B:151-159"
+        Main.ModelID.Text = "2124:Single Frequency"
+        Click(Main.YesButton)
+        Assert.Equal("A3A1WDA2124B", Main.ModelName.Text)
+        Assert.DoesNotContain(Main.General2TabPage, Main.TabControl2.TabPages.Cast(Of TabPage)())
+        Assert.DoesNotContain(Main.VoiceRecordTabPage, Main.TabControl2.TabPages.Cast(Of TabPage)())
+        Main.ModelID.Text = "2152:Multi Frequency W/Voice Recording"
+        Assert.Equal("A3A1WDA2152B", Main.ModelName.Text)
+        Assert.Equal(11, Main.TabControl2.TabPages.Count)
+        Assert.Equal(8, Main.TabControl2.TabPages.IndexOf(Main.VoiceRecordTabPage))
+    End Sub
+End Class

@@ -13,6 +13,8 @@ Public Class StartTests
         Assert.EndsWith("V0.3N", Main.Text)
         Assert.Contains(Main.FactorySettingTabPage, Main.TabControl2.TabPages.Cast(Of TabPage)())
         Assert.Equal("A4A1WDA2152B", Main.ModelName.Text)
+        Main.Close()
+        Assert.Equal(0, Application.OpenForms.Count)
     End Sub
 
     <Fact>
@@ -21,5 +23,7 @@ Public Class StartTests
         Assert.True(ReadMenu.Visible)
         Assert.Equal("Read Menu", ReadMenu.Text)
         Assert.False(Forms.Form2.Visible)
+        ReadMenu.Close()
+        Assert.Equal(0, Application.OpenForms.Count)
     End Sub
 End Class

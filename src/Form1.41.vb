@@ -455,40 +455,62 @@ Partial Public Class Form1
         PrintText = "Model Name: " & ModelName.Text & vbCrLf & "Serial Number: " & SerialNumber.Text & vbCrLf
         For Each Page As TabPage In TabControl2.TabPages
             PrintText = PrintText & vbCrLf & "[" & Page.Text & "]" & vbCrLf
-            Dim Settings As New List(Of Control)
-            For Each Setting As Control In Page.Controls
-                If TypeOf Setting Is ComboBox OrElse TypeOf Setting Is CheckBox OrElse _
-                    (TypeOf Setting Is TextBoxBase AndAlso Not TypeOf Setting Is RichTextBox) Then Settings.Add(Setting)
+            Dim Settings As New List(Of Control), Labels As New List(Of Control), Frames As New List(Of Control)
+            For Each Item As Control In Page.Controls
+                If Not IsShown(Item) Then Continue For
+                If TypeOf Item Is Label Then
+                    If Item.Text.Trim() <> "" Then Labels.Add(Item)
+                ElseIf TypeOf Item Is RichTextBox Then
+                    Frames.Add(Item)
+                ElseIf TypeOf Item Is ComboBox OrElse TypeOf Item Is CheckBox OrElse TypeOf Item Is TextBoxBase Then
+                    Settings.Add(Item)
+                End If
             Next
+            ' A short label just right of a setting is its unit, not the name of the next one.
+            Labels.RemoveAll(Function(Unit) Unit.Text.Trim().Length <= 4 AndAlso Settings.Exists(Function(Item) Item.Right <= Unit.Left + 2 AndAlso _
+                Item.Right >= Unit.Left - 15 AndAlso Item.Bottom > Unit.Top AndAlso Item.Top < Unit.Bottom))
             Settings.Sort(Function(a, b) If(a.Top = b.Top, a.Left - b.Left, a.Top - b.Top))
             For Each Setting As Control In Settings
                 Dim Value As String = Setting.Text
                 If TypeOf Setting Is CheckBox Then Value = If(CType(Setting, CheckBox).Checked, "Yes", "No")
-                PrintText = PrintText & SettingLabel(Page, Setting) & ": " & Value & vbCrLf
+                PrintText = PrintText & SettingLabel(Labels, Frames, Setting) & ": " & Value & vbCrLf
             Next
         Next
     End Sub
 
     ''' <summary>
-    ''' The nearest label on the setting's row to its left, with the nearest column label above it.
+    ''' The nearest label left of the setting on its row, followed by the column label above it, both
+    ''' in the setting's frame. Labels are measured by their text, since a page not yet shown has not
+    ''' sized them.
     ''' </summary>
-    Private Function SettingLabel(ByVal Page As TabPage, ByVal Setting As Control) As String
+    Private Function SettingLabel(ByVal Labels As List(Of Control), ByVal Frames As List(Of Control), ByVal Setting As Control) As String
         Dim RowLabel As Control = Nothing, ColumnLabel As Control = Nothing
-        For Each Item As Control In Page.Controls
-            If Not TypeOf Item Is Label OrElse Item.Text.Trim() = "" Then Continue For
-            If Item.Right <= Setting.Left + 4 AndAlso Item.Bottom > Setting.Top AndAlso Item.Top < Setting.Bottom Then
+        Dim Frame As Control = Frames.Find(Function(Item) Item.Bounds.Contains(Setting.Bounds))
+        For Each Item As Control In Labels
+            If Frame IsNot Nothing AndAlso Not Frame.Bounds.Contains(Item.Location) Then Continue For
+            If Item.Left < Setting.Left AndAlso Item.Bottom > Setting.Top AndAlso Item.Top < Setting.Bottom Then
                 If RowLabel Is Nothing OrElse Item.Left > RowLabel.Left Then RowLabel = Item
-            ElseIf Item.Bottom <= Setting.Top + 4 AndAlso Item.Left < Setting.Right AndAlso Item.Right > Setting.Left Then
+            ElseIf Item.Bottom <= Setting.Top + 4 AndAlso Item.Left < Setting.Right AndAlso Item.Left + Item.PreferredSize.Width > Setting.Left Then
                 If ColumnLabel Is Nothing OrElse Item.Top > ColumnLabel.Top Then ColumnLabel = Item
             End If
         Next
-        Dim Text As String = Setting.Text
-        If TypeOf Setting Is CheckBox AndAlso Text <> "" Then Return Text
-        Text = ""
+        Dim Text As String = ""
         If RowLabel IsNot Nothing Then Text = RowLabel.Text.Trim()
         If ColumnLabel IsNot Nothing Then Text = Trim(Text & " " & ColumnLabel.Text.Trim())
+        If TypeOf Setting Is CheckBox AndAlso Setting.Text <> "" Then Text = Trim(Text & " " & Setting.Text)
         If Text = "" Then Text = Setting.Name
         Return Text
+    End Function
+
+    ''' <summary>
+    ''' Visible reads False for every control of a page that is not selected; this reads the
+    ''' control's own flag, which the page routines set.
+    ''' </summary>
+    Private Function IsShown(ByVal Item As Control) As Boolean
+        Dim Flags As System.Reflection.BindingFlags = System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance
+        Dim MonoFlag As System.Reflection.FieldInfo = GetType(Control).GetField("is_visible", Flags)
+        If MonoFlag IsNot Nothing Then Return MonoFlag.GetValue(Item)
+        Return GetType(Control).GetMethod("GetState", Flags).Invoke(Item, New Object() {2})
     End Function
 
 End Class

@@ -363,6 +363,24 @@ Partial Public Class Form1
     Private Sub ModelName_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ModelName.TextChanged
         ' Characters 8 to 11 name the model; its routine rearranges the pages from OldModelName.
         DisableModelIDSelectedIndexChangeOnce = True
+        If Mid(ModelName.Text, 8, 1) <> Mid(OldModelName, 8, 1) Then
+            ' Between J10 (2xxx) and J100 (7xxx) the routines know only their own family's models,
+            ' so the pages start from the family's full model, 7142 or 2152.
+            Dim Pages As New List(Of TabPage)(New TabPage() {Configuration, General1TabPage, General2TabPage, General3TabPage, General4TabPage, _
+                General5TabPage, TwoToneTabPage, DisplayTabPage, VoiceRecordTabPage, ScanOthersTabPage})
+            OldModelName = "A3A1WDA2152B"
+            If Mid(ModelName.Text, 8, 1) = "7" Then
+                Pages.RemoveAll(Function(Page) Page Is General3TabPage OrElse Page Is General4TabPage OrElse Page Is General5TabPage OrElse Page Is DisplayTabPage)
+                OldModelName = "A3A1WDA7142B"
+            End If
+            If Form2.UserCYDEVEXVersion = False Then Pages.Add(FactorySettingTabPage)
+            For Index As Integer = TabControl2.TabPages.Count - 1 To 0 Step -1
+                If Not Pages.Contains(TabControl2.TabPages(Index)) Then TabControl2.TabPages.RemoveAt(Index)
+            Next
+            For Index As Integer = 0 To Pages.Count - 1
+                If Not TabControl2.TabPages.Contains(Pages(Index)) Then TabControl2.TabPages.Insert(Index, Pages(Index))
+            Next
+        End If
         Select Case Mid(ModelName.Text, 8, 4)
             Case "2124" : TabPages2124()
             Case "2125" : TabPages2125()

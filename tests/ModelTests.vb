@@ -21,4 +21,19 @@ Public Class ModelTests
         Assert.Equal(11, Main.TabControl2.TabPages.Count)
         Assert.Equal(8, Main.TabControl2.TabPages.IndexOf(Main.VoiceRecordTabPage))
     End Sub
+
+    <Fact>
+    Public Sub ExchangeMovesThePagesBetweenTheJ10AndJ100Families()
+        Dim Main As Form1 = Start(False)
+        Click(Main.ExchangeJ10J100)
+        Assert.Equal("A3A1WDA7142B", Main.ModelName.Text)
+        Assert.Equal(New TabPage() {Main.Configuration, Main.General1TabPage, Main.General2TabPage, Main.TwoToneTabPage, Main.VoiceRecordTabPage, _
+            Main.ScanOthersTabPage, Main.FactorySettingTabPage}, Main.TabControl2.TabPages.Cast(Of TabPage)().ToArray())
+        Main.J100ModelID.SelectedIndex = 0
+        Assert.Equal("A3A1WDA7124B", Main.ModelName.Text)
+        Assert.Equal(5, Main.TabControl2.TabPages.Count)
+        Click(Main.ExchangeJ10J100)
+        Assert.Equal("A3A1WDA2152B", Main.ModelName.Text)
+        Assert.Equal(11, Main.TabControl2.TabPages.Count)
+    End Sub
 End Class

@@ -15,6 +15,8 @@ Public Class DataBufferTests
         Main.Ch1Address1Cadence.Text = "B"
         Main.AlertTimeOption.Text = "Manual Alert time"
         Main.Ch1Address1Tone1MaskedTextBox.Text = " 885.0"
+        Click(Main.F1ChannelCh2)
+        Click(Main.PriorityScanCh1)
         Run(Main, "SpoolDataBuffer")
         Main.LongToneLength.SelectedIndex = 0
         Main.ModeOfReset.SelectedIndex = 0
@@ -22,6 +24,8 @@ Public Class DataBufferTests
         Main.Ch1Address1Cadence.SelectedIndex = 0
         Main.AlertTimeOption.SelectedIndex = 0
         Main.Ch1Address1Tone1MaskedTextBox.Text = ""
+        Click(Main.F1ChannelCh1)
+        Click(Main.PriorityScanCh1)
         Run(Main, "RestoreDataBuffer")
         Assert.Equal("2.50", Main.LongToneLength.Text)
         Assert.Equal(2, Main.ModeOfReset.SelectedIndex)
@@ -30,5 +34,9 @@ Public Class DataBufferTests
         Assert.Equal("Manual Alert time", Main.AlertTimeOption.Text)
         Assert.Equal(" 885.0", Main.Ch1Address1Tone1MaskedTextBox.Text)
         Assert.Equal("A4A1WDA2152B", Main.ModelName.Text)
+        Assert.True(Main.F1ChannelCh2.Checked)
+        Assert.False(Main.F1ChannelCh1.Checked)
+        Assert.False(Main.PriorityScanCh1.Checked)
+        Assert.True(Main.PriorityScanCh2.Checked)
     End Sub
 End Class

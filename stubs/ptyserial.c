@@ -8,6 +8,9 @@
  * CTS up), so SerialPort.CDHolding is True. Every other call, and every call on any other file,
  * goes to the real ioctl.
  *
+ * Unplugging: while the file named by the environment variable PAGER_UNPLUGGED exists, the cable
+ * reads as pulled out (carrier detect, DSR and CTS down); remove the file to plug it back.
+ *
  * A pty has no parity: the kernel drops PARENB, and glibc's tcsetattr, seeing the flag not kept,
  * then fails with EINVAL (from the second open of the same pty on). So on a pty slave the parity
  * flags are taken out before the real tcsetattr; the bytes pass unchanged either way.
@@ -20,7 +23,9 @@
 #include <sys/ioctl.h>
 #include <sys/stat.h>
 #include <sys/sysmacros.h>
+#include <stdlib.h>
 #include <termios.h>
+#include <unistd.h>
 
 /* Unix98 pty slaves (/dev/pts/N) use majors 136 to 143. */
 #define PTY_SLAVE_MAJOR_FIRST 136
@@ -40,6 +45,12 @@ static int is_pty_slave(int fd)
     if (fd < 0 || fd >= MAX_FDS || fstat(fd, &st) != 0 || !S_ISCHR(st.st_mode))
         return 0;
     return major(st.st_rdev) >= PTY_SLAVE_MAJOR_FIRST && major(st.st_rdev) <= PTY_SLAVE_MAJOR_LAST;
+}
+
+static int unplugged(void)
+{
+    const char *file = getenv("PAGER_UNPLUGGED");
+    return file && *file && access(file, F_OK) == 0;
 }
 
 int ioctl(int fd, unsigned long request, ...)
@@ -65,7 +76,7 @@ int ioctl(int fd, unsigned long request, ...)
             break;
         bits = (int *)arg;
         if (request == TIOCMGET)
-            *bits = (set_lines[fd] & (TIOCM_DTR | TIOCM_RTS)) | CABLE_LINES;
+            *bits = (set_lines[fd] & (TIOCM_DTR | TIOCM_RTS)) | (unplugged() ? 0 : CABLE_LINES);
         else if (request == TIOCMSET)
             set_lines[fd] = *bits & (TIOCM_DTR | TIOCM_RTS);
         else if (request == TIOCMBIS)

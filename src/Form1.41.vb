@@ -424,6 +424,9 @@ Partial Public Class Form1
         Dim chars_fit As Integer = 0
         Dim lines_fit As Integer = 0
 
+        ' Mono's printing (libgdiplus) draws the page in points while MarginBounds is in hundredths of an
+        ' inch, and keeps one Graphics (and its transform) for every page.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then e.Graphics.Transform = New Drawing.Drawing2D.Matrix(0.72F, 0, 0, 0.72F, 0, 0)
 
         ' Find out how many characters will fit in the bounds.
         e.Graphics.MeasureString( _

@@ -69,19 +69,18 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub F1ChannelCh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
     Handles F1ChannelCh1.Click, F1ChannelCh2.Click, F1ChannelCh3.Click, F1ChannelCh4.Click, F1ChannelCh5.Click
-        Dim Boxes As CheckBox() = {F1ChannelCh1, F1ChannelCh2, F1ChannelCh3, F1ChannelCh4, F1ChannelCh5}
-        If Not ChannelIsOn(Array.IndexOf(Boxes, sender)) Then Exit Sub
-        For Each Box As CheckBox In Boxes
-            Box.Checked = Box Is sender
-        Next
+        SelectOnlyChannel(New CheckBox() {F1ChannelCh1, F1ChannelCh2, F1ChannelCh3, F1ChannelCh4, F1ChannelCh5}, sender)
     End Sub
 
     Private Sub F2ChannelCh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
     Handles F2ChannelCh1.Click, F2ChannelCh2.Click, F2ChannelCh3.Click, F2ChannelCh4.Click, F2ChannelCh5.Click
-        Dim Boxes As CheckBox() = {F2ChannelCh1, F2ChannelCh2, F2ChannelCh3, F2ChannelCh4, F2ChannelCh5}
-        If Not ChannelIsOn(Array.IndexOf(Boxes, sender)) Then Exit Sub
+        SelectOnlyChannel(New CheckBox() {F2ChannelCh1, F2ChannelCh2, F2ChannelCh3, F2ChannelCh4, F2ChannelCh5}, sender)
+    End Sub
+
+    Private Sub SelectOnlyChannel(ByVal Boxes As CheckBox(), ByVal Clicked As Object)
+        If Not ChannelIsOn(Array.IndexOf(Boxes, Clicked)) Then Exit Sub
         For Each Box As CheckBox In Boxes
-            Box.Checked = Box Is sender
+            Box.Checked = Box Is Clicked
         Next
     End Sub
 

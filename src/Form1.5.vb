@@ -8,5 +8,8 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
+        ' The user edition opens this form only after the Read Menu has read the pager into DataBuffer.
+        ' It is shown as Read shows it, once the Read Menu's timer tick that opened this form has ended.
+        If Form2.UserCYDEVEXVersion = True Then BeginInvoke(New MethodInvoker(AddressOf RestoreDataBuffer))
     End Sub
 End Class

@@ -343,10 +343,12 @@ LabelError: TabControl2.SelectedTab = General1TabPage
     End Sub
     
     ''' <summary>
-    ''' Leaving the page always switches the tab control straight back to it.
+    ''' Leaving the page while a General1 field is in error switches the tab control straight back to it.
     ''' </summary>
     Private Sub General1TabPage_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles General1TabPage.Leave
-        TabControl2.SelectedTab = General1TabPage
+        If Ch1FrequencyExceptionError OrElse Ch1FrequencyDivisionError OrElse General1ToneFrequencyExceptionError OrElse General1ToneFrequencySeparationError OrElse General1ToneFrequencyRangeError Then
+            TabControl2.SelectedTab = General1TabPage
+        End If
     End Sub
 
     ''' <summary>

@@ -41,6 +41,7 @@ Partial Public Class Form1
         ' The error flags are not local to this handler. The same flags are set by every tone box
         ' here, so each one is cleared before this box's own checks.
         General1ToneFrequencyRangeError = False
+        General1ToneFrequencySeparationError = False
         ' Zero skips the range and separation checks, but it is still formatted below.
         If CSng(Ch1Address2Tone1MaskedTextBox.Text) <> 0 Then
             ' Both bounds are inclusive, so a value equal to ToneFrequencyMinimum or

@@ -38,9 +38,9 @@ Partial Public Class Form1
         ResumeGeneral1PageColor()
 
         General1ToneFrequencyRangeError = False
+        General1ToneFrequencySeparationError = False
 
-        ' Zero skips both the range and separation steps, and the separation flag keeps whatever
-        ' value it had before.
+        ' Zero skips both the range and separation steps, and the separation flag stays cleared.
         If Not CSng(Ch1Address13Tone1MaskedTextBox.Text) = 0 Then
             If CSng(Ch1Address13Tone1MaskedTextBox.Text) > ToneFrequencyMaximum Or CSng(Ch1Address13Tone1MaskedTextBox.Text) < (ToneFrequencyMinimum) Then
                 Ch1Address13Tone1MaskedTextBox.Focus()
@@ -100,6 +100,7 @@ ShowToneError:
         ResumeGeneral1PageColor()
 
         General1ToneFrequencyRangeError = False
+        General1ToneFrequencySeparationError = False
 
         If Not CSng(Ch1Address14Tone1MaskedTextBox.Text) = 0 Then
             If CSng(Ch1Address14Tone1MaskedTextBox.Text) > ToneFrequencyMaximum Or CSng(Ch1Address14Tone1MaskedTextBox.Text) < (ToneFrequencyMinimum) Then
@@ -156,6 +157,7 @@ ShowToneError:
         ResumeGeneral1PageColor()
 
         General1ToneFrequencyRangeError = False
+        General1ToneFrequencySeparationError = False
 
         If Not CSng(Ch1Address15Tone1MaskedTextBox.Text) = 0 Then
             If CSng(Ch1Address15Tone1MaskedTextBox.Text) > ToneFrequencyMaximum Or CSng(Ch1Address15Tone1MaskedTextBox.Text) < (ToneFrequencyMinimum) Then

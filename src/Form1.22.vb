@@ -52,9 +52,9 @@ Partial Public Class Form1
                             Ch3FrequencyDivisionError = True : GoTo i
                         End If
                 End Select
-            ' An out-of-band value only shows a message. No flag is set, and execution falls
-            ' through to the reformat below.
-            Case Else : MsgBox("Out of Band Frequency")
+            ' An out-of-band value shows a message and sets the range flag, which Save refuses.
+            ' Execution falls through to the reformat below.
+            Case Else : MsgBox("Out of Band Frequency") : Ch3FrequencyRangeError = True
         End Select
 
         ' Pads to three integer digits and four decimals. For example, 146.52 becomes "146.5200"

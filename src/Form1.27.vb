@@ -169,10 +169,11 @@ Private Sub Ch4Frequency_Validating(ByVal sender As Object, ByVal e As System.Co
                     GoTo 9000
                 End If
             End If
-        ' An out-of-band frequency only shows a message. Ch4FrequencyRangeError stays False, and
-        ' the value is still formatted and kept.
+        ' An out-of-band frequency shows a message and sets Ch4FrequencyRangeError, which Save
+        ' refuses. The value is still formatted and kept.
         Case Else
             MsgBox("Out of Band Frequency")
+            Ch4FrequencyRangeError = True
     End Select
     make_sure_input_valid = CSng(Ch4Frequency.Text)
     ' Pads to three integer digits and four decimals: 146.5 becomes "146.5000" and 99.1 becomes

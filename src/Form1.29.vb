@@ -56,9 +56,9 @@ Partial Public Class Form1
         ResumeGeneral4PageColor()                                                       'restore general 4 page to black
         'tone frequency range check area
         General4ToneFrequencyRangeError = False                                         'assume tone within range
+        General4ToneFrequencySeparationError = False                                    'assume no error in tone separation
         ' A tone of zero skips both the range and the separation check, so 0 is accepted. The
-        ' range flag was already cleared above, so zero also clears it; the separation flag is not
-        ' reset on this path.
+        ' range and separation flags were already cleared above, so zero also clears them.
         If CSng(Ch4Address9Tone1MaskedTextBox.Text) <> 0 Then
 
             ' Both bounds are inclusive: 280 and 3400 pass, while 279.9 or 3400.5 set the range
@@ -475,7 +475,7 @@ ToneErrorCheck:
         ResumeGeneral4PageColor()                                                       'restore general 4 page to black
         'tone frequency range check area
         General4ToneFrequencyRangeError = False                                         'assume tone within range
-        ' As in every handler, a zero tone here leaves the separation flag as an earlier box set
+        ' As in most handlers, a zero tone here leaves the separation flag as an earlier box set
         ' it, and that flag alone can still raise the message below.
         If CSng(Ch4Address15Tone1MaskedTextBox.Text) <> 0 Then
 

@@ -53,6 +53,7 @@ Partial Public Class Form1
             Case Else
 
                 MsgBox("Out of Band Frequency")
+                Ch5FrequencyRangeError = True
 
         End Select
 
@@ -238,6 +239,7 @@ Ch5FrequencyValidatingRoutineError:
         ResumeGeneral5PageColor()
 
         General5ToneFrequencyRangeError = False
+        General5ToneFrequencySeparationError = False
 
         ' Zero means no tone. It skips both the range check and the whole-channel check, but it is
         ' still formatted.
@@ -320,6 +322,8 @@ General5ToneFrequencyValidationOK:
         ResumeGeneral5PageColor()
 
         General5ToneFrequencyRangeError = False
+
+        General5ToneFrequencySeparationError = False
 
         If CSng(Ch5Address1Tone2MaskedTextBox.Text) = 0 Then GoTo General5ToneFrequencySeparationCheckOk
 

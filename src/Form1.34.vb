@@ -49,9 +49,9 @@ Partial Public Class Form1
         ResumeGeneral5PageColor()
         'verify that the value entered is in the correct range'
         General5ToneFrequencyRangeError = False
+        General5ToneFrequencySeparationError = False
         ' Zero means no tone, so it skips both the range and spacing checks and is still
-        ' reformatted below. Example: "0" gives no error and the spacing flag keeps its previous
-        ' value.
+        ' reformatted below. Example: "0" gives no error and the spacing flag is left cleared.
         If CSng(Ch5Address9Tone1MaskedTextBox.Text) <> 0 Then
             ' Both limits are inclusive: 280 and 3400 pass, 279.9 and 3400.1 fail. A range error
             ' does not stop the spacing check or the reformat below.

@@ -139,7 +139,7 @@ Partial Public Class Form1
             ' On bad input, the user is brought back to the Factory Setting tab with the field
             ' focused. The text is left as typed and not reformatted.
             TabControl2.SelectedTab = FactorySettingTabPage
-            LowEndFrequencyBand.Focus()
+            e.Cancel = True
             Beep()
             Exit Sub
         End Try
@@ -160,7 +160,7 @@ ByVal e As System.ComponentModel.CancelEventArgs) Handles HighEndFrequencyBand.V
             HighEndFrequencyBandBuf = HighEndFrequencyBand.Text
         Catch ex As InvalidCastException
             TabControl2.SelectedTab = FactorySettingTabPage
-            HighEndFrequencyBand.Focus()
+            e.Cancel = True
             Beep()
             Exit Sub
         End Try

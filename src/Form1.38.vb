@@ -260,7 +260,7 @@ Partial Public Class Form1
         ' "098.5".
         MiddleFrequencyBand = Format(MiddleFrequencyBandValue, "000.0")
 
-        Call SpoolDataBufferTestFrequencyInBCD(MiddleFrequencyBandLocation, Len(LowEndFrequencyBand.Text), MiddleFrequencyBand.ToString)
+        Call SpoolDataBufferTestFrequencyInBCD(MiddleFrequencyBandLocation, Len(MiddleFrequencyBand.ToString), MiddleFrequencyBand.ToString)
         'set datafunction set 1 to zero
 
         DataBuffer(FunctionSet1Location) = 0

@@ -184,6 +184,7 @@ Partial Public Class Form1
     Function RestoreDataBufferCadence(ByVal DataBufferLocation As Integer) As Byte
         Dim BitCadence As Integer
         BitCadence = (DataBuffer(DataBufferLocation) Mod 16) - 1
+        If BitCadence < 0 Then BitCadence = 0
         ' This reverses the spool remap: nibble 5 gives 6, and nibbles 6 and 7 give 4 and 5.
         If BitCadence = 4 Then
             RestoreDataBufferCadence = 6
@@ -198,7 +199,7 @@ Partial Public Class Form1
     Private Sub LoadButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoadButton.Click
         Dim OpenFile As New OpenFileDialog
         If OpenFile.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            Dim BinaryReader As New BinaryReader(File.Open(OpenFile.FileName, FileMode.Open), System.Text.Encoding.Default)
+            Dim BinaryReader As New BinaryReader(File.Open(OpenFile.FileName, FileMode.Open, FileAccess.Read, FileShare.ReadWrite), System.Text.Encoding.Default)
             ' A file shorter than 4096 bytes leaves the rest of DataBuffer as it was.
             BinaryReader.Read(DataBuffer, 0, 4096)
             BinaryReader.Close()

@@ -81,6 +81,11 @@ Partial Public Class Form1
             ReadFromWrite = True
             ReadEeprom()
             ReadFromWrite = False
+            If Not CYDEVEXReadCompleted Then
+                Beep()
+                ProgressBar1.Value = 0
+                Exit Sub
+            End If
 
             If J10Version Then
                 ' The write is refused if the last read classed the radio as old and it now reads

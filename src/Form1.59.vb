@@ -506,9 +506,9 @@ Partial Public Class Form1
                 ScanWaitingTime.Visible = False
                 ScanWaitingTimesecLabel.Visible = False
             Else
-                ScanWaitingTimeLabel.Visible = False
-                ScanWaitingTime.Visible = False
-                ScanWaitingTimesecLabel.Visible = False
+                ScanWaitingTimeLabel.Visible = True
+                ScanWaitingTime.Visible = True
+                ScanWaitingTimesecLabel.Visible = True
             End If
         End If
     End Sub

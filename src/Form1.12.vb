@@ -322,10 +322,11 @@ Partial Public Class Form1
                         GoTo LabelError
                     End If
                 End If
-            ' An out-of-band value only warns. No flag is set, and the value is still formatted
-            ' and kept.
+            ' An out-of-band value warns and sets the range flag, which Save refuses. The value is
+            ' still formatted and kept.
             Case Else
                 MsgBox("Out of Band Frequency")
+                Ch1FrequencyRangeError = True
         End Select
 
         ' Example: 151.5 becomes "151.5000" and 45.1 becomes "045.1000". Single holds about seven

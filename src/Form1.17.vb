@@ -55,10 +55,11 @@ Partial Public Class Form1
                         GoTo Label1
                     End If
                 End If
-            ' An out-of-band frequency only shows a message. No flag is set, and the value still
-            ' falls through to be formatted and kept.
+            ' An out-of-band frequency shows a message and sets the range flag, which Save refuses.
+            ' The value still falls through to be formatted and kept.
             Case Else
                 MsgBox("Out of Band Frequency")
+                Ch2FrequencyRangeError = True
         End Select
         Freq2 = CSng(Ch2Frequency.Text)
         ' Pads to three integer and four decimal digits. For example, 146.52 becomes "146.5200"

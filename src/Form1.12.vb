@@ -511,6 +511,7 @@ LabelError: TabControl2.SelectedTab = General1TabPage
         ResumeGeneral1PageColor()
 
         General1ToneFrequencyRangeError = 0
+        General1ToneFrequencySeparationError = 0
 
         ' Zero is accepted without the range or separation check.
         If CSng(Ch1Address1Tone1MaskedTextBox.Text) = 0 Then
@@ -581,6 +582,7 @@ LabelError:
         ResumeGeneral1PageColor()
 
         General1ToneFrequencyRangeError = 0
+        General1ToneFrequencySeparationError = 0
         If CSng(Ch1Address1Tone2MaskedTextBox.Text) = 0 Then
 
         Else

@@ -114,6 +114,7 @@ ToneErrorCheck:
         ResumeGeneral1PageColor()
 
         General1ToneFrequencyRangeError = False
+        General1ToneFrequencySeparationError = False
         If CSng(Ch1Address2Tone2MaskedTextBox.Text) <> 0 Then
             If CSng(Ch1Address2Tone2MaskedTextBox.Text) > ToneFrequencyMaximum Or CSng(Ch1Address2Tone2MaskedTextBox.Text) < ToneFrequencyMinimum Then
                 Ch1Address2Tone2MaskedTextBox.Focus()
@@ -175,6 +176,7 @@ ToneErrorCheck:
         ResumeGeneral1PageColor()
 
         General1ToneFrequencyRangeError = False
+        General1ToneFrequencySeparationError = False
         If CSng(Ch1Address3Tone1MaskedTextBox.Text) <> 0 Then
             If CSng(Ch1Address3Tone1MaskedTextBox.Text) > ToneFrequencyMaximum Or CSng(Ch1Address3Tone1MaskedTextBox.Text) < ToneFrequencyMinimum Then
                 Ch1Address3Tone1MaskedTextBox.Focus()
@@ -231,6 +233,7 @@ ToneErrorCheck:
         ResumeGeneral1PageColor()
 
         General1ToneFrequencyRangeError = False
+        General1ToneFrequencySeparationError = False
         If CSng(Ch1Address3Tone2MaskedTextBox.Text) <> 0 Then
             If CSng(Ch1Address3Tone2MaskedTextBox.Text) > ToneFrequencyMaximum Or CSng(Ch1Address3Tone2MaskedTextBox.Text) < ToneFrequencyMinimum Then
                 Ch1Address3Tone2MaskedTextBox.Focus()
@@ -288,6 +291,7 @@ ToneErrorCheck:
         ResumeGeneral1PageColor()
 
         General1ToneFrequencyRangeError = False
+        General1ToneFrequencySeparationError = False
         If CSng(Ch1Address4Tone1MaskedTextBox.Text) <> 0 Then
             If CSng(Ch1Address4Tone1MaskedTextBox.Text) > ToneFrequencyMaximum Or CSng(Ch1Address4Tone1MaskedTextBox.Text) < ToneFrequencyMinimum Then
                 Ch1Address4Tone1MaskedTextBox.Focus()
@@ -344,6 +348,7 @@ ToneErrorCheck:
         ResumeGeneral1PageColor()
 
         General1ToneFrequencyRangeError = False
+        General1ToneFrequencySeparationError = False
         If CSng(Ch1Address4Tone2MaskedTextBox.Text) <> 0 Then
             If CSng(Ch1Address4Tone2MaskedTextBox.Text) > ToneFrequencyMaximum Or CSng(Ch1Address4Tone2MaskedTextBox.Text) < ToneFrequencyMinimum Then
                 Ch1Address4Tone2MaskedTextBox.Focus()
@@ -401,6 +406,7 @@ ToneErrorCheck:
         ResumeGeneral1PageColor()
 
         General1ToneFrequencyRangeError = False
+        General1ToneFrequencySeparationError = False
         If CSng(Ch1Address5Tone1MaskedTextBox.Text) <> 0 Then
             If CSng(Ch1Address5Tone1MaskedTextBox.Text) > ToneFrequencyMaximum Or CSng(Ch1Address5Tone1MaskedTextBox.Text) < ToneFrequencyMinimum Then
                 Ch1Address5Tone1MaskedTextBox.Focus()
@@ -457,6 +463,7 @@ ToneErrorCheck:
         ResumeGeneral1PageColor()
 
         General1ToneFrequencyRangeError = False
+        General1ToneFrequencySeparationError = False
         If CSng(Ch1Address5Tone2MaskedTextBox.Text) <> 0 Then
             If CSng(Ch1Address5Tone2MaskedTextBox.Text) > ToneFrequencyMaximum Or CSng(Ch1Address5Tone2MaskedTextBox.Text) < ToneFrequencyMinimum Then
                 Ch1Address5Tone2MaskedTextBox.Focus()
@@ -514,6 +521,7 @@ ToneErrorCheck:
         ResumeGeneral1PageColor()
 
         General1ToneFrequencyRangeError = False
+        General1ToneFrequencySeparationError = False
         If CSng(Ch1Address6Tone1MaskedTextBox.Text) <> 0 Then
             If CSng(Ch1Address6Tone1MaskedTextBox.Text) > ToneFrequencyMaximum Or CSng(Ch1Address6Tone1MaskedTextBox.Text) < ToneFrequencyMinimum Then
                 Ch1Address6Tone1MaskedTextBox.Focus()
@@ -570,6 +578,7 @@ ToneErrorCheck:
         ResumeGeneral1PageColor()
 
         General1ToneFrequencyRangeError = False
+        General1ToneFrequencySeparationError = False
         If CSng(Ch1Address6Tone2MaskedTextBox.Text) <> 0 Then
             If CSng(Ch1Address6Tone2MaskedTextBox.Text) > ToneFrequencyMaximum Or CSng(Ch1Address6Tone2MaskedTextBox.Text) < ToneFrequencyMinimum Then
                 Ch1Address6Tone2MaskedTextBox.Focus()

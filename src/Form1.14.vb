@@ -49,6 +49,7 @@ Partial Public Class Form1
 
         'So far so good.. no character or frequency range error here
         General1ToneFrequencyRangeError = False
+        General1ToneFrequencySeparationError = False
 
         'Check the Tone Frequency Value 1 in Address 7 : Frequency range checks are necessary only if Tone frequency value is entered or modified
         If (CSng(Ch1Address7Tone1MaskedTextBox.Text) <> 0) Then
@@ -131,6 +132,7 @@ ErrorExist:
 
         'So far so good.. no character or frequency range error here
         General1ToneFrequencyRangeError = False
+        General1ToneFrequencySeparationError = False
 
         'Check the Tone Frequency Value 2 in Address 7 : Frequency range checks are necessary only if Tone frequency value is entered or modified
         If (CSng(Ch1Address7Tone2MaskedTextBox.Text) <> 0) Then
@@ -194,6 +196,7 @@ ErrorExist:
 
         'So far so good.. no character or frequency range error here
         General1ToneFrequencyRangeError = False
+        General1ToneFrequencySeparationError = False
 
         'Check the Tone Frequency Value 1 in Address 8 : Frequency range checks are necessary only if Tone frequency value is entered or modified
         If (CSng(Ch1Address8Tone1MaskedTextBox.Text) <> 0) Then
@@ -256,6 +259,7 @@ ErrorExist:
 
         'So far so good.. no character or frequency range error here
         General1ToneFrequencyRangeError = False
+        General1ToneFrequencySeparationError = False
 
         'Check the Tone Frequency Value 2 in Address 8 : Frequency range checks are necessary only if Tone frequency value is entered or modified
         If (CSng(Ch1Address8Tone2MaskedTextBox.Text) <> 0) Then
@@ -319,6 +323,7 @@ ErrorExist:
 
         'So far so good.. no character or frequency range error here
         General1ToneFrequencyRangeError = False
+        General1ToneFrequencySeparationError = False
 
         'Check the Tone Frequency Value 1 in Address 9 : Frequency range checks are necessary only if Tone frequency value is entered or modified
         If (CSng(Ch1Address9Tone1MaskedTextBox.Text) <> 0) Then
@@ -381,6 +386,7 @@ ErrorExist:
 
         'So far so good.. no character or frequency range error here
         General1ToneFrequencyRangeError = False
+        General1ToneFrequencySeparationError = False
 
         'Check the Tone Frequency Value 2 in Address 9 : Frequency range checks are necessary only if Tone frequency value is entered or modified
         If (CSng(Ch1Address9Tone2MaskedTextBox.Text) <> 0) Then
@@ -444,6 +450,7 @@ ErrorExist:
 
         'So far so good.. no character or frequency range error here
         General1ToneFrequencyRangeError = False
+        General1ToneFrequencySeparationError = False
 
         'Check the Tone Frequency Value 1 in Address 10 : Frequency range checks are necessary only if Tone frequency value is entered or modified
         If (CSng(Ch1Address10Tone1MaskedTextBox.Text) <> 0) Then
@@ -506,6 +513,7 @@ ErrorExist:
 
         'So far so good.. no character or frequency range error here
         General1ToneFrequencyRangeError = False
+        General1ToneFrequencySeparationError = False
 
         'Check the Tone Frequency Value 2 in Address 10 : Frequency range checks are necessary only if Tone frequency value is entered or modified
         If (CSng(Ch1Address10Tone2MaskedTextBox.Text) <> 0) Then
@@ -568,6 +576,7 @@ ErrorExist:
 
         'So far so good.. no character or frequency range error here
         General1ToneFrequencyRangeError = False
+        General1ToneFrequencySeparationError = False
 
         'Check the Tone Frequency Value 1 in Address 11 : Frequency range checks are necessary only if Tone frequency value is entered or modified
         If (CSng(Ch1Address11Tone1MaskedTextBox.Text) <> 0) Then
@@ -630,6 +639,7 @@ ErrorExist:
 
         'So far so good.. no character or frequency range error here
         General1ToneFrequencyRangeError = False
+        General1ToneFrequencySeparationError = False
 
         'Check the Tone Frequency Value 1 in Address 12 : Frequency range checks are necessary only if Tone frequency value is entered or modified
         If (CSng(Ch1Address12Tone1MaskedTextBox.Text) <> 0) Then

@@ -228,6 +228,7 @@ Label1:
             ' boxes even after a blanked tone has unchecked an address.
             ResumeGeneral2PageColor()
             General2ToneFrequencyRangeError = False
+            General2ToneFrequencySeparationError = False
             ' A zero tone counts as unused and skips both the range check and the separation
             ' check.
             If CSng(Ch2Address1Tone1MaskedTextBox.Text) <> 0 Then
@@ -297,6 +298,7 @@ Label1:
 
             ResumeGeneral2PageColor()
             General2ToneFrequencyRangeError = False
+            General2ToneFrequencySeparationError = False
             If CSng(Ch2Address1Tone2MaskedTextBox.Text) <> 0 Then
                 If CSng(Ch2Address1Tone2MaskedTextBox.Text) > ToneFrequencyMaximum Or
                   CSng(Ch2Address1Tone2MaskedTextBox.Text) < ToneFrequencyMinimum Then
@@ -349,6 +351,7 @@ Label1:
 
             ResumeGeneral2PageColor()
             General2ToneFrequencyRangeError = False
+            General2ToneFrequencySeparationError = False
             If CSng(Ch2Address2Tone1MaskedTextBox.Text) <> 0 Then
                 If CSng(Ch2Address2Tone1MaskedTextBox.Text) > ToneFrequencyMaximum Or
                   CSng(Ch2Address2Tone1MaskedTextBox.Text) < ToneFrequencyMinimum Then
@@ -402,6 +405,7 @@ Label1:
 
             ResumeGeneral2PageColor()
             General2ToneFrequencyRangeError = False
+            General2ToneFrequencySeparationError = False
             If CSng(Ch2Address2Tone2MaskedTextBox.Text) <> 0 Then
                 If CSng(Ch2Address2Tone2MaskedTextBox.Text) > ToneFrequencyMaximum Or
                   CSng(Ch2Address2Tone2MaskedTextBox.Text) < ToneFrequencyMinimum Then
@@ -455,6 +459,7 @@ Label1:
 
             ResumeGeneral2PageColor()
             General2ToneFrequencyRangeError = False
+            General2ToneFrequencySeparationError = False
             If CSng(Ch2Address3Tone1MaskedTextBox.Text) <> 0 Then
                 If CSng(Ch2Address3Tone1MaskedTextBox.Text) > ToneFrequencyMaximum Or
                   CSng(Ch2Address3Tone1MaskedTextBox.Text) < ToneFrequencyMinimum Then
@@ -509,6 +514,7 @@ Label1:
 
             ResumeGeneral2PageColor()
             General2ToneFrequencyRangeError = False
+            General2ToneFrequencySeparationError = False
             If CSng(Ch2Address3Tone2MaskedTextBox.Text) <> 0 Then
                 If CSng(Ch2Address3Tone2MaskedTextBox.Text) > ToneFrequencyMaximum Or
                   CSng(Ch2Address3Tone2MaskedTextBox.Text) < ToneFrequencyMinimum Then
@@ -562,6 +568,7 @@ Label1:
 
             ResumeGeneral2PageColor()
             General2ToneFrequencyRangeError = False
+            General2ToneFrequencySeparationError = False
             If CSng(Ch2Address4Tone1MaskedTextBox.Text) <> 0 Then
                 If CSng(Ch2Address4Tone1MaskedTextBox.Text) > ToneFrequencyMaximum Or
                   CSng(Ch2Address4Tone1MaskedTextBox.Text) < ToneFrequencyMinimum Then

@@ -39,6 +39,7 @@ Partial Public Class Form1
         ResumeGeneral2PageColor()
 
         General2ToneFrequencyRangeError = False
+        General2ToneFrequencySeparationError = False
         ' Zero bypasses both the range and the separation checks, yet is still formatted below.
         If CSng(Ch2Address4Tone2MaskedTextBox.Text) <> 0 Then
             ' The bounds are inclusive, so a value equal to ToneFrequencyMinimum or
@@ -49,7 +50,7 @@ Partial Public Class Form1
                 General2ToneFrequencyRangeError = True
             End If
             ' Cleared just before the whole-channel check so a result left by another box does not
-            ' carry over. A zero entry skips this reset and leaves the flag as it was.
+            ' carry over. A zero entry skips this, but the flag was already cleared above.
             General2ToneFrequencySeparationError = False
             WholeChannel2ToneFrequencySeparationCheckOk()
         End If
@@ -101,6 +102,7 @@ TestDone:
         ResumeGeneral2PageColor()
 
         General2ToneFrequencyRangeError = False
+        General2ToneFrequencySeparationError = False
         If CSng(Ch2Address5Tone1MaskedTextBox.Text) <> 0 Then
             If (CSng(Ch2Address5Tone1MaskedTextBox.Text) > ToneFrequencyMaximum) Or (CSng(Ch2Address5Tone1MaskedTextBox.Text) < ToneFrequencyMinimum) Then
                 Ch2Address5Tone1MaskedTextBox.Focus()
@@ -152,8 +154,8 @@ TestDone:
         ResumeGeneral2PageColor()
 
         General2ToneFrequencyRangeError = False
-        ' Zero skips the range and separation checks here too, so a stale separation flag from
-        ' another box can still raise the warning.
+        General2ToneFrequencySeparationError = False
+        ' Zero skips the range and separation checks here too, with both flags cleared.
         If CSng(Ch2Address5Tone2MaskedTextBox.Text) <> 0 Then
             If (CSng(Ch2Address5Tone2MaskedTextBox.Text) > ToneFrequencyMaximum) Or (CSng(Ch2Address5Tone2MaskedTextBox.Text) < ToneFrequencyMinimum) Then
                 Ch2Address5Tone2MaskedTextBox.Focus()
@@ -205,6 +207,7 @@ TestDone:
         ResumeGeneral2PageColor()
 
         General2ToneFrequencyRangeError = False
+        General2ToneFrequencySeparationError = False
         If CSng(Ch2Address6Tone1MaskedTextBox.Text) <> 0 Then
             If (CSng(Ch2Address6Tone1MaskedTextBox.Text) > ToneFrequencyMaximum) Or (CSng(Ch2Address6Tone1MaskedTextBox.Text) < ToneFrequencyMinimum) Then
                 Ch2Address6Tone1MaskedTextBox.Focus()
@@ -255,6 +258,7 @@ TestDone:
         ResumeGeneral2PageColor()
 
         General2ToneFrequencyRangeError = False
+        General2ToneFrequencySeparationError = False
         If CSng(Ch2Address6Tone2MaskedTextBox.Text) <> 0 Then
             If (CSng(Ch2Address6Tone2MaskedTextBox.Text) > ToneFrequencyMaximum) Or (CSng(Ch2Address6Tone2MaskedTextBox.Text) < ToneFrequencyMinimum) Then
                 Ch2Address6Tone2MaskedTextBox.Focus()
@@ -306,6 +310,7 @@ TestDone:
         ResumeGeneral2PageColor()
 
         General2ToneFrequencyRangeError = False
+        General2ToneFrequencySeparationError = False
         If CSng(Ch2Address7Tone1MaskedTextBox.Text) <> 0 Then
             If (CSng(Ch2Address7Tone1MaskedTextBox.Text) > ToneFrequencyMaximum) Or (CSng(Ch2Address7Tone1MaskedTextBox.Text) < ToneFrequencyMinimum) Then
                 Ch2Address7Tone1MaskedTextBox.Focus()
@@ -356,6 +361,7 @@ TestDone:
         ResumeGeneral2PageColor()
 
         General2ToneFrequencyRangeError = False
+        General2ToneFrequencySeparationError = False
         If CSng(Ch2Address7Tone2MaskedTextBox.Text) <> 0 Then
             If (CSng(Ch2Address7Tone2MaskedTextBox.Text) > ToneFrequencyMaximum) Or (CSng(Ch2Address7Tone2MaskedTextBox.Text) < ToneFrequencyMinimum) Then
                 Ch2Address7Tone2MaskedTextBox.Focus()
@@ -407,6 +413,7 @@ TestDone:
         ResumeGeneral2PageColor()
 
         General2ToneFrequencyRangeError = False
+        General2ToneFrequencySeparationError = False
         If CSng(Ch2Address8Tone1MaskedTextBox.Text) <> 0 Then
             If (CSng(Ch2Address8Tone1MaskedTextBox.Text) > ToneFrequencyMaximum) Or (CSng(Ch2Address8Tone1MaskedTextBox.Text) < ToneFrequencyMinimum) Then
                 Ch2Address8Tone1MaskedTextBox.Focus()
@@ -457,6 +464,7 @@ TestDone:
         ResumeGeneral2PageColor()
 
         General2ToneFrequencyRangeError = False
+        General2ToneFrequencySeparationError = False
         If CSng(Ch2Address8Tone2MaskedTextBox.Text) <> 0 Then
             If (CSng(Ch2Address8Tone2MaskedTextBox.Text) > ToneFrequencyMaximum) Or (CSng(Ch2Address8Tone2MaskedTextBox.Text) < ToneFrequencyMinimum) Then
                 Ch2Address8Tone2MaskedTextBox.Focus()
@@ -509,6 +517,7 @@ TestDone:
 
 
         General2ToneFrequencyRangeError = False
+        General2ToneFrequencySeparationError = False
         If CSng(Ch2Address9Tone1MaskedTextBox.Text) <> 0 Then
             If (CSng(Ch2Address9Tone1MaskedTextBox.Text) > ToneFrequencyMaximum) Or (CSng(Ch2Address9Tone1MaskedTextBox.Text) < ToneFrequencyMinimum) Then
                 Ch2Address9Tone1MaskedTextBox.Focus()

@@ -56,9 +56,9 @@ Partial Public Class Form1
 
             'Out of range check
             General2ToneFrequencyRangeError = False
-            ' A value of zero means no tone and skips both the range and separation checks. The
-            ' separation flag is not cleared on this path, so it keeps whatever the last check on
-            ' any channel 2 box left.
+            General2ToneFrequencySeparationError = False
+            ' A value of zero means no tone and skips both the range and separation checks, with
+            ' both flags cleared.
             If CSng(Ch2Address9Tone2MaskedTextBox.Text) <> 0 Then
                 ' Bounds are inclusive: 280 and 3400 pass, 279.5 and 3400.5 fail. A range error
                 ' does not stop the separation check or formatting from running.
@@ -128,7 +128,8 @@ label:      RemoveHandler TabControl2.Deselecting, AddressOf TabControl2_Deselec
 
             'Out of range check
             General2ToneFrequencyRangeError = False
-            ' Zero skips the range and separation checks and leaves the separation flag as it was.
+            General2ToneFrequencySeparationError = False
+            ' Zero skips the range and separation checks, with both flags cleared.
             If CSng(Ch2Address10Tone1MaskedTextBox.Text) <> 0 Then
                 ' Inclusive bounds, for example 3400 passes and 3400.5 fails.
                 If CSng(Ch2Address10Tone1MaskedTextBox.Text) > ToneFrequencyMaximum Or CSng(Ch2Address10Tone1MaskedTextBox.Text) < ToneFrequencyMinimum Then
@@ -186,7 +187,8 @@ label:      RemoveHandler TabControl2.Deselecting, AddressOf TabControl2_Deselec
 
             'Out of range check
             General2ToneFrequencyRangeError = False
-            ' Zero skips both checks and leaves the separation flag as it was.
+            General2ToneFrequencySeparationError = False
+            ' Zero skips both checks, with both flags cleared.
             If CSng(Ch2Address10Tone2MaskedTextBox.Text) <> 0 Then
                 If CSng(Ch2Address10Tone2MaskedTextBox.Text) > ToneFrequencyMaximum Or CSng(Ch2Address10Tone2MaskedTextBox.Text) < ToneFrequencyMinimum Then
                     Ch2Address10Tone2MaskedTextBox.Focus()
@@ -242,7 +244,8 @@ label:      RemoveHandler TabControl2.Deselecting, AddressOf TabControl2_Deselec
 
             'Out of range check
             General2ToneFrequencyRangeError = False
-            ' Zero skips both checks and leaves the separation flag as it was.
+            General2ToneFrequencySeparationError = False
+            ' Zero skips both checks, with both flags cleared.
             If CSng(Ch2Address11Tone1MaskedTextBox.Text) <> 0 Then
                 If CSng(Ch2Address11Tone1MaskedTextBox.Text) > ToneFrequencyMaximum Or CSng(Ch2Address11Tone1MaskedTextBox.Text) < ToneFrequencyMinimum Then
                     Ch2Address11Tone1MaskedTextBox.Focus()
@@ -297,6 +300,7 @@ label:      RemoveHandler TabControl2.Deselecting, AddressOf TabControl2_Deselec
 
             'Out of range check
             General2ToneFrequencyRangeError = False
+            General2ToneFrequencySeparationError = False
             If CSng(Ch2Address12Tone1MaskedTextBox.Text) <> 0 Then
                 If CSng(Ch2Address12Tone1MaskedTextBox.Text) > ToneFrequencyMaximum Or CSng(Ch2Address12Tone1MaskedTextBox.Text) < ToneFrequencyMinimum Then
                     Ch2Address12Tone1MaskedTextBox.Focus()
@@ -349,6 +353,7 @@ label:      RemoveHandler TabControl2.Deselecting, AddressOf TabControl2_Deselec
 
             'Out of range check
             General2ToneFrequencyRangeError = False
+            General2ToneFrequencySeparationError = False
             If CSng(Ch2Address13Tone1MaskedTextBox.Text) <> 0 Then
                 If CSng(Ch2Address13Tone1MaskedTextBox.Text) > ToneFrequencyMaximum Or CSng(Ch2Address13Tone1MaskedTextBox.Text) < ToneFrequencyMinimum Then
                     Ch2Address13Tone1MaskedTextBox.Focus()
@@ -401,6 +406,7 @@ label:      RemoveHandler TabControl2.Deselecting, AddressOf TabControl2_Deselec
 
             'Out of range check
             General2ToneFrequencyRangeError = False
+            General2ToneFrequencySeparationError = False
             If CSng(Ch2Address14Tone1MaskedTextBox.Text) <> 0 Then
                 If CSng(Ch2Address14Tone1MaskedTextBox.Text) > ToneFrequencyMaximum Or CSng(Ch2Address14Tone1MaskedTextBox.Text) < ToneFrequencyMinimum Then
                     Ch2Address14Tone1MaskedTextBox.Focus()
@@ -453,6 +459,7 @@ label:      RemoveHandler TabControl2.Deselecting, AddressOf TabControl2_Deselec
 
             'Out of range check
             General2ToneFrequencyRangeError = False
+            General2ToneFrequencySeparationError = False
             If CSng(Ch2Address15Tone1MaskedTextBox.Text) <> 0 Then
                 If CSng(Ch2Address15Tone1MaskedTextBox.Text) > ToneFrequencyMaximum Or CSng(Ch2Address15Tone1MaskedTextBox.Text) < ToneFrequencyMinimum Then
                     Ch2Address15Tone1MaskedTextBox.Focus()

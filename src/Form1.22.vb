@@ -210,6 +210,7 @@ i:      Me.TabControl2.SelectedTab = Me.General3TabPage : Me.Ch3Frequency.Focus(
         ResumeGeneral3PageColor()
 
         General3ToneFrequencyRangeError = False
+        General3ToneFrequencySeparationError = False
         ' A tone of zero counts as unused, so it skips both the range and the separation checks
         ' but is still formatted below.
         If CSng(Ch3Address1Tone1MaskedTextBox.Text) <> 0 Then
@@ -269,6 +270,7 @@ j:      If General3ToneFrequencyExceptionError = True Or General3ToneFrequencySe
         ResumeGeneral3PageColor()
 
         General3ToneFrequencyRangeError = False
+        General3ToneFrequencySeparationError = False
         If CSng(Ch3Address1Tone2MaskedTextBox.Text) <> 0 Then
             If CSng(Ch3Address1Tone2MaskedTextBox.Text) > ToneFrequencyMaximum Or _
             CSng(Ch3Address1Tone2MaskedTextBox.Text) < ToneFrequencyMinimum Then
@@ -312,6 +314,7 @@ j:      If General3ToneFrequencyExceptionError = True Or General3ToneFrequencySe
         ResumeGeneral3PageColor()
 
         General3ToneFrequencyRangeError = False
+        General3ToneFrequencySeparationError = False
         If CSng(Ch3Address2Tone1MaskedTextBox.Text) <> 0 Then
             If CSng(Ch3Address2Tone1MaskedTextBox.Text) > ToneFrequencyMaximum Or _
             CSng(Ch3Address2Tone1MaskedTextBox.Text) < ToneFrequencyMinimum Then
@@ -355,6 +358,7 @@ j:      If General3ToneFrequencyExceptionError = True Or General3ToneFrequencySe
         ResumeGeneral3PageColor()
 
         General3ToneFrequencyRangeError = False
+        General3ToneFrequencySeparationError = False
         If CSng(Ch3Address2Tone2MaskedTextBox.Text) <> 0 Then
             If CSng(Ch3Address2Tone2MaskedTextBox.Text) > ToneFrequencyMaximum Or _
             CSng(Ch3Address2Tone2MaskedTextBox.Text) < ToneFrequencyMinimum Then
@@ -398,6 +402,7 @@ j:      If General3ToneFrequencyExceptionError = True Or General3ToneFrequencySe
         ResumeGeneral3PageColor()
 
         General3ToneFrequencyRangeError = False
+        General3ToneFrequencySeparationError = False
         If CSng(Ch3Address3Tone1MaskedTextBox.Text) <> 0 Then
             If CSng(Ch3Address3Tone1MaskedTextBox.Text) > ToneFrequencyMaximum Or _
             CSng(Ch3Address3Tone1MaskedTextBox.Text) < ToneFrequencyMinimum Then
@@ -441,6 +446,7 @@ j:      If General3ToneFrequencyExceptionError = True Or General3ToneFrequencySe
         ResumeGeneral3PageColor()
 
         General3ToneFrequencyRangeError = False
+        General3ToneFrequencySeparationError = False
         If CSng(Ch3Address3Tone2MaskedTextBox.Text) <> 0 Then
             If CSng(Ch3Address3Tone2MaskedTextBox.Text) > ToneFrequencyMaximum Or _
             CSng(Ch3Address3Tone2MaskedTextBox.Text) < ToneFrequencyMinimum Then
@@ -484,6 +490,7 @@ j:      If General3ToneFrequencyExceptionError = True Or General3ToneFrequencySe
         ResumeGeneral3PageColor()
 
         General3ToneFrequencyRangeError = False
+        General3ToneFrequencySeparationError = False
         If CSng(Ch3Address4Tone1MaskedTextBox.Text) <> 0 Then
             If CSng(Ch3Address4Tone1MaskedTextBox.Text) > ToneFrequencyMaximum Or _
             CSng(Ch3Address4Tone1MaskedTextBox.Text) < ToneFrequencyMinimum Then

@@ -40,9 +40,10 @@ Partial Public Class Form1
         ResumeGeneral3PageColor()
 
         General3ToneFrequencyRangeError = False
+        General3ToneFrequencySeparationError = False
 
-        ' Zero skips the range and separation checks but is still reformatted. On this path the
-        ' separation flag keeps whatever value it had before.
+        ' Zero skips the range and separation checks but is still reformatted. Both flags are
+        ' cleared above.
         If CSng(Ch3Address4Tone2MaskedTextBox.Text) = 0 Then
             GoTo bypass3
         End If
@@ -132,6 +133,7 @@ bypass3:
         ResumeGeneral3PageColor()
 
         General3ToneFrequencyRangeError = False
+        General3ToneFrequencySeparationError = False
 
         ' Zero bypasses range and separation checks but is still formatted.
         If CSng(Ch3Address5Tone1MaskedTextBox.Text) = 0 Then
@@ -209,6 +211,7 @@ bypass3:
         ResumeGeneral3PageColor()
 
         General3ToneFrequencyRangeError = False
+        General3ToneFrequencySeparationError = False
 
         If CSng(Ch3Address5Tone2MaskedTextBox.Text) = 0 Then
             GoTo bypass3
@@ -284,6 +287,7 @@ bypass3:
         ResumeGeneral3PageColor()
 
         General3ToneFrequencyRangeError = False
+        General3ToneFrequencySeparationError = False
 
         ' Zero is accepted without range or separation checks.
         If CSng(Ch3Address6Tone1MaskedTextBox.Text) = 0 Then
@@ -358,6 +362,7 @@ bypass3:
         ResumeGeneral3PageColor()
 
         General3ToneFrequencyRangeError = False
+        General3ToneFrequencySeparationError = False
 
         If CSng(Ch3Address6Tone2MaskedTextBox.Text) = 0 Then
             GoTo bypass3
@@ -431,6 +436,7 @@ bypass3:
         ResumeGeneral3PageColor()
 
         General3ToneFrequencyRangeError = False
+        General3ToneFrequencySeparationError = False
 
         If CSng(Ch3Address7Tone1MaskedTextBox.Text) = 0 Then
             GoTo bypass3
@@ -506,6 +512,7 @@ bypass3:
         ResumeGeneral3PageColor()
 
         General3ToneFrequencyRangeError = False
+        General3ToneFrequencySeparationError = False
 
         If CSng(Ch3Address7Tone2MaskedTextBox.Text) = 0 Then
             GoTo bypass3
@@ -578,6 +585,7 @@ bypass3:
         ResumeGeneral3PageColor()
 
         General3ToneFrequencyRangeError = False
+        General3ToneFrequencySeparationError = False
 
         ' Zero is formatted but not range- or separation-checked.
         If CSng(Ch3Address8Tone1MaskedTextBox.Text) = 0 Then
@@ -651,6 +659,7 @@ bypass3:
         ResumeGeneral3PageColor()
 
         General3ToneFrequencyRangeError = False
+        General3ToneFrequencySeparationError = False
 
         If CSng(Ch3Address8Tone2MaskedTextBox.Text) = 0 Then
             GoTo bypass3
@@ -726,6 +735,7 @@ bypass3:
         ResumeGeneral3PageColor()
 
         General3ToneFrequencyRangeError = False
+        General3ToneFrequencySeparationError = False
 
         If CSng(Ch3Address9Tone1MaskedTextBox.Text) = 0 Then
             GoTo bypass3

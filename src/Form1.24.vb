@@ -42,6 +42,7 @@ Partial Public Class Form1
                 General3ToneFrequencyExceptionError = False      'exceptionerror check OK--no exception error
                 ResumeGeneral3PageColor()
                 General3ToneFrequencyRangeError = False      'general assume no error
+                General3ToneFrequencySeparationError = False
 
                 ' A value of exactly zero skips both the range and the separation checks. For
                 ' example, 0000.0 is accepted and still reformatted.
@@ -115,6 +116,7 @@ Partial Public Class Form1
                 General3ToneFrequencyExceptionError = False      'exceptionerror check OK--no exception error
                 ResumeGeneral3PageColor()
                 General3ToneFrequencyRangeError = False      'general assume no error
+                General3ToneFrequencySeparationError = False
 
                 ' Zero bypasses the range and separation checks, as in the other handlers.
                 If CSng(Ch3Address10Tone1MaskedTextBox.Text) <> 0 Then
@@ -174,6 +176,7 @@ Partial Public Class Form1
                 General3ToneFrequencyExceptionError = False      'exceptionerror check OK--no exception error
                 ResumeGeneral3PageColor()
                 General3ToneFrequencyRangeError = False      'general assume no error
+                General3ToneFrequencySeparationError = False
 
                 If CSng(Ch3Address10Tone2MaskedTextBox.Text) <> 0 Then
                     If CSng(Ch3Address10Tone2MaskedTextBox.Text) > ToneFrequencyMaximum Or CSng(Ch3Address10Tone2MaskedTextBox.Text) < ToneFrequencyMinimum Then
@@ -231,6 +234,7 @@ Partial Public Class Form1
                 General3ToneFrequencyExceptionError = False      'exceptionerror check OK--no exception error
                 ResumeGeneral3PageColor()
                 General3ToneFrequencyRangeError = False      'general assume no error
+                General3ToneFrequencySeparationError = False
 
                 ' Zero bypasses the range and separation checks.
                 If CSng(Ch3Address11Tone1MaskedTextBox.Text) <> 0 Then
@@ -287,6 +291,7 @@ Partial Public Class Form1
                 General3ToneFrequencyExceptionError = False      'exceptionerror check OK--no exception error
                 ResumeGeneral3PageColor()
                 General3ToneFrequencyRangeError = False      'general assume no error
+                General3ToneFrequencySeparationError = False
 
                 ' Zero bypasses the range and separation checks.
                 If CSng(Ch3Address12Tone1MaskedTextBox.Text) <> 0 Then
@@ -343,6 +348,7 @@ Partial Public Class Form1
                 General3ToneFrequencyExceptionError = False      'exceptionerror check OK--no exception error
                 ResumeGeneral3PageColor()
                 General3ToneFrequencyRangeError = False      'general assume no error
+                General3ToneFrequencySeparationError = False
 
                 ' Zero bypasses the range and separation checks.
                 If CSng(Ch3Address13Tone1MaskedTextBox.Text) <> 0 Then
@@ -399,6 +405,7 @@ Partial Public Class Form1
                 General3ToneFrequencyExceptionError = False      'exceptionerror check OK--no exception error
                 ResumeGeneral3PageColor()
                 General3ToneFrequencyRangeError = False      'general assume no error
+                General3ToneFrequencySeparationError = False
 
                 ' Zero bypasses the range and separation checks.
                 If CSng(Ch3Address14Tone1MaskedTextBox.Text) <> 0 Then
@@ -455,6 +462,7 @@ Partial Public Class Form1
                 General3ToneFrequencyExceptionError = False      'exceptionerror check OK--no exception error
                 ResumeGeneral3PageColor()
                 General3ToneFrequencyRangeError = False      'general assume no error
+                General3ToneFrequencySeparationError = False
 
                 ' Zero bypasses the range and separation checks.
                 If CSng(Ch3Address15Tone1MaskedTextBox.Text) <> 0 Then

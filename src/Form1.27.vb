@@ -334,6 +334,7 @@ Private Sub Ch4Address1Tone1MaskedTextBox_Validating(ByVal sender As Object, ByV
     ' they were.
     ResumeGeneral4PageColor()
     General4ToneFrequencyRangeError = False
+    General4ToneFrequencySeparationError = False
     ' A tone of 0 converts to False here, so zero skips both the range and the separation check
     ' but is still formatted below.
     If CSng(Ch4Address1Tone1MaskedTextBox.Text) Then
@@ -397,6 +398,7 @@ Private Sub Ch4Address1Tone2MaskedTextBox_Validating(ByVal sender As Object, ByV
     General4ToneFrequencyExceptionError = False
     ResumeGeneral4PageColor()
     General4ToneFrequencyRangeError = False
+    General4ToneFrequencySeparationError = False
     ' As with Tone1, a value of 0 skips the range and separation checks.
     If CSng(Ch4Address1Tone2MaskedTextBox.Text) Then
         If CSng(Ch4Address1Tone2MaskedTextBox.Text) > ToneFrequencyMaximum Or _
@@ -446,6 +448,7 @@ Private Sub Ch4Address2Tone1MaskedTextBox_Validating(ByVal sender As Object, ByV
     General4ToneFrequencyExceptionError = False
     ResumeGeneral4PageColor()
     General4ToneFrequencyRangeError = False
+    General4ToneFrequencySeparationError = False
     ' A value of 0 skips the range and separation checks here too.
     If CSng(Ch4Address2Tone1MaskedTextBox.Text) Then
         If CSng(Ch4Address2Tone1MaskedTextBox.Text) > ToneFrequencyMaximum Or _
@@ -495,6 +498,7 @@ Private Sub Ch4Address2Tone2MaskedTextBox_Validating(ByVal sender As Object, ByV
     General4ToneFrequencyExceptionError = False
     ResumeGeneral4PageColor()
     General4ToneFrequencyRangeError = False
+    General4ToneFrequencySeparationError = False
     If CSng(Ch4Address2Tone2MaskedTextBox.Text) Then
         If CSng(Ch4Address2Tone2MaskedTextBox.Text) > ToneFrequencyMaximum Or _
             CSng(Ch4Address2Tone2MaskedTextBox.Text) < ToneFrequencyMinimum Then
@@ -543,6 +547,7 @@ Private Sub Ch4Address3Tone1MaskedTextBox_Validating(ByVal sender As Object, ByV
     General4ToneFrequencyExceptionError = False
     ResumeGeneral4PageColor()
     General4ToneFrequencyRangeError = False
+    General4ToneFrequencySeparationError = False
     If CSng(Ch4Address3Tone1MaskedTextBox.Text) Then
         If CSng(Ch4Address3Tone1MaskedTextBox.Text) > ToneFrequencyMaximum Or _
             CSng(Ch4Address3Tone1MaskedTextBox.Text) < ToneFrequencyMinimum Then
@@ -591,6 +596,7 @@ Private Sub Ch4Address3Tone2MaskedTextBox_Validating(ByVal sender As Object, ByV
     General4ToneFrequencyExceptionError = False
     ResumeGeneral4PageColor()
     General4ToneFrequencyRangeError = False
+    General4ToneFrequencySeparationError = False
     If CSng(Ch4Address3Tone2MaskedTextBox.Text) Then
         If CSng(Ch4Address3Tone2MaskedTextBox.Text) > ToneFrequencyMaximum Or _
             CSng(Ch4Address3Tone2MaskedTextBox.Text) < ToneFrequencyMinimum Then

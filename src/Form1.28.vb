@@ -56,6 +56,7 @@ Partial Public Class Form1
 			' The General4 flags are shared by every tone box on channel 4. Each pass clears
 			' them before setting them again from its own checks.
 			General4ToneFrequencyRangeError = False
+			General4ToneFrequencySeparationError = False
 
 			' Zero also bypasses the separation check below, so a zero tone is never compared
 			' with the others. It still goes through ToneFormat.
@@ -143,6 +144,7 @@ Skip4ToneFrequency:
 			General4ToneFrequencyExceptionError = False
 			ResumeGeneral4PageColor()
 			General4ToneFrequencyRangeError = False
+			General4ToneFrequencySeparationError = False
 
 			' Zero skips the separation check too, not only the range check.
 			If CSng(Ch4Address4Tone2MaskedTextBox.Text) <> 0 Then  ' Zero skips the range check
@@ -211,6 +213,7 @@ Skip4ToneFrequency:
 			General4ToneFrequencyExceptionError = False
 			ResumeGeneral4PageColor()
 			General4ToneFrequencyRangeError = False
+			General4ToneFrequencySeparationError = False
 
 			If CSng(Ch4Address5Tone1MaskedTextBox.Text) <> 0 Then  ' Zero skips the range check
 
@@ -277,6 +280,7 @@ Skip4ToneFrequency:
 			General4ToneFrequencyExceptionError = False
 			ResumeGeneral4PageColor()
 			General4ToneFrequencyRangeError = False
+			General4ToneFrequencySeparationError = False
 
 			If CSng(Ch4Address5Tone2MaskedTextBox.Text) <> 0 Then  ' Zero skips the range check
 
@@ -342,6 +346,7 @@ Skip4ToneFrequency:
 			General4ToneFrequencyExceptionError = False
 			ResumeGeneral4PageColor()
 			General4ToneFrequencyRangeError = False
+			General4ToneFrequencySeparationError = False
 
 			If CSng(Ch4Address6Tone1MaskedTextBox.Text) <> 0 Then  ' Zero skips the range check
 
@@ -406,6 +411,7 @@ Skip4ToneFrequency:
 			General4ToneFrequencyExceptionError = False
 			ResumeGeneral4PageColor()
 			General4ToneFrequencyRangeError = False
+			General4ToneFrequencySeparationError = False
 
 			If CSng(Ch4Address6Tone2MaskedTextBox.Text) <> 0 Then  ' Zero skips the range check
 
@@ -470,6 +476,7 @@ Skip4ToneFrequency:
 			General4ToneFrequencyExceptionError = False
 			ResumeGeneral4PageColor()
 			General4ToneFrequencyRangeError = False
+			General4ToneFrequencySeparationError = False
 
 			If CSng(Ch4Address7Tone1MaskedTextBox.Text) <> 0 Then  ' Zero skips the range check
 
@@ -534,6 +541,7 @@ Skip4ToneFrequency:
 			General4ToneFrequencyExceptionError = False
 			ResumeGeneral4PageColor()
 			General4ToneFrequencyRangeError = False
+			General4ToneFrequencySeparationError = False
 
 			If CSng(Ch4Address7Tone2MaskedTextBox.Text) <> 0 Then  ' Zero skips the range check
 
@@ -598,6 +606,7 @@ Skip4ToneFrequency:
 			General4ToneFrequencyExceptionError = False
 			ResumeGeneral4PageColor()
 			General4ToneFrequencyRangeError = False
+			General4ToneFrequencySeparationError = False
 
 			If CSng(Ch4Address8Tone1MaskedTextBox.Text) <> 0 Then  ' Zero skips the range check
 
@@ -662,6 +671,7 @@ Skip4ToneFrequency:
 			General4ToneFrequencyExceptionError = False
 			ResumeGeneral4PageColor()
 			General4ToneFrequencyRangeError = False
+			General4ToneFrequencySeparationError = False
 
 			If CSng(Ch4Address8Tone2MaskedTextBox.Text) <> 0 Then  ' Zero skips the range check
 

@@ -56,6 +56,7 @@ Partial Public Class Form1
         ResumeGeneral4PageColor()                                                       'restore general 4 page to black
         'tone frequency range check area
         General4ToneFrequencyRangeError = False                                         'assume tone within range
+        General4ToneFrequencySeparationError = False
         General4ToneFrequencySeparationError = False                                    'assume no error in tone separation
         ' A tone of zero skips both the range and the separation check, so 0 is accepted. The
         ' range and separation flags were already cleared above, so zero also clears them.
@@ -130,6 +131,7 @@ ToneErrorCheck:
         ResumeGeneral4PageColor()                                                       'restore general 4 page to black
         'tone frequency range check area
         General4ToneFrequencyRangeError = False                                         'assume tone within range
+        General4ToneFrequencySeparationError = False
         If CSng(Ch4Address9Tone2MaskedTextBox.Text) <> 0 Then
 
             If CSng(Ch4Address9Tone2MaskedTextBox.Text) > ToneFrequencyMaximum Or CSng(Ch4Address9Tone2MaskedTextBox.Text) < ToneFrequencyMinimum Then 'if ERROR out of range
@@ -180,6 +182,7 @@ ToneErrorCheck:
         ResumeGeneral4PageColor()                                                       'restore general 4 page to black
         'tone frequency range check area
         General4ToneFrequencyRangeError = False                                         'assume tone within range
+        General4ToneFrequencySeparationError = False
         If CSng(Ch4Address10Tone1MaskedTextBox.Text) <> 0 Then
 
             If CSng(Ch4Address10Tone1MaskedTextBox.Text) > ToneFrequencyMaximum Or CSng(Ch4Address10Tone1MaskedTextBox.Text) < ToneFrequencyMinimum Then 'if ERROR out of range
@@ -230,6 +233,7 @@ ToneErrorCheck:
         ResumeGeneral4PageColor()                                                       'restore general 4 page to black
         'tone frequency range check area
         General4ToneFrequencyRangeError = False                                         'assume tone within range
+        General4ToneFrequencySeparationError = False
         If CSng(Ch4Address10Tone2MaskedTextBox.Text) <> 0 Then
 
             If CSng(Ch4Address10Tone2MaskedTextBox.Text) > ToneFrequencyMaximum Or CSng(Ch4Address10Tone2MaskedTextBox.Text) < ToneFrequencyMinimum Then 'if ERROR out of range
@@ -279,6 +283,7 @@ ToneErrorCheck:
         ResumeGeneral4PageColor()                                                       'restore general 4 page to black
         'tone frequency range check area
         General4ToneFrequencyRangeError = False                                         'assume tone within range
+        General4ToneFrequencySeparationError = False
         If CSng(Ch4Address11Tone1MaskedTextBox.Text) <> 0 Then
 
             If CSng(Ch4Address11Tone1MaskedTextBox.Text) > ToneFrequencyMaximum Or CSng(Ch4Address11Tone1MaskedTextBox.Text) < ToneFrequencyMinimum Then 'if ERROR out of range
@@ -328,6 +333,7 @@ ToneErrorCheck:
         ResumeGeneral4PageColor()                                                       'restore general 4 page to black
         'tone frequency range check area
         General4ToneFrequencyRangeError = False                                         'assume tone within range
+        General4ToneFrequencySeparationError = False
         If CSng(Ch4Address12Tone1MaskedTextBox.Text) <> 0 Then
 
             If CSng(Ch4Address12Tone1MaskedTextBox.Text) > ToneFrequencyMaximum Or CSng(Ch4Address12Tone1MaskedTextBox.Text) < ToneFrequencyMinimum Then 'if ERROR out of range
@@ -377,6 +383,7 @@ ToneErrorCheck:
         ResumeGeneral4PageColor()                                                       'restore general 4 page to black
         'tone frequency range check area
         General4ToneFrequencyRangeError = False                                         'assume tone within range
+        General4ToneFrequencySeparationError = False
         If CSng(Ch4Address13Tone1MaskedTextBox.Text) <> 0 Then
 
             If CSng(Ch4Address13Tone1MaskedTextBox.Text) > ToneFrequencyMaximum Or CSng(Ch4Address13Tone1MaskedTextBox.Text) < ToneFrequencyMinimum Then 'if ERROR out of range
@@ -426,6 +433,7 @@ ToneErrorCheck:
         ResumeGeneral4PageColor()                                                       'restore general 4 page to black
         'tone frequency range check area
         General4ToneFrequencyRangeError = False                                         'assume tone within range
+        General4ToneFrequencySeparationError = False
         If CSng(Ch4Address14Tone1MaskedTextBox.Text) <> 0 Then
 
             If CSng(Ch4Address14Tone1MaskedTextBox.Text) > ToneFrequencyMaximum Or CSng(Ch4Address14Tone1MaskedTextBox.Text) < ToneFrequencyMinimum Then 'if ERROR out of range
@@ -475,8 +483,8 @@ ToneErrorCheck:
         ResumeGeneral4PageColor()                                                       'restore general 4 page to black
         'tone frequency range check area
         General4ToneFrequencyRangeError = False                                         'assume tone within range
-        ' As in most handlers, a zero tone here leaves the separation flag as an earlier box set
-        ' it, and that flag alone can still raise the message below.
+        General4ToneFrequencySeparationError = False
+        ' As in every handler, a zero tone here leaves the separation flag cleared.
         If CSng(Ch4Address15Tone1MaskedTextBox.Text) <> 0 Then
 
             If CSng(Ch4Address15Tone1MaskedTextBox.Text) > ToneFrequencyMaximum Or CSng(Ch4Address15Tone1MaskedTextBox.Text) < ToneFrequencyMinimum Then 'if ERROR out of range

@@ -391,6 +391,7 @@ General5ToneFrequencyValidationOK:
         ResumeGeneral5PageColor()
 
         General5ToneFrequencyRangeError = False
+        General5ToneFrequencySeparationError = False
 
         If CSng(Ch5Address2Tone1MaskedTextBox.Text) = 0 Then GoTo General5ToneFrequencySeparationCheckOk
 
@@ -454,6 +455,7 @@ General5ToneFrequencyValidationOK:
         ResumeGeneral5PageColor()
 
         General5ToneFrequencyRangeError = False
+        General5ToneFrequencySeparationError = False
 
         If CSng(Ch5Address2Tone2MaskedTextBox.Text) = 0 Then GoTo General5ToneFrequencySeparationCheckOk
 
@@ -517,6 +519,7 @@ General5ToneFrequencyValidationOK:
         ResumeGeneral5PageColor()
 
         General5ToneFrequencyRangeError = False
+        General5ToneFrequencySeparationError = False
 
         If CSng(Ch5Address3Tone1MaskedTextBox.Text) = 0 Then GoTo General5ToneFrequencySeparationCheckOk
 
@@ -581,6 +584,7 @@ General5ToneFrequencyValidationOK:
         ResumeGeneral5PageColor()
 
         General5ToneFrequencyRangeError = False
+        General5ToneFrequencySeparationError = False
 
         If CSng(Ch5Address3Tone2MaskedTextBox.Text) = 0 Then GoTo General5ToneFrequencySeparationCheckOk
 

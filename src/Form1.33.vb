@@ -43,9 +43,8 @@ Partial Public Class Form1
             General5ToneFrequencyExceptionError = False
             ResumeGeneral5PageColor()
             General5ToneFrequencyRangeError = False
-            ' A zero skips both the range and the separation checks. The separation flag is not
-            ' cleared on this path, so a separation error left from an earlier entry is still
-            ' reported below.
+            General5ToneFrequencySeparationError = False
+            ' A zero skips both the range and the separation checks, with both flags cleared.
             If CSng(Ch5Address4Tone1MaskedTextBox.Text) = 0 Then 'Zero is being used in previous installations as a 5-tone filled channel.
             Else
                 ' Both bounds are inclusive, e.g. a value exactly equal to ToneFrequencyMaximum
@@ -106,6 +105,7 @@ ShowErrors:
             General5ToneFrequencyExceptionError = False
             ResumeGeneral5PageColor()
             General5ToneFrequencyRangeError = False
+            General5ToneFrequencySeparationError = False
             If CSng(Ch5Address4Tone2MaskedTextBox.Text) = 0 Then 'Zero is being used in previous installations as a 5-tone filled channel.
             Else
                 If CSng(Ch5Address4Tone2MaskedTextBox.Text) > ToneFrequencyMaximum Or CSng(Ch5Address4Tone2MaskedTextBox.Text) < ToneFrequencyMinimum Then
@@ -153,6 +153,7 @@ ShowErrors:
             General5ToneFrequencyExceptionError = False
             ResumeGeneral5PageColor()
             General5ToneFrequencyRangeError = False
+            General5ToneFrequencySeparationError = False
             If CSng(Ch5Address5Tone1MaskedTextBox.Text) = 0 Then 'Zero is being used in previous installations as a 5-tone filled channel.
             Else
                 If CSng(Ch5Address5Tone1MaskedTextBox.Text) > ToneFrequencyMaximum Or CSng(Ch5Address5Tone1MaskedTextBox.Text) < ToneFrequencyMinimum Then
@@ -199,6 +200,7 @@ ShowErrors:
             General5ToneFrequencyExceptionError = False
             ResumeGeneral5PageColor()
             General5ToneFrequencyRangeError = False
+            General5ToneFrequencySeparationError = False
             If CSng(Ch5Address5Tone2MaskedTextBox.Text) = 0 Then 'Zero is being used in previous installations as a 5-tone filled channel.
             Else
                 If CSng(Ch5Address5Tone2MaskedTextBox.Text) > ToneFrequencyMaximum Or CSng(Ch5Address5Tone2MaskedTextBox.Text) < ToneFrequencyMinimum Then
@@ -246,6 +248,7 @@ ShowErrors:
             General5ToneFrequencyExceptionError = False
             ResumeGeneral5PageColor()
             General5ToneFrequencyRangeError = False
+            General5ToneFrequencySeparationError = False
             If CSng(Ch5Address6Tone1MaskedTextBox.Text) = 0 Then 'Zero is being used in previous installations as a 5-tone filled channel.
             Else
                 If CSng(Ch5Address6Tone1MaskedTextBox.Text) > ToneFrequencyMaximum Or CSng(Ch5Address6Tone1MaskedTextBox.Text) < ToneFrequencyMinimum Then
@@ -292,6 +295,7 @@ ShowErrors:
             General5ToneFrequencyExceptionError = False
             ResumeGeneral5PageColor()
             General5ToneFrequencyRangeError = False
+            General5ToneFrequencySeparationError = False
             If CSng(Ch5Address6Tone2MaskedTextBox.Text) = 0 Then 'Zero is being used in previous installations as a 5-tone filled channel.
             Else
                 If CSng(Ch5Address6Tone2MaskedTextBox.Text) > ToneFrequencyMaximum Or CSng(Ch5Address6Tone2MaskedTextBox.Text) < ToneFrequencyMinimum Then
@@ -339,6 +343,7 @@ ShowErrors:
             General5ToneFrequencyExceptionError = False
             ResumeGeneral5PageColor()
             General5ToneFrequencyRangeError = False
+            General5ToneFrequencySeparationError = False
             If CSng(Ch5Address7Tone1MaskedTextBox.Text) = 0 Then 'Zero is being used in previous installations as a 5-tone filled channel.
             Else
                 If CSng(Ch5Address7Tone1MaskedTextBox.Text) > ToneFrequencyMaximum Or CSng(Ch5Address7Tone1MaskedTextBox.Text) < ToneFrequencyMinimum Then
@@ -385,6 +390,7 @@ ShowErrors:
             General5ToneFrequencyExceptionError = False
             ResumeGeneral5PageColor()
             General5ToneFrequencyRangeError = False
+            General5ToneFrequencySeparationError = False
             If CSng(Ch5Address7Tone2MaskedTextBox.Text) = 0 Then 'Zero is being used in previous installations as a 5-tone filled channel.
             Else
                 If CSng(Ch5Address7Tone2MaskedTextBox.Text) > ToneFrequencyMaximum Or CSng(Ch5Address7Tone2MaskedTextBox.Text) < ToneFrequencyMinimum Then
@@ -433,6 +439,7 @@ ShowErrors:
             General5ToneFrequencyExceptionError = False
             ResumeGeneral5PageColor()
             General5ToneFrequencyRangeError = False
+            General5ToneFrequencySeparationError = False
             If CSng(Ch5Address8Tone1MaskedTextBox.Text) = 0 Then 'Zero is being used in previous installations as a 5-tone filled channel.
             Else
                 If CSng(Ch5Address8Tone1MaskedTextBox.Text) > ToneFrequencyMaximum Or CSng(Ch5Address8Tone1MaskedTextBox.Text) < ToneFrequencyMinimum Then
@@ -479,6 +486,7 @@ ShowErrors:
             General5ToneFrequencyExceptionError = False
             ResumeGeneral5PageColor()
             General5ToneFrequencyRangeError = False
+            General5ToneFrequencySeparationError = False
             If CSng(Ch5Address8Tone2MaskedTextBox.Text) = 0 Then 'Zero is being used in previous installations as a 5-tone filled channel.
             Else
                 If CSng(Ch5Address8Tone2MaskedTextBox.Text) > ToneFrequencyMaximum Or CSng(Ch5Address8Tone2MaskedTextBox.Text) < ToneFrequencyMinimum Then

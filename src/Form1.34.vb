@@ -116,6 +116,7 @@ CheckToneFrequencyError:
         ResumeGeneral5PageColor()
         'verify that the value entered is in the correct range'
         General5ToneFrequencyRangeError = False
+        General5ToneFrequencySeparationError = False
         ' Zero skips the range and spacing checks here too, so an empty second tone written as 0
         ' raises no error.
         If CSng(Ch5Address9Tone2MaskedTextBox.Text) <> 0 Then
@@ -172,6 +173,7 @@ CheckToneFrequencyError:
         ResumeGeneral5PageColor()
         'verify that the value entered is in the correct range'
         General5ToneFrequencyRangeError = False
+        General5ToneFrequencySeparationError = False
         If CSng(Ch5Address10Tone1MaskedTextBox.Text) <> 0 Then
             If CSng(Ch5Address10Tone1MaskedTextBox.Text) > ToneFrequencyMaximum Or _
              CSng(Ch5Address10Tone1MaskedTextBox.Text) < ToneFrequencyMinimum Then
@@ -226,6 +228,7 @@ CheckToneFrequencyError:
         ResumeGeneral5PageColor()
         'verify that the value entered is in the correct range'
         General5ToneFrequencyRangeError = False
+        General5ToneFrequencySeparationError = False
         If CSng(Ch5Address10Tone2MaskedTextBox.Text) <> 0 Then
             If CSng(Ch5Address10Tone2MaskedTextBox.Text) > ToneFrequencyMaximum Or _
              CSng(Ch5Address10Tone2MaskedTextBox.Text) < ToneFrequencyMinimum Then
@@ -280,6 +283,7 @@ CheckToneFrequencyError:
         ResumeGeneral5PageColor()
         'verify that the value entered is in the correct range'
         General5ToneFrequencyRangeError = False
+        General5ToneFrequencySeparationError = False
         If CSng(Ch5Address11Tone1MaskedTextBox.Text) <> 0 Then
             If CSng(Ch5Address11Tone1MaskedTextBox.Text) > ToneFrequencyMaximum Or _
              CSng(Ch5Address11Tone1MaskedTextBox.Text) < ToneFrequencyMinimum Then
@@ -334,6 +338,7 @@ CheckToneFrequencyError:
         ResumeGeneral5PageColor()
         'verify that the value entered is in the correct range'
         General5ToneFrequencyRangeError = False
+        General5ToneFrequencySeparationError = False
         If CSng(Ch5Address12Tone1MaskedTextBox.Text) <> 0 Then
             If CSng(Ch5Address12Tone1MaskedTextBox.Text) > ToneFrequencyMaximum Or _
              CSng(Ch5Address12Tone1MaskedTextBox.Text) < ToneFrequencyMinimum Then
@@ -386,6 +391,7 @@ CheckToneFrequencyError:
         ResumeGeneral5PageColor()
         'verify that the value entered is in the correct range'
         General5ToneFrequencyRangeError = False
+        General5ToneFrequencySeparationError = False
         If CSng(Ch5Address13Tone1MaskedTextBox.Text) <> 0 Then
             If CSng(Ch5Address13Tone1MaskedTextBox.Text) > ToneFrequencyMaximum Or _
               CSng(Ch5Address13Tone1MaskedTextBox.Text) < ToneFrequencyMinimum Then
@@ -438,6 +444,7 @@ CheckToneFrequencyError:
         ResumeGeneral5PageColor()
         'verify that the value entered is in the correct range'
         General5ToneFrequencyRangeError = False
+        General5ToneFrequencySeparationError = False
         If CSng(Ch5Address14Tone1MaskedTextBox.Text) <> 0 Then
             If CSng(Ch5Address14Tone1MaskedTextBox.Text) > ToneFrequencyMaximum Or _
              CSng(Ch5Address14Tone1MaskedTextBox.Text) < ToneFrequencyMinimum Then
@@ -490,6 +497,7 @@ CheckToneFrequencyError:
         ResumeGeneral5PageColor()
         'verify that the value entered is in the correct range'
         General5ToneFrequencyRangeError = False
+        General5ToneFrequencySeparationError = False
         If CSng(Ch5Address15Tone1MaskedTextBox.Text) <> 0 Then
             If CSng(Ch5Address15Tone1MaskedTextBox.Text) > ToneFrequencyMaximum Or _
               CSng(Ch5Address15Tone1MaskedTextBox.Text) < ToneFrequencyMinimum Then

@@ -39,4 +39,14 @@ Public Class DataBufferTests
         Assert.False(Main.PriorityScanCh1.Checked)
         Assert.True(Main.PriorityScanCh2.Checked)
     End Sub
+
+    <Fact>
+    Public Sub AStatusByteWithCadenceNibbleZeroComesBackAsTheFirstCadence()
+        Dim Main As Form1 = Start(False)
+        Run(Main, "SpoolDataBuffer")
+        DataBuffer(772) = 16
+        Run(Main, "RestoreDataBuffer")
+        Assert.True(Main.Ch1Address1Yes.Checked)
+        Assert.Equal(0, Main.Ch1Address1Cadence.SelectedIndex)
+    End Sub
 End Class

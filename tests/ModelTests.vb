@@ -36,4 +36,15 @@ Public Class ModelTests
         Assert.Equal("A3A1WDA2152B", Main.ModelName.Text)
         Assert.Equal(11, Main.TabControl2.TabPages.Count)
     End Sub
+
+    <Fact>
+    Public Sub SelectiveCallScanOnAJ100SwitchShowsTheScanWaitingTime()
+        Dim Main As Form1 = Start(False)
+        Click(Main.ExchangeJ10J100)
+        Main.TabControl2.SelectedTab = Main.TwoToneTabPage
+        Main.position2Function.Text = "Selective Call Scan"
+        Assert.True(Main.ScanWaitingTime.Visible)
+        Main.position2Function.SelectedIndex = 0
+        Assert.False(Main.ScanWaitingTime.Visible)
+    End Sub
 End Class

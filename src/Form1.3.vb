@@ -1,9 +1,0 @@
-Partial Public Class Form1
-
-    Inherits System.Windows.Forms.Form
-
-#Region " Windows Form Designer generated code "
-
-#End Region
-
-End Class

@@ -5,7 +5,7 @@ Partial Class Form1
     'Windows フォーム デザイナを使用して変更できます。  
     'コード エディタを使って変更しないでください。
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart12()
+    Private Sub InitializeFormAndSpareControls()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
         Me.TextBox2.Cursor = System.Windows.Forms.Cursors.Default
         resources.ApplyResources(Me.TextBox2, "TextBox2")

@@ -5,7 +5,7 @@ Partial Class Form1
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart7()
+    Private Sub InitializeGeneral3Page()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
         Me.Ch2Address5Cadence.Items.AddRange(New Object() {resources.GetString("Ch2Address5Cadence.Items"), resources.GetString("Ch2Address5Cadence.Items1"), resources.GetString("Ch2Address5Cadence.Items2"), resources.GetString("Ch2Address5Cadence.Items3"), resources.GetString("Ch2Address5Cadence.Items4"), resources.GetString("Ch2Address5Cadence.Items5"), resources.GetString("Ch2Address5Cadence.Items6")})
         Me.Ch2Address5Cadence.Name = "Ch2Address5Cadence"

@@ -5,7 +5,7 @@ Partial Class Form1
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart9()
+    Private Sub InitializeGeneral5Page()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
         Me.Ch4Address2Tone1MaskedTextBox.Name = "Ch4Address2Tone1MaskedTextBox"
         Me.Ch4Address2Tone1MaskedTextBox.RejectInputOnFirstFailure = True

@@ -931,17 +931,17 @@ Partial Public Class Form1
         Me.Label372 = New System.Windows.Forms.Label
         Me.Label156 = New System.Windows.Forms.Label
         Me.Label155 = New System.Windows.Forms.Label
-        Me.InitializeComponentPart2()
-        Me.InitializeComponentPart3()
-        Me.InitializeComponentPart4()
-        Me.InitializeComponentPart5()
-        Me.InitializeComponentPart6()
-        Me.InitializeComponentPart7()
-        Me.InitializeComponentPart8()
-        Me.InitializeComponentPart9()
-        Me.InitializeComponentPart10()
-        Me.InitializeComponentPart11()
-        Me.InitializeComponentPart12()
+        Me.InitializeConfigurationAndFactoryPages()
+        Me.InitializeScanDisplayAndVoicePages()
+        Me.InitializeTabControlAndTwoTonePage()
+        Me.InitializeGeneral1Page()
+        Me.InitializeGeneral2Page()
+        Me.InitializeGeneral3Page()
+        Me.InitializeGeneral4Page()
+        Me.InitializeGeneral5Page()
+        Me.InitializeSpareTabPages()
+        Me.InitializeSpareControlsAndComponents()
+        Me.InitializeFormAndSpareControls()
     End Sub
 
 

@@ -5,7 +5,7 @@ Partial Class Form1
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart3()
+    Private Sub InitializeScanDisplayAndVoicePages()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
         Me.ChannelPriorityScanBSOffTime.Items.AddRange(New Object() {resources.GetString("ChannelPriorityScanBSOffTime.Items"), resources.GetString("ChannelPriorityScanBSOffTime.Items1"), resources.GetString("ChannelPriorityScanBSOffTime.Items2"), resources.GetString("ChannelPriorityScanBSOffTime.Items3"), resources.GetString("ChannelPriorityScanBSOffTime.Items4"), resources.GetString("ChannelPriorityScanBSOffTime.Items5"), resources.GetString("ChannelPriorityScanBSOffTime.Items6"), resources.GetString("ChannelPriorityScanBSOffTime.Items7"), resources.GetString("ChannelPriorityScanBSOffTime.Items8")})
         resources.ApplyResources(Me.ChannelPriorityScanBSOffTime, "ChannelPriorityScanBSOffTime")

@@ -5,7 +5,7 @@ Partial Class Form1
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart10()
+    Private Sub InitializeSpareTabPages()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
         Me.Ch5Address10Tone1MaskedTextBox.AllowPromptAsInput = False
         Me.Ch5Address10Tone1MaskedTextBox.Culture = New System.Globalization.CultureInfo("en-US")

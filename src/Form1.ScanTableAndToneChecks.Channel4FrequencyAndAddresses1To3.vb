@@ -307,7 +307,7 @@ End Sub
 ''' This handles Validated, not Validating, so the focus change has already been accepted. Errors
 ''' are reported by refocusing the box and showing a message.
 ''' </summary>
-Private Sub Ch4Address1Tone1MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch4Address1Tone1MaskedTextBox.Validated
+Private Sub Ch4Address1Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch4Address1Tone1MaskedTextBox.Validated
     ' "    ." is what the box holds once its digits are cleared and only the mask's dot remains.
     ' Clearing either tone wipes both tones and the address name and unchecks the address, then
     ' returns before any error flag is touched.
@@ -378,7 +378,7 @@ End Sub
 ''' This follows the same steps as the Address1 Tone1 handler, with Tone2 as the box read and
 ''' formatted. Clearing it still wipes Tone1, the name and the Yes box.
 ''' </summary>
-Private Sub Ch4Address1Tone2MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch4Address1Tone2MaskedTextBox.Validated
+Private Sub Ch4Address1Tone2MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch4Address1Tone2MaskedTextBox.Validated
     If Ch4Address1Tone2MaskedTextBox.Text = "    ." Then
         Ch4Address1Tone1MaskedTextBox.Text = ""
         Ch4Address1Tone2MaskedTextBox.Text = ""
@@ -428,7 +428,7 @@ End Sub
 ''' <summary>
 ''' This follows the same steps as the Address1 Tone1 handler, for address 2.
 ''' </summary>
-Private Sub Ch4Address2Tone1MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch4Address2Tone1MaskedTextBox.Validated
+Private Sub Ch4Address2Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch4Address2Tone1MaskedTextBox.Validated
     If Ch4Address2Tone1MaskedTextBox.Text = "    ." Then
         Ch4Address2Tone1MaskedTextBox.Text = ""
         Ch4Address2Tone2MaskedTextBox.Text = ""
@@ -478,7 +478,7 @@ End Sub
 ''' <summary>
 ''' This follows the same steps as the Address1 Tone2 handler, for address 2.
 ''' </summary>
-Private Sub Ch4Address2Tone2MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch4Address2Tone2MaskedTextBox.Validated
+Private Sub Ch4Address2Tone2MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch4Address2Tone2MaskedTextBox.Validated
     If Ch4Address2Tone2MaskedTextBox.Text = "    ." Then
         Ch4Address2Tone1MaskedTextBox.Text = ""
         Ch4Address2Tone2MaskedTextBox.Text = ""
@@ -527,7 +527,7 @@ End Sub
 ''' <summary>
 ''' This follows the same steps as the Address1 Tone1 handler, for address 3.
 ''' </summary>
-Private Sub Ch4Address3Tone1MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch4Address3Tone1MaskedTextBox.Validated
+Private Sub Ch4Address3Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch4Address3Tone1MaskedTextBox.Validated
     If Ch4Address3Tone1MaskedTextBox.Text = "    ." Then
         Ch4Address3Tone1MaskedTextBox.Text = ""
         Ch4Address3Tone2MaskedTextBox.Text = ""
@@ -576,7 +576,7 @@ End Sub
 ''' <summary>
 ''' This follows the same steps as the Address1 Tone2 handler, for address 3.
 ''' </summary>
-Private Sub Ch4Address3Tone2MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch4Address3Tone2MaskedTextBox.Validated
+Private Sub Ch4Address3Tone2MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch4Address3Tone2MaskedTextBox.Validated
     If Ch4Address3Tone2MaskedTextBox.Text = "    ." Then
         Ch4Address3Tone1MaskedTextBox.Text = ""
         Ch4Address3Tone2MaskedTextBox.Text = ""

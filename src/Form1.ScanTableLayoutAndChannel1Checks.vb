@@ -485,7 +485,7 @@ LabelError: TabControl2.SelectedTab = General1TabPage
     ''' Handles Validated for address 1 tone 1. The error flags are shared by the whole General1
     ''' page.
     ''' </summary>
-    Private Sub Ch1Address1Tone1MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch1Address1Tone1MaskedTextBox.Validated
+    Private Sub Ch1Address1Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch1Address1Tone1MaskedTextBox.Validated
 
         Dim SingleFrequecyTone1 As Single
         ' The masked text "    ." means nothing was entered. Clearing either tone clears the whole
@@ -555,7 +555,7 @@ LabelError:
     ''' <summary>
     ''' Same rules as tone 1, applied to the second tone of address 1.
     ''' </summary>
-    Private Sub Ch1Address1Tone2MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch1Address1Tone2MaskedTextBox.Validated
+    Private Sub Ch1Address1Tone2MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch1Address1Tone2MaskedTextBox.Validated
 
         Dim SingleFrequecyTone2 As Single
 

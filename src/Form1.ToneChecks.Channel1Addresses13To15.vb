@@ -7,7 +7,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Runs on Validated, so focus has already left the field when these checks start.
     ''' </summary>
-    Private Sub Ch1Address13Tone1MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch1Address13Tone1MaskedTextBox.Validated
+    Private Sub Ch1Address13Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch1Address13Tone1MaskedTextBox.Validated
 
         ' A field holding only the mask's decimal point counts as empty. The address is cleared
         ' and unchecked, and the handler returns without changing any error flag or showing a
@@ -77,7 +77,7 @@ ShowToneError:
     ''' <summary>
     ''' Same steps as the Address13 handler. Any change must be made in all three handlers.
     ''' </summary>
-    Private Sub Ch1Address14Tone1MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch1Address14Tone1MaskedTextBox.Validated
+    Private Sub Ch1Address14Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch1Address14Tone1MaskedTextBox.Validated
 
         If Ch1Address14Tone1MaskedTextBox.Text = "    ." Then
             Ch1Address14Tone1MaskedTextBox.Text = ""
@@ -134,7 +134,7 @@ ShowToneError:
     ''' <summary>
     ''' Same steps as the Address13 handler. Any change must be made in all three handlers.
     ''' </summary>
-    Private Sub Ch1Address15Tone1MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch1Address15Tone1MaskedTextBox.Validated
+    Private Sub Ch1Address15Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch1Address15Tone1MaskedTextBox.Validated
 
         If Ch1Address15Tone1MaskedTextBox.Text = "    ." Then
             Ch1Address15Tone1MaskedTextBox.Text = ""

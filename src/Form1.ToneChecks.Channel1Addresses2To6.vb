@@ -9,7 +9,7 @@ Partial Public Class Form1
     ''' the whole address. Otherwise the text is parsed, range-checked and separation-checked, then
     ''' formatted, and any error is reported with a beep and a message.
     ''' </summary>
-    Private Sub Ch1Address2Tone1MaskedTextBox_Validating(sender As Object, e As System.EventArgs) Handles Ch1Address2Tone1MaskedTextBox.Validated
+    Private Sub Ch1Address2Tone1MaskedTextBox_Validated(sender As Object, e As System.EventArgs) Handles Ch1Address2Tone1MaskedTextBox.Validated
 
         ' An emptied mask reads back as four blank places and a decimal point. Clearing either
         ' tone of an address clears both tones, the address text and its Yes box, so the address
@@ -92,7 +92,7 @@ ToneErrorCheck:
     ''' The same checks for the second tone of address 2. A blank box here also clears the first
     ''' tone.
     ''' </summary>
-    Private Sub Ch1Address2Tone2MaskedTextBox_Validating(sender As Object, e As System.EventArgs) Handles Ch1Address2Tone2MaskedTextBox.Validated
+    Private Sub Ch1Address2Tone2MaskedTextBox_Validated(sender As Object, e As System.EventArgs) Handles Ch1Address2Tone2MaskedTextBox.Validated
 
         If Ch1Address2Tone2MaskedTextBox.Text = "    ." Then
             Ch1Address2Tone1MaskedTextBox.Text = ""
@@ -153,7 +153,7 @@ ToneErrorCheck:
     ''' <summary>
     ''' The same checks for the first tone of channel 1 address 3.
     ''' </summary>
-    Private Sub Ch1Address3Tone1MaskedTextBox_Validating(sender As Object, e As System.EventArgs) Handles Ch1Address3Tone1MaskedTextBox.Validated
+    Private Sub Ch1Address3Tone1MaskedTextBox_Validated(sender As Object, e As System.EventArgs) Handles Ch1Address3Tone1MaskedTextBox.Validated
 
         ' Either tone box being blank clears both tones of address 3, its text and its Yes box.
         If Ch1Address3Tone1MaskedTextBox.Text = "    ." Then
@@ -211,7 +211,7 @@ ToneErrorCheck:
     ''' <summary>
     ''' The same checks for the second tone of address 3.
     ''' </summary>
-    Private Sub Ch1Address3Tone2MaskedTextBox_Validating(sender As Object, e As System.EventArgs) Handles Ch1Address3Tone2MaskedTextBox.Validated
+    Private Sub Ch1Address3Tone2MaskedTextBox_Validated(sender As Object, e As System.EventArgs) Handles Ch1Address3Tone2MaskedTextBox.Validated
 
         If Ch1Address3Tone2MaskedTextBox.Text = "    ." Then
             Ch1Address3Tone1MaskedTextBox.Text = ""
@@ -268,7 +268,7 @@ ToneErrorCheck:
     ''' <summary>
     ''' The same checks for the first tone of channel 1 address 4.
     ''' </summary>
-    Private Sub Ch1Address4Tone1MaskedTextBox_Validating(sender As Object, e As System.EventArgs) Handles Ch1Address4Tone1MaskedTextBox.Validated
+    Private Sub Ch1Address4Tone1MaskedTextBox_Validated(sender As Object, e As System.EventArgs) Handles Ch1Address4Tone1MaskedTextBox.Validated
 
         ' Either tone box being blank clears both tones of address 4, its text and its Yes box.
         If Ch1Address4Tone1MaskedTextBox.Text = "    ." Then
@@ -326,7 +326,7 @@ ToneErrorCheck:
     ''' <summary>
     ''' The same checks for the second tone of address 4.
     ''' </summary>
-    Private Sub Ch1Address4Tone2MaskedTextBox_Validating(sender As Object, e As System.EventArgs) Handles Ch1Address4Tone2MaskedTextBox.Validated
+    Private Sub Ch1Address4Tone2MaskedTextBox_Validated(sender As Object, e As System.EventArgs) Handles Ch1Address4Tone2MaskedTextBox.Validated
 
         If Ch1Address4Tone2MaskedTextBox.Text = "    ." Then
             Ch1Address4Tone1MaskedTextBox.Text = ""
@@ -383,7 +383,7 @@ ToneErrorCheck:
     ''' <summary>
     ''' The same checks for the first tone of channel 1 address 5.
     ''' </summary>
-    Private Sub Ch1Address5Tone1MaskedTextBox_Validating(sender As Object, e As System.EventArgs) Handles Ch1Address5Tone1MaskedTextBox.Validated
+    Private Sub Ch1Address5Tone1MaskedTextBox_Validated(sender As Object, e As System.EventArgs) Handles Ch1Address5Tone1MaskedTextBox.Validated
 
         ' Either tone box being blank clears both tones of address 5, its text and its Yes box.
         If Ch1Address5Tone1MaskedTextBox.Text = "    ." Then
@@ -441,7 +441,7 @@ ToneErrorCheck:
     ''' <summary>
     ''' The same checks for the second tone of address 5.
     ''' </summary>
-    Private Sub Ch1Address5Tone2MaskedTextBox_Validating(sender As Object, e As System.EventArgs) Handles Ch1Address5Tone2MaskedTextBox.Validated
+    Private Sub Ch1Address5Tone2MaskedTextBox_Validated(sender As Object, e As System.EventArgs) Handles Ch1Address5Tone2MaskedTextBox.Validated
 
         If Ch1Address5Tone2MaskedTextBox.Text = "    ." Then
             Ch1Address5Tone1MaskedTextBox.Text = ""
@@ -498,7 +498,7 @@ ToneErrorCheck:
     ''' <summary>
     ''' The same checks for the first tone of channel 1 address 6.
     ''' </summary>
-    Private Sub Ch1Address6Tone1MaskedTextBox_Validating(sender As Object, e As System.EventArgs) Handles Ch1Address6Tone1MaskedTextBox.Validated
+    Private Sub Ch1Address6Tone1MaskedTextBox_Validated(sender As Object, e As System.EventArgs) Handles Ch1Address6Tone1MaskedTextBox.Validated
 
         ' Either tone box being blank clears both tones of address 6, its text and its Yes box.
         If Ch1Address6Tone1MaskedTextBox.Text = "    ." Then
@@ -556,7 +556,7 @@ ToneErrorCheck:
     ''' <summary>
     ''' The same checks for the second tone of address 6.
     ''' </summary>
-    Private Sub Ch1Address6Tone2MaskedTextBox_Validating(sender As Object, e As System.EventArgs) Handles Ch1Address6Tone2MaskedTextBox.Validated
+    Private Sub Ch1Address6Tone2MaskedTextBox_Validated(sender As Object, e As System.EventArgs) Handles Ch1Address6Tone2MaskedTextBox.Validated
 
         If Ch1Address6Tone2MaskedTextBox.Text = "    ." Then
             Ch1Address6Tone1MaskedTextBox.Text = ""

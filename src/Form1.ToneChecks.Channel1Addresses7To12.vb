@@ -10,7 +10,7 @@ Partial Public Class Form1
     ''' focus goes back to the box, General1TabPage is selected and a message is shown. Each handler
     ''' below repeats this flow for its own box.
     ''' </summary>
-    Private Sub Ch1Address7Tone1MaskedTextBox_Validating(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ch1Address7Tone1MaskedTextBox.Validated
+    Private Sub Ch1Address7Tone1MaskedTextBox_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ch1Address7Tone1MaskedTextBox.Validated
 
         'Error detecting Routines
         If Ch1Address7Tone1MaskedTextBox.Text = "    ." Then
@@ -107,7 +107,7 @@ ErrorExist:
     ''' Same flow as the address 7 Tone1 handler, for the second tone. An empty entry here also
     ''' clears Tone1, because both tones of an address are emptied together.
     ''' </summary>
-    Private Sub Ch1Address7Tone2MaskedTextBox_Validating(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ch1Address7Tone2MaskedTextBox.Validated
+    Private Sub Ch1Address7Tone2MaskedTextBox_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ch1Address7Tone2MaskedTextBox.Validated
 
         'Error detecting Routines
         If Ch1Address7Tone2MaskedTextBox.Text = "    ." Then
@@ -171,7 +171,7 @@ ErrorExist:
     ''' Same flow for address 8, first tone. An empty entry clears both tone boxes, the address text
     ''' box and the Yes box.
     ''' </summary>
-    Private Sub Ch1Address8Tone1MaskedTextBox_Validating(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ch1Address8Tone1MaskedTextBox.Validated
+    Private Sub Ch1Address8Tone1MaskedTextBox_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ch1Address8Tone1MaskedTextBox.Validated
 
         'Error detecting Routines
         If Ch1Address8Tone1MaskedTextBox.Text = "    ." Then
@@ -234,7 +234,7 @@ ErrorExist:
     ''' <summary>
     ''' Same flow for address 8, second tone. An empty entry also clears Tone1.
     ''' </summary>
-    Private Sub Ch1Address8Tone2MaskedTextBox_Validating(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ch1Address8Tone2MaskedTextBox.Validated
+    Private Sub Ch1Address8Tone2MaskedTextBox_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ch1Address8Tone2MaskedTextBox.Validated
 
         'Error detecting Routines
         If Ch1Address8Tone2MaskedTextBox.Text = "    ." Then
@@ -298,7 +298,7 @@ ErrorExist:
     ''' Same flow for address 9, first tone. An empty entry clears both tone boxes, the address text
     ''' box and the Yes box.
     ''' </summary>
-    Private Sub Ch1Address9Tone1MaskedTextBox_Validating(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ch1Address9Tone1MaskedTextBox.Validated
+    Private Sub Ch1Address9Tone1MaskedTextBox_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ch1Address9Tone1MaskedTextBox.Validated
 
         'Error detecting Routines
         If Ch1Address9Tone1MaskedTextBox.Text = "    ." Then
@@ -361,7 +361,7 @@ ErrorExist:
     ''' <summary>
     ''' Same flow for address 9, second tone. An empty entry also clears Tone1.
     ''' </summary>
-    Private Sub Ch1Address9Tone2MaskedTextBox_Validating(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ch1Address9Tone2MaskedTextBox.Validated
+    Private Sub Ch1Address9Tone2MaskedTextBox_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ch1Address9Tone2MaskedTextBox.Validated
 
         'Error detecting Routines
         If Ch1Address9Tone2MaskedTextBox.Text = "    ." Then
@@ -425,7 +425,7 @@ ErrorExist:
     ''' Same flow for address 10, first tone. An empty entry clears both tone boxes, the address
     ''' text box and the Yes box.
     ''' </summary>
-    Private Sub Ch1Address10Tone1MaskedTextBox_Validating(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ch1Address10Tone1MaskedTextBox.Validated
+    Private Sub Ch1Address10Tone1MaskedTextBox_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ch1Address10Tone1MaskedTextBox.Validated
 
         'Error detecting Routines
         If Ch1Address10Tone1MaskedTextBox.Text = "    ." Then
@@ -488,7 +488,7 @@ ErrorExist:
     ''' <summary>
     ''' Same flow for address 10, second tone. An empty entry also clears Tone1.
     ''' </summary>
-    Private Sub Ch1Address10Tone2MaskedTextBox_Validating(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ch1Address10Tone2MaskedTextBox.Validated
+    Private Sub Ch1Address10Tone2MaskedTextBox_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ch1Address10Tone2MaskedTextBox.Validated
 
         'Error detecting Routines
         If Ch1Address10Tone2MaskedTextBox.Text = "    ." Then
@@ -552,7 +552,7 @@ ErrorExist:
     ''' Same flow for address 11. Only Tone1 is handled for this address, so the empty case clears
     ''' Tone1, the address text box and the Yes box.
     ''' </summary>
-    Private Sub Ch1Address11Tone1MaskedTextBox_Validating(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ch1Address11Tone1MaskedTextBox.Validated
+    Private Sub Ch1Address11Tone1MaskedTextBox_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ch1Address11Tone1MaskedTextBox.Validated
 
         'Error detecting Routines
         If Ch1Address11Tone1MaskedTextBox.Text = "    ." Then
@@ -615,7 +615,7 @@ ErrorExist:
     ''' Same flow for address 12. Only Tone1 is handled for this address, so the empty case clears
     ''' Tone1, the address text box and the Yes box.
     ''' </summary>
-    Private Sub Ch1Address12Tone1MaskedTextBox_Validating(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ch1Address12Tone1MaskedTextBox.Validated
+    Private Sub Ch1Address12Tone1MaskedTextBox_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ch1Address12Tone1MaskedTextBox.Validated
 
         'Error detecting Routines
         If Ch1Address12Tone1MaskedTextBox.Text = "    ." Then

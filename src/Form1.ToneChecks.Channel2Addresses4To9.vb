@@ -10,7 +10,7 @@ Partial Public Class Form1
     ''' and shared by every channel 2 tone box, so the box validated last decides whether the
     ''' warning appears.
     ''' </summary>
-    Private Sub CH2Address4Tone2MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch2Address4Tone2MaskedTextBox.Validated
+    Private Sub CH2Address4Tone2MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch2Address4Tone2MaskedTextBox.Validated
         ' An empty entry reads as four prompt spaces plus the literal dot. Blanking either tone
         ' wipes both tones of the address, its text box and its Yes box. It exits before any error
         ' flag is reset or the tab handler is touched, so flags set by an earlier entry keep their
@@ -82,7 +82,7 @@ TestDone:
     ''' Tone 1 of address 5 gets the same checks as the address 4 handler. An empty tone 1 also
     ''' clears tone 2, the address text box and the Yes box.
     ''' </summary>
-    Private Sub CH2Address5Tone1MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch2Address5Tone1MaskedTextBox.Validated
+    Private Sub CH2Address5Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch2Address5Tone1MaskedTextBox.Validated
         If Ch2Address5Tone1MaskedTextBox.Text = "    ." Then
             Ch2Address5Tone1MaskedTextBox.Text = ""
             Ch2Address5Tone2MaskedTextBox.Text = ""
@@ -134,7 +134,7 @@ TestDone:
     ''' <summary>
     ''' Tone 2 of address 5. Either tone box can blank the whole address, since both clear the pair.
     ''' </summary>
-    Private Sub CH2Address5Tone2MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch2Address5Tone2MaskedTextBox.Validated
+    Private Sub CH2Address5Tone2MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch2Address5Tone2MaskedTextBox.Validated
         If Ch2Address5Tone2MaskedTextBox.Text = "    ." Then
             Ch2Address5Tone1MaskedTextBox.Text = ""
             Ch2Address5Tone2MaskedTextBox.Text = ""
@@ -187,7 +187,7 @@ TestDone:
     ''' Tone 1 of address 6. Because the flags are shared, this box's result replaces whatever an
     ''' earlier box left, except on the empty-entry exit.
     ''' </summary>
-    Private Sub CH2Address6Tone1MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch2Address6Tone1MaskedTextBox.Validated
+    Private Sub CH2Address6Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch2Address6Tone1MaskedTextBox.Validated
         If Ch2Address6Tone1MaskedTextBox.Text = "    ." Then
             Ch2Address6Tone1MaskedTextBox.Text = ""
             Ch2Address6Tone2MaskedTextBox.Text = ""
@@ -238,7 +238,7 @@ TestDone:
     ''' Tone 2 of address 6, with the same conversion, range, separation and tab-handler steps as
     ''' the tone 1 handler.
     ''' </summary>
-    Private Sub CH2Address6Tone2MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch2Address6Tone2MaskedTextBox.Validated
+    Private Sub CH2Address6Tone2MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch2Address6Tone2MaskedTextBox.Validated
         If Ch2Address6Tone2MaskedTextBox.Text = "    ." Then
             Ch2Address6Tone1MaskedTextBox.Text = ""
             Ch2Address6Tone2MaskedTextBox.Text = ""
@@ -290,7 +290,7 @@ TestDone:
     ''' Tone 1 of address 7. A non-numeric entry keeps focus here and leaves the text unformatted
     ''' until it converts.
     ''' </summary>
-    Private Sub CH2Address7Tone1MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch2Address7Tone1MaskedTextBox.Validated
+    Private Sub CH2Address7Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch2Address7Tone1MaskedTextBox.Validated
         If Ch2Address7Tone1MaskedTextBox.Text = "    ." Then
             Ch2Address7Tone1MaskedTextBox.Text = ""
             Ch2Address7Tone2MaskedTextBox.Text = ""
@@ -341,7 +341,7 @@ TestDone:
     ''' Tone 2 of address 7. The range test compares the converted Single against
     ''' ToneFrequencyMinimum and ToneFrequencyMaximum, bounds included.
     ''' </summary>
-    Private Sub CH2Address7Tone2MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch2Address7Tone2MaskedTextBox.Validated
+    Private Sub CH2Address7Tone2MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch2Address7Tone2MaskedTextBox.Validated
         If Ch2Address7Tone2MaskedTextBox.Text = "    ." Then
             Ch2Address7Tone1MaskedTextBox.Text = ""
             Ch2Address7Tone2MaskedTextBox.Text = ""
@@ -393,7 +393,7 @@ TestDone:
     ''' Tone 1 of address 8. Clearing it also unchecks Ch2Address8Yes, so the address reads as
     ''' unused.
     ''' </summary>
-    Private Sub CH2Address8Tone1MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch2Address8Tone1MaskedTextBox.Validated
+    Private Sub CH2Address8Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch2Address8Tone1MaskedTextBox.Validated
         If Ch2Address8Tone1MaskedTextBox.Text = "    ." Then
             Ch2Address8Tone1MaskedTextBox.Text = ""
             Ch2Address8Tone2MaskedTextBox.Text = ""
@@ -444,7 +444,7 @@ TestDone:
     ''' Tone 2 of address 8, following the same order: empty check, conversion, range, separation,
     ''' formatting, then the warning.
     ''' </summary>
-    Private Sub CH2Address8Tone2MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch2Address8Tone2MaskedTextBox.Validated
+    Private Sub CH2Address8Tone2MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch2Address8Tone2MaskedTextBox.Validated
         If Ch2Address8Tone2MaskedTextBox.Text = "    ." Then
             Ch2Address8Tone1MaskedTextBox.Text = ""
             Ch2Address8Tone2MaskedTextBox.Text = ""
@@ -496,7 +496,7 @@ TestDone:
     ''' Tone 1 of address 9. The warning switches to General2TabPage before the message box, so the
     ''' user sees the page being reported on.
     ''' </summary>
-    Private Sub CH2Address9Tone1MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch2Address9Tone1MaskedTextBox.Validated
+    Private Sub CH2Address9Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch2Address9Tone1MaskedTextBox.Validated
         If Ch2Address9Tone1MaskedTextBox.Text = "    ." Then
             Ch2Address9Tone1MaskedTextBox.Text = ""
             Ch2Address9Tone2MaskedTextBox.Text = ""

@@ -16,7 +16,7 @@ Partial Public Class Form1
     ''' order: parse, zero test, range, separation, formatting, then the error report. It is hooked
     ''' to Validated, so it cannot cancel the focus change.
     ''' </summary>
-    Private Sub CH2Address9Tone2MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch2Address9Tone2MaskedTextBox.Validated
+    Private Sub CH2Address9Tone2MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch2Address9Tone2MaskedTextBox.Validated
         ' Four spaces and a point is treated as an empty entry. It clears the address row and
         ' raises no message, leaves every flag unchanged and does not touch the Deselecting
         ' handler.
@@ -102,7 +102,7 @@ label:      RemoveHandler TabControl2.Deselecting, AddressOf TabControl2_Deselec
     ''' <summary>
     ''' Same sequence for Address 10's first tone. A blank here clears both tones of the address.
     ''' </summary>
-    Private Sub CH2Address10Tone1MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch2Address10Tone1MaskedTextBox.Validated
+    Private Sub CH2Address10Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch2Address10Tone1MaskedTextBox.Validated
         If Ch2Address10Tone1MaskedTextBox.Text = "    ." Then
             Ch2Address10Tone1MaskedTextBox.Text = ""
             Ch2Address10Tone2MaskedTextBox.Text = ""
@@ -164,7 +164,7 @@ label:      RemoveHandler TabControl2.Deselecting, AddressOf TabControl2_Deselec
     ''' <summary>
     ''' Same sequence for Address 10's second tone. A blank here also clears the first tone.
     ''' </summary>
-    Private Sub CH2Address10Tone2MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch2Address10Tone2MaskedTextBox.Validated
+    Private Sub CH2Address10Tone2MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch2Address10Tone2MaskedTextBox.Validated
         If Ch2Address10Tone2MaskedTextBox.Text = "    ." Then
             Ch2Address10Tone1MaskedTextBox.Text = ""
             Ch2Address10Tone2MaskedTextBox.Text = ""
@@ -222,7 +222,7 @@ label:      RemoveHandler TabControl2.Deselecting, AddressOf TabControl2_Deselec
     ''' <summary>
     ''' Address 11 has a single tone box, so a blank clears only that box, its text and its Yes box.
     ''' </summary>
-    Private Sub CH2Address11Tone1MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch2Address11Tone1MaskedTextBox.Validated
+    Private Sub CH2Address11Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch2Address11Tone1MaskedTextBox.Validated
         If Ch2Address11Tone1MaskedTextBox.Text = "    ." Then
             Ch2Address11Tone1MaskedTextBox.Text = ""
             Ch2Address11TextBox.Text = ""
@@ -278,7 +278,7 @@ label:      RemoveHandler TabControl2.Deselecting, AddressOf TabControl2_Deselec
     ''' <summary>
     ''' Same single-tone sequence for Address 12.
     ''' </summary>
-    Private Sub CH2Address12Tone1MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch2Address12Tone1MaskedTextBox.Validated
+    Private Sub CH2Address12Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch2Address12Tone1MaskedTextBox.Validated
         If Ch2Address12Tone1MaskedTextBox.Text = "    ." Then
             Ch2Address12Tone1MaskedTextBox.Text = ""
             Ch2Address12TextBox.Text = ""
@@ -331,7 +331,7 @@ label:      RemoveHandler TabControl2.Deselecting, AddressOf TabControl2_Deselec
     ''' <summary>
     ''' Same single-tone sequence for Address 13.
     ''' </summary>
-    Private Sub CH2Address13Tone1MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch2Address13Tone1MaskedTextBox.Validated
+    Private Sub CH2Address13Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch2Address13Tone1MaskedTextBox.Validated
         If Ch2Address13Tone1MaskedTextBox.Text = "    ." Then
             Ch2Address13Tone1MaskedTextBox.Text = ""
             Ch2Address13TextBox.Text = ""
@@ -384,7 +384,7 @@ label:      RemoveHandler TabControl2.Deselecting, AddressOf TabControl2_Deselec
     ''' <summary>
     ''' Same single-tone sequence for Address 14.
     ''' </summary>
-    Private Sub CH2Address14Tone1MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch2Address14Tone1MaskedTextBox.Validated
+    Private Sub CH2Address14Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch2Address14Tone1MaskedTextBox.Validated
         If Ch2Address14Tone1MaskedTextBox.Text = "    ." Then
             Ch2Address14Tone1MaskedTextBox.Text = ""
             Ch2Address14TextBox.Text = ""
@@ -437,7 +437,7 @@ label:      RemoveHandler TabControl2.Deselecting, AddressOf TabControl2_Deselec
     ''' <summary>
     ''' Same single-tone sequence for Address 15.
     ''' </summary>
-    Private Sub CH2Address15Tone1MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch2Address15Tone1MaskedTextBox.Validated
+    Private Sub CH2Address15Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch2Address15Tone1MaskedTextBox.Validated
         If Ch2Address15Tone1MaskedTextBox.Text = "    ." Then
             Ch2Address15Tone1MaskedTextBox.Text = ""
             Ch2Address15TextBox.Text = ""

@@ -199,7 +199,7 @@ Label1:
     ''' instead. The General2 error flags are shared by every tone field on the page, so each
     ''' handler resets them for its own entry.
     ''' </summary>
-    Private Sub CH2Address1Tone1MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch2Address1Tone1MaskedTextBox.Validated
+    Private Sub CH2Address1Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch2Address1Tone1MaskedTextBox.Validated
         Dim DataMS7 As Single
 
         ' "    ." is the mask's text with every digit position empty. Blanking either tone clears
@@ -275,7 +275,7 @@ Label1:
     ''' <summary>
     ''' Same steps as the address 1 Tone1 handler, applied to Tone2.
     ''' </summary>
-    Private Sub CH2Address1Tone2MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch2Address1Tone2MaskedTextBox.Validated
+    Private Sub CH2Address1Tone2MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch2Address1Tone2MaskedTextBox.Validated
         Dim DataMS8 As Single
 
         ' Blanking Tone2 also clears Tone1, so the address is never left with a single tone.
@@ -329,7 +329,7 @@ Label1:
     ''' <summary>
     ''' Same steps as the address 1 Tone1 handler, for address 2.
     ''' </summary>
-    Private Sub CH2Address2Tone1MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch2Address2Tone1MaskedTextBox.Validated
+    Private Sub CH2Address2Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch2Address2Tone1MaskedTextBox.Validated
         Dim DataMS9 As Single
 
         If Ch2Address2Tone1MaskedTextBox.Text = "    ." Then
@@ -383,7 +383,7 @@ Label1:
     ''' Same steps as the address 1 Tone2 handler, for address 2. Blanking this field also clears
     ''' Tone1.
     ''' </summary>
-    Private Sub CH2Address2Tone2MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch2Address2Tone2MaskedTextBox.Validated
+    Private Sub CH2Address2Tone2MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch2Address2Tone2MaskedTextBox.Validated
         Dim DataMS10 As Single
 
         If Ch2Address2Tone2MaskedTextBox.Text = "    ." Then
@@ -437,7 +437,7 @@ Label1:
     ''' <summary>
     ''' Same steps as the address 1 Tone1 handler, for address 3.
     ''' </summary>
-    Private Sub CH2Address3Tone1MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch2Address3Tone1MaskedTextBox.Validated
+    Private Sub CH2Address3Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch2Address3Tone1MaskedTextBox.Validated
         Dim DataMS11 As Single
 
         If Ch2Address3Tone1MaskedTextBox.Text = "    ." Then
@@ -492,7 +492,7 @@ Label1:
     ''' Same steps as the address 1 Tone2 handler, for address 3. Blanking this field also clears
     ''' Tone1.
     ''' </summary>
-    Private Sub CH2Address3Tone2MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch2Address3Tone2MaskedTextBox.Validated
+    Private Sub CH2Address3Tone2MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch2Address3Tone2MaskedTextBox.Validated
         Dim DataMS12 As Single
 
         If Ch2Address3Tone2MaskedTextBox.Text = "    ." Then
@@ -545,7 +545,7 @@ Label1:
     ''' <summary>
     ''' Same steps as the address 1 Tone1 handler, for address 4.
     ''' </summary>
-    Private Sub CH2Address4Tone1MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch2Address4Tone1MaskedTextBox.Validated
+    Private Sub CH2Address4Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch2Address4Tone1MaskedTextBox.Validated
         Dim DataMS13 As Single
 
         If Ch2Address4Tone1MaskedTextBox.Text = "    ." Then

@@ -6,7 +6,7 @@ Partial Public Class Form1
     ''' be cancelled. Errors are shown instead by pulling focus back and switching to
     ''' General3TabPage. Checks the second tone of channel 3, address 4.
     ''' </summary>
-    Private Sub Ch3Address4Tone2MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch3Address4Tone2MaskedTextBox.Validated
+    Private Sub Ch3Address4Tone2MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch3Address4Tone2MaskedTextBox.Validated
 
         ' Text of four spaces and a dot counts as a blank entry. Blanking either tone clears the
         ' whole address: both tones, the address text and its Yes box.
@@ -105,7 +105,7 @@ bypass3:
     ''' address 5. These handlers differ only in which boxes they touch, so a rule change needs the
     ''' same edit in every one of them.
     ''' </summary>
-    Private Sub Ch3Address5Tone1MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch3Address5Tone1MaskedTextBox.Validated
+    Private Sub Ch3Address5Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch3Address5Tone1MaskedTextBox.Validated
 
         ' A blank first tone also clears the second tone, the address text and the Yes box.
         If Ch3Address5Tone1MaskedTextBox.Text = "    ." Then
@@ -185,7 +185,7 @@ bypass3:
     ''' Second tone of address 5. Blank, parse, range, separation and lock steps are the same as in
     ''' the first-tone handler.
     ''' </summary>
-    Private Sub Ch3Address5Tone2MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch3Address5Tone2MaskedTextBox.Validated
+    Private Sub Ch3Address5Tone2MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch3Address5Tone2MaskedTextBox.Validated
 
         If Ch3Address5Tone2MaskedTextBox.Text = "    ." Then
 
@@ -262,7 +262,7 @@ bypass3:
     ''' <summary>
     ''' First tone of address 6, with the same rules as the other tone handlers.
     ''' </summary>
-    Private Sub Ch3Address6Tone1MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch3Address6Tone1MaskedTextBox.Validated
+    Private Sub Ch3Address6Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch3Address6Tone1MaskedTextBox.Validated
 
         If Ch3Address6Tone1MaskedTextBox.Text = "    ." Then
 
@@ -337,7 +337,7 @@ bypass3:
     ''' <summary>
     ''' Second tone of address 6, with the same rules.
     ''' </summary>
-    Private Sub Ch3Address6Tone2MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch3Address6Tone2MaskedTextBox.Validated
+    Private Sub Ch3Address6Tone2MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch3Address6Tone2MaskedTextBox.Validated
 
         If Ch3Address6Tone2MaskedTextBox.Text = "    ." Then
 
@@ -412,7 +412,7 @@ bypass3:
     ''' <summary>
     ''' First tone of address 7, with the same rules.
     ''' </summary>
-    Private Sub Ch3Address7Tone1MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch3Address7Tone1MaskedTextBox.Validated
+    Private Sub Ch3Address7Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch3Address7Tone1MaskedTextBox.Validated
 
         If Ch3Address7Tone1MaskedTextBox.Text = "    ." Then
 
@@ -487,7 +487,7 @@ bypass3:
     ''' <summary>
     ''' Second tone of address 7, with the same rules.
     ''' </summary>
-    Private Sub Ch3Address7Tone2MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch3Address7Tone2MaskedTextBox.Validated
+    Private Sub Ch3Address7Tone2MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch3Address7Tone2MaskedTextBox.Validated
 
         If Ch3Address7Tone2MaskedTextBox.Text = "    ." Then
 
@@ -561,7 +561,7 @@ bypass3:
     ''' <summary>
     ''' First tone of address 8, with the same rules.
     ''' </summary>
-    Private Sub Ch3Address8Tone1MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch3Address8Tone1MaskedTextBox.Validated
+    Private Sub Ch3Address8Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch3Address8Tone1MaskedTextBox.Validated
 
         If Ch3Address8Tone1MaskedTextBox.Text = "    ." Then
 
@@ -634,7 +634,7 @@ bypass3:
     ''' <summary>
     ''' Second tone of address 8, with the same rules.
     ''' </summary>
-    Private Sub Ch3Address8Tone2MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch3Address8Tone2MaskedTextBox.Validated
+    Private Sub Ch3Address8Tone2MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch3Address8Tone2MaskedTextBox.Validated
 
         If Ch3Address8Tone2MaskedTextBox.Text = "    ." Then
 
@@ -709,7 +709,7 @@ bypass3:
     ''' <summary>
     ''' First tone of address 9, with the same rules.
     ''' </summary>
-    Private Sub Ch3Address9Tone1MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch3Address9Tone1MaskedTextBox.Validated
+    Private Sub Ch3Address9Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch3Address9Tone1MaskedTextBox.Validated
 
         If Ch3Address9Tone1MaskedTextBox.Text = "    ." Then
 

@@ -9,7 +9,7 @@ Partial Public Class Form1
     ''' Handles the Validated event, so focus has already left the box when this runs. Focus() and
     ''' the tab switch below are what bring the user back to a bad entry.
     ''' </summary>
-    Private Sub Ch3Address9Tone2MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch3Address9Tone2MaskedTextBox.Validated
+    Private Sub Ch3Address9Tone2MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch3Address9Tone2MaskedTextBox.Validated
 
         ' Text equal to the bare mask (only spaces and the point) counts as a blank entry. A blank
         ' entry clears the whole address instead of being checked.
@@ -91,7 +91,7 @@ Partial Public Class Form1
     ''' Same checks as address 9 tone 2, applied to address 10 tone 1. A blank entry clears both
     ''' address 10 tones.
     ''' </summary>
-    Private Sub Ch3Address10Tone1MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch3Address10Tone1MaskedTextBox.Validated
+    Private Sub Ch3Address10Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch3Address10Tone1MaskedTextBox.Validated
 
         If Ch3Address10Tone1MaskedTextBox.Text = "    ." Then
             Ch3Address10Tone1MaskedTextBox.Text = ""
@@ -151,7 +151,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Address 10 tone 2. A blank entry here also clears tone 1 of the same address.
     ''' </summary>
-    Private Sub Ch3Address10Tone2MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch3Address10Tone2MaskedTextBox.Validated
+    Private Sub Ch3Address10Tone2MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch3Address10Tone2MaskedTextBox.Validated
 
         If Ch3Address10Tone2MaskedTextBox.Text = "    ." Then
             Ch3Address10Tone1MaskedTextBox.Text = ""
@@ -210,7 +210,7 @@ Partial Public Class Form1
     ''' Address 11 has a single tone, so a blank entry clears only tone 1, the text box and the Yes
     ''' check.
     ''' </summary>
-    Private Sub Ch3Address11Tone1MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch3Address11Tone1MaskedTextBox.Validated
+    Private Sub Ch3Address11Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch3Address11Tone1MaskedTextBox.Validated
 
         If Ch3Address11Tone1MaskedTextBox.Text = "    ." Then
             Ch3Address11Tone1MaskedTextBox.Text = ""
@@ -267,7 +267,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Address 12 has a single tone. The handling is otherwise identical to address 11.
     ''' </summary>
-    Private Sub Ch3Address12Tone1MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch3Address12Tone1MaskedTextBox.Validated
+    Private Sub Ch3Address12Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch3Address12Tone1MaskedTextBox.Validated
 
         If Ch3Address12Tone1MaskedTextBox.Text = "    ." Then
             Ch3Address12Tone1MaskedTextBox.Text = ""
@@ -324,7 +324,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Address 13 has a single tone. The handling is otherwise identical to address 11.
     ''' </summary>
-    Private Sub Ch3Address13Tone1MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch3Address13Tone1MaskedTextBox.Validated
+    Private Sub Ch3Address13Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch3Address13Tone1MaskedTextBox.Validated
 
         If Ch3Address13Tone1MaskedTextBox.Text = "    ." Then
             Ch3Address13Tone1MaskedTextBox.Text = ""
@@ -381,7 +381,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Address 14 has a single tone. The handling is otherwise identical to address 11.
     ''' </summary>
-    Private Sub Ch3Address14Tone1MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch3Address14Tone1MaskedTextBox.Validated
+    Private Sub Ch3Address14Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch3Address14Tone1MaskedTextBox.Validated
 
         If Ch3Address14Tone1MaskedTextBox.Text = "    ." Then
             Ch3Address14Tone1MaskedTextBox.Text = ""
@@ -438,7 +438,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Address 15 has a single tone. The handling is otherwise identical to address 11.
     ''' </summary>
-    Private Sub Ch3Address15Tone1MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch3Address15Tone1MaskedTextBox.Validated
+    Private Sub Ch3Address15Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch3Address15Tone1MaskedTextBox.Validated
 
         If Ch3Address15Tone1MaskedTextBox.Text = "    ." Then
             Ch3Address15Tone1MaskedTextBox.Text = ""

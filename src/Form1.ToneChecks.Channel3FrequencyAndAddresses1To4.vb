@@ -181,7 +181,7 @@ i:      Me.TabControl2.SelectedTab = Me.General3TabPage : Me.Ch3Frequency.Focus(
     ''' Despite its name, this handles Validated, which cannot cancel focus leaving the box. The
     ''' error path therefore moves focus back by hand.
     ''' </summary>
-    Private Sub Ch3Address1Tone1MaskedTextBox_Validating(ByVal sender As Object, ByVal e As EventArgs) _
+    Private Sub Ch3Address1Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVal e As EventArgs) _
     Handles Ch3Address1Tone1MaskedTextBox.Validated
 
         ' "    ." is the text the masked box shows when nothing has been typed. Clearing either
@@ -250,7 +250,7 @@ j:      If General3ToneFrequencyExceptionError = True Or General3ToneFrequencySe
     ''' Same steps as the Tone1 handler, applied to Tone2 of address 1. Blanking Tone2 also clears
     ''' Tone1, the name and the Yes box.
     ''' </summary>
-    Private Sub Ch3Address1Tone2MaskedTextBox_Validating(ByVal sender As Object, ByVal e As EventArgs) _
+    Private Sub Ch3Address1Tone2MaskedTextBox_Validated(ByVal sender As Object, ByVal e As EventArgs) _
     Handles Ch3Address1Tone2MaskedTextBox.Validated
         If Ch3Address1Tone2MaskedTextBox.Text = "    ." Then
             Ch3Address1Tone1MaskedTextBox.Text = ""
@@ -294,7 +294,7 @@ j:      If General3ToneFrequencyExceptionError = True Or General3ToneFrequencySe
     ''' <summary>
     ''' Same steps as for address 1, applied to address 2's Tone1 box.
     ''' </summary>
-    Private Sub Ch3Address2Tone1MaskedTextBox_Validating(ByVal sender As Object, ByVal e As EventArgs) _
+    Private Sub Ch3Address2Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVal e As EventArgs) _
     Handles Ch3Address2Tone1MaskedTextBox.Validated
         If Ch3Address2Tone1MaskedTextBox.Text = "    ." Then
             Ch3Address2Tone1MaskedTextBox.Text = ""
@@ -338,7 +338,7 @@ j:      If General3ToneFrequencyExceptionError = True Or General3ToneFrequencySe
     ''' <summary>
     ''' Same steps for address 2's Tone2 box. Blanking it clears the whole address.
     ''' </summary>
-    Private Sub Ch3Address2Tone2MaskedTextBox_Validating(ByVal sender As Object, ByVal e As EventArgs) _
+    Private Sub Ch3Address2Tone2MaskedTextBox_Validated(ByVal sender As Object, ByVal e As EventArgs) _
     Handles Ch3Address2Tone2MaskedTextBox.Validated
         If Ch3Address2Tone2MaskedTextBox.Text = "    ." Then
             Ch3Address2Tone1MaskedTextBox.Text = ""
@@ -382,7 +382,7 @@ j:      If General3ToneFrequencyExceptionError = True Or General3ToneFrequencySe
     ''' <summary>
     ''' Same steps for address 3's Tone1 box.
     ''' </summary>
-    Private Sub Ch3Address3Tone1MaskedTextBox_Validating(ByVal sender As Object, ByVal e As EventArgs) _
+    Private Sub Ch3Address3Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVal e As EventArgs) _
     Handles Ch3Address3Tone1MaskedTextBox.Validated
         If Ch3Address3Tone1MaskedTextBox.Text = "    ." Then
             Ch3Address3Tone1MaskedTextBox.Text = ""
@@ -426,7 +426,7 @@ j:      If General3ToneFrequencyExceptionError = True Or General3ToneFrequencySe
     ''' <summary>
     ''' Same steps for address 3's Tone2 box.
     ''' </summary>
-    Private Sub Ch3Address3Tone2MaskedTextBox_Validating(ByVal sender As Object, ByVal e As EventArgs) _
+    Private Sub Ch3Address3Tone2MaskedTextBox_Validated(ByVal sender As Object, ByVal e As EventArgs) _
     Handles Ch3Address3Tone2MaskedTextBox.Validated
         If Ch3Address3Tone2MaskedTextBox.Text = "    ." Then
             Ch3Address3Tone1MaskedTextBox.Text = ""
@@ -470,7 +470,7 @@ j:      If General3ToneFrequencyExceptionError = True Or General3ToneFrequencySe
     ''' <summary>
     ''' Same steps for address 4's Tone1 box.
     ''' </summary>
-    Private Sub Ch3Address4Tone1MaskedTextBox_Validating(ByVal sender As Object, ByVal e As EventArgs) _
+    Private Sub Ch3Address4Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVal e As EventArgs) _
     Handles Ch3Address4Tone1MaskedTextBox.Validated
         If Ch3Address4Tone1MaskedTextBox.Text = "    ." Then
             Ch3Address4Tone1MaskedTextBox.Text = ""

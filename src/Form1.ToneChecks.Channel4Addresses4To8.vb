@@ -14,7 +14,7 @@ Partial Public Class Form1
 	''' back to the box instead. A blank entry clears the whole address; otherwise the value is
 	''' checked for being numeric, then for range, then for separation from the other tones.
 	''' </summary>
-	Private Sub Ch4Address4Tone1MaskedTextBox_Validating(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ch4Address4Tone1MaskedTextBox.Validated
+	Private Sub Ch4Address4Tone1MaskedTextBox_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ch4Address4Tone1MaskedTextBox.Validated
 
 		' Four blanks and a decimal point is the text the masked box holds when no digit was
 		' entered, so it counts as an empty entry.
@@ -112,7 +112,7 @@ Skip4ToneFrequency:
 	''' <summary>
 	''' Same steps as the Tone1 handler of address 4, applied to Tone2.
 	''' </summary>
-	Private Sub Ch4Address4Tone2MaskedTextBox_Validating(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ch4Address4Tone2MaskedTextBox.Validated
+	Private Sub Ch4Address4Tone2MaskedTextBox_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ch4Address4Tone2MaskedTextBox.Validated
 
 		' A blank Tone2 clears Tone1 as well, so neither tone of the address can stay set
 		' alone.
@@ -184,7 +184,7 @@ Skip4ToneFrequency:
 	''' <summary>
 	''' Same steps as the address 4 handlers, for Tone1 of address 5.
 	''' </summary>
-	Private Sub Ch4Address5Tone1MaskedTextBox_Validating(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ch4Address5Tone1MaskedTextBox.Validated
+	Private Sub Ch4Address5Tone1MaskedTextBox_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ch4Address5Tone1MaskedTextBox.Validated
 
 		' A blank entry resets both tones, the text box and the Yes box of address 5.
 		If Ch4Address5Tone1MaskedTextBox.Text = "    ." Then
@@ -252,7 +252,7 @@ Skip4ToneFrequency:
 	''' <summary>
 	''' Same steps for Tone2 of address 5; a blank here also clears Tone1.
 	''' </summary>
-	Private Sub Ch4Address5Tone2MaskedTextBox_Validating(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ch4Address5Tone2MaskedTextBox.Validated
+	Private Sub Ch4Address5Tone2MaskedTextBox_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ch4Address5Tone2MaskedTextBox.Validated
 
 		If Ch4Address5Tone2MaskedTextBox.Text = "    ." Then
 			Ch4Address5Tone1MaskedTextBox.Text = ("")
@@ -318,7 +318,7 @@ Skip4ToneFrequency:
 	''' <summary>
 	''' Same steps for Tone1 of address 6.
 	''' </summary>
-	Private Sub Ch4Address6Tone1MaskedTextBox_Validating(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ch4Address6Tone1MaskedTextBox.Validated
+	Private Sub Ch4Address6Tone1MaskedTextBox_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ch4Address6Tone1MaskedTextBox.Validated
 
 		If Ch4Address6Tone1MaskedTextBox.Text = "    ." Then
 			Ch4Address6Tone1MaskedTextBox.Text = ("")
@@ -383,7 +383,7 @@ Skip4ToneFrequency:
 	''' <summary>
 	''' Same steps for Tone2 of address 6; a blank here also clears Tone1.
 	''' </summary>
-	Private Sub Ch4Address6Tone2MaskedTextBox_Validating(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ch4Address6Tone2MaskedTextBox.Validated
+	Private Sub Ch4Address6Tone2MaskedTextBox_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ch4Address6Tone2MaskedTextBox.Validated
 
 		If Ch4Address6Tone2MaskedTextBox.Text = "    ." Then
 			Ch4Address6Tone1MaskedTextBox.Text = ("")
@@ -448,7 +448,7 @@ Skip4ToneFrequency:
 	''' <summary>
 	''' Same steps for Tone1 of address 7.
 	''' </summary>
-	Private Sub Ch4Address7Tone1MaskedTextBox_Validating(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ch4Address7Tone1MaskedTextBox.Validated
+	Private Sub Ch4Address7Tone1MaskedTextBox_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ch4Address7Tone1MaskedTextBox.Validated
 
 		If Ch4Address7Tone1MaskedTextBox.Text = "    ." Then
 			Ch4Address7Tone1MaskedTextBox.Text = ("")
@@ -513,7 +513,7 @@ Skip4ToneFrequency:
 	''' <summary>
 	''' Same steps for Tone2 of address 7; a blank here also clears Tone1.
 	''' </summary>
-	Private Sub Ch4Address7Tone2MaskedTextBox_Validating(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ch4Address7Tone2MaskedTextBox.Validated
+	Private Sub Ch4Address7Tone2MaskedTextBox_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ch4Address7Tone2MaskedTextBox.Validated
 
 		If Ch4Address7Tone2MaskedTextBox.Text = "    ." Then
 			Ch4Address7Tone1MaskedTextBox.Text = ("")
@@ -578,7 +578,7 @@ Skip4ToneFrequency:
 	''' <summary>
 	''' Same steps for Tone1 of address 8.
 	''' </summary>
-	Private Sub Ch4Address8Tone1MaskedTextBox_Validating(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ch4Address8Tone1MaskedTextBox.Validated
+	Private Sub Ch4Address8Tone1MaskedTextBox_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ch4Address8Tone1MaskedTextBox.Validated
 
 		If Ch4Address8Tone1MaskedTextBox.Text = "    ." Then
 			Ch4Address8Tone1MaskedTextBox.Text = ("")
@@ -643,7 +643,7 @@ Skip4ToneFrequency:
 	''' <summary>
 	''' Same steps for Tone2 of address 8; a blank here also clears Tone1.
 	''' </summary>
-	Private Sub Ch4Address8Tone2MaskedTextBox_Validating(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ch4Address8Tone2MaskedTextBox.Validated
+	Private Sub Ch4Address8Tone2MaskedTextBox_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ch4Address8Tone2MaskedTextBox.Validated
 
 		If Ch4Address8Tone2MaskedTextBox.Text = "    ." Then
 			Ch4Address8Tone1MaskedTextBox.Text = ("")

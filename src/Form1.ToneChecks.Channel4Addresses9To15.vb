@@ -21,7 +21,7 @@ Partial Public Class Form1
     ''' after the focus change has been accepted and cannot cancel it; on error it calls Focus to
     ''' bring the user back to the box. Every tone handler below repeats these steps.
     ''' </summary>
-    Private Sub Ch4Address9Tone1MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch4Address9Tone1MaskedTextBox.Validated
+    Private Sub Ch4Address9Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch4Address9Tone1MaskedTextBox.Validated
         ' The exact text of four spaces followed by a period is taken as the clear code. Leaving
         ' here returns before any flag is touched or any message shown, so all three flags keep
         ' their earlier values.
@@ -109,7 +109,7 @@ ToneErrorCheck:
     ''' tone 1, the address text and the Yes box, and its parse-failure path leaves the text as
     ''' typed.
     ''' </summary>
-    Private Sub Ch4Address9Tone2MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch4Address9Tone2MaskedTextBox.Validated
+    Private Sub Ch4Address9Tone2MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch4Address9Tone2MaskedTextBox.Validated
         ' Either tone box of address 9 can carry the clear code, and both boxes lead to the same
         ' full clear of the address.
         If Ch4Address9Tone2MaskedTextBox.Text = "    ." Then                             'if special code
@@ -162,7 +162,7 @@ ToneErrorCheck:
     ''' Same steps as the address 9 tone 1 handler, applied to address 10 tone 1. Its clear code
     ''' blanks both address 10 tones, the address text and the Yes box.
     ''' </summary>
-    Private Sub Ch4Address10Tone1MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch4Address10Tone1MaskedTextBox.Validated
+    Private Sub Ch4Address10Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch4Address10Tone1MaskedTextBox.Validated
         If Ch4Address10Tone1MaskedTextBox.Text = "    ." Then                             'if special code
             Ch4Address10Tone1MaskedTextBox.Text = ""                                     'clear textbox if bell code
             Ch4Address10Tone2MaskedTextBox.Text = ""
@@ -213,7 +213,7 @@ ToneErrorCheck:
     ''' Same steps as the address 9 tone 1 handler, applied to address 10 tone 2. Its clear code
     ''' also blanks tone 1, so either box clears the whole address.
     ''' </summary>
-    Private Sub Ch4Address10Tone2MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch4Address10Tone2MaskedTextBox.Validated
+    Private Sub Ch4Address10Tone2MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch4Address10Tone2MaskedTextBox.Validated
         If Ch4Address10Tone2MaskedTextBox.Text = "    ." Then                             'if special code
             Ch4Address10Tone1MaskedTextBox.Text = ""                                     'clear textbox if bell code
             Ch4Address10Tone2MaskedTextBox.Text = ""
@@ -264,7 +264,7 @@ ToneErrorCheck:
     ''' Same steps as the address 9 tone 1 handler. Address 11 has one tone box, so the clear code
     ''' blanks only that tone, the address text and the Yes box.
     ''' </summary>
-    Private Sub Ch4Address11Tone1MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch4Address11Tone1MaskedTextBox.Validated
+    Private Sub Ch4Address11Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch4Address11Tone1MaskedTextBox.Validated
         If Ch4Address11Tone1MaskedTextBox.Text = "    ." Then                             'if special code
             Ch4Address11Tone1MaskedTextBox.Text = ""                                     'clear textbox if bell code
             Ch4Address11TextBox.Text = ""
@@ -314,7 +314,7 @@ ToneErrorCheck:
     ''' Same steps as the address 9 tone 1 handler. Address 12 has one tone box, so the clear code
     ''' blanks only that tone, the address text and the Yes box.
     ''' </summary>
-    Private Sub Ch4Address12Tone1MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch4Address12Tone1MaskedTextBox.Validated
+    Private Sub Ch4Address12Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch4Address12Tone1MaskedTextBox.Validated
         If Ch4Address12Tone1MaskedTextBox.Text = "    ." Then                             'if special code
             Ch4Address12Tone1MaskedTextBox.Text = ""                                     'clear textbox if bell code
             Ch4Address12TextBox.Text = ""
@@ -364,7 +364,7 @@ ToneErrorCheck:
     ''' Same steps as the address 9 tone 1 handler. Address 13 has one tone box, so the clear code
     ''' blanks only that tone, the address text and the Yes box.
     ''' </summary>
-    Private Sub Ch4Address13Tone1MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch4Address13Tone1MaskedTextBox.Validated
+    Private Sub Ch4Address13Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch4Address13Tone1MaskedTextBox.Validated
         If Ch4Address13Tone1MaskedTextBox.Text = "    ." Then                             'if special code
             Ch4Address13Tone1MaskedTextBox.Text = ""                                     'clear textbox if bell code
             Ch4Address13TextBox.Text = ""
@@ -414,7 +414,7 @@ ToneErrorCheck:
     ''' Same steps as the address 9 tone 1 handler. Address 14 has one tone box, so the clear code
     ''' blanks only that tone, the address text and the Yes box.
     ''' </summary>
-    Private Sub Ch4Address14Tone1MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch4Address14Tone1MaskedTextBox.Validated
+    Private Sub Ch4Address14Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch4Address14Tone1MaskedTextBox.Validated
         If Ch4Address14Tone1MaskedTextBox.Text = "    ." Then                             'if special code
             Ch4Address14Tone1MaskedTextBox.Text = ""                                     'clear textbox if bell code
             Ch4Address14TextBox.Text = ""
@@ -464,7 +464,7 @@ ToneErrorCheck:
     ''' Same steps as the address 9 tone 1 handler. Address 15 has one tone box, so the clear code
     ''' blanks only that tone, the address text and the Yes box.
     ''' </summary>
-    Private Sub Ch4Address15Tone1MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch4Address15Tone1MaskedTextBox.Validated
+    Private Sub Ch4Address15Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch4Address15Tone1MaskedTextBox.Validated
         If Ch4Address15Tone1MaskedTextBox.Text = "    ." Then                             'if special code
             Ch4Address15Tone1MaskedTextBox.Text = ""                                     'clear textbox if bell code
             Ch4Address15TextBox.Text = ""

@@ -11,7 +11,7 @@ Partial Public Class Form1
     ''' ToneFrequencyMinimum to ToneFrequencyMaximum inclusive. It then goes to the channel-wide
     ''' separation check.
     ''' </summary>
-    Private Sub Ch5Address4Tone1MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch5Address4Tone1MaskedTextBox.Validated
+    Private Sub Ch5Address4Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch5Address4Tone1MaskedTextBox.Validated
 
         ' Either tone left blank clears both tones, the address text and the Yes box together, so
         ' an address never keeps half a tone pair. Exit Sub skips ShowErrors, so this path shows
@@ -85,7 +85,7 @@ ShowErrors:
     ''' Same checks as the Tone 1 handler, applied to Tone 2 of address 4. A blank Tone 2 also
     ''' clears Tone 1, the address text and the Yes box.
     ''' </summary>
-    Private Sub Ch5Address4Tone2MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch5Address4Tone2MaskedTextBox.Validated
+    Private Sub Ch5Address4Tone2MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch5Address4Tone2MaskedTextBox.Validated
 
         If Ch5Address4Tone2MaskedTextBox.Text = "    ." Then 'Mask blank.
             Ch5Address4Tone1MaskedTextBox.Text = ""
@@ -133,7 +133,7 @@ ShowErrors:
     ''' Same checks for Tone 1 of address 5 on channel 5. It shares the error flags, the error
     ''' message and the tab handling with the address 4 handlers.
     ''' </summary>
-    Private Sub Ch5Address5Tone1MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch5Address5Tone1MaskedTextBox.Validated
+    Private Sub Ch5Address5Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch5Address5Tone1MaskedTextBox.Validated
 
         If Ch5Address5Tone1MaskedTextBox.Text = "    ." Then 'Mask blank.
             Ch5Address5Tone1MaskedTextBox.Text = ""
@@ -180,7 +180,7 @@ ShowErrors:
     ''' <summary>
     ''' Same checks for Tone 2 of address 5. A blank entry clears both tones of address 5.
     ''' </summary>
-    Private Sub Ch5Address5Tone2MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch5Address5Tone2MaskedTextBox.Validated
+    Private Sub Ch5Address5Tone2MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch5Address5Tone2MaskedTextBox.Validated
 
         If Ch5Address5Tone2MaskedTextBox.Text = "    ." Then 'Mask blank.
             Ch5Address5Tone1MaskedTextBox.Text = ""
@@ -228,7 +228,7 @@ ShowErrors:
     ''' Same checks for Tone 1 of address 6 on channel 5. It shares the error flags with every other
     ''' tone box on the page.
     ''' </summary>
-    Private Sub Ch5Address6Tone1MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch5Address6Tone1MaskedTextBox.Validated
+    Private Sub Ch5Address6Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch5Address6Tone1MaskedTextBox.Validated
 
         If Ch5Address6Tone1MaskedTextBox.Text = "    ." Then 'Mask blank.
             Ch5Address6Tone1MaskedTextBox.Text = ""
@@ -275,7 +275,7 @@ ShowErrors:
     ''' <summary>
     ''' Same checks for Tone 2 of address 6. A blank entry clears both tones of address 6.
     ''' </summary>
-    Private Sub Ch5Address6Tone2MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch5Address6Tone2MaskedTextBox.Validated
+    Private Sub Ch5Address6Tone2MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch5Address6Tone2MaskedTextBox.Validated
 
         If Ch5Address6Tone2MaskedTextBox.Text = "    ." Then 'Mask blank.
             Ch5Address6Tone1MaskedTextBox.Text = ""
@@ -323,7 +323,7 @@ ShowErrors:
     ''' Same checks for Tone 1 of address 7 on channel 5. It shares the error flags with every other
     ''' tone box on the page.
     ''' </summary>
-    Private Sub Ch5Address7Tone1MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch5Address7Tone1MaskedTextBox.Validated
+    Private Sub Ch5Address7Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch5Address7Tone1MaskedTextBox.Validated
 
         If Ch5Address7Tone1MaskedTextBox.Text = "    ." Then 'Mask blank.
             Ch5Address7Tone1MaskedTextBox.Text = ""
@@ -370,7 +370,7 @@ ShowErrors:
     ''' <summary>
     ''' Same checks for Tone 2 of address 7. A blank entry clears both tones of address 7.
     ''' </summary>
-    Private Sub Ch5Address7Tone2MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch5Address7Tone2MaskedTextBox.Validated
+    Private Sub Ch5Address7Tone2MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch5Address7Tone2MaskedTextBox.Validated
 
         If Ch5Address7Tone2MaskedTextBox.Text = "    ." Then 'Mask blank.
             Ch5Address7Tone1MaskedTextBox.Text = ""
@@ -419,7 +419,7 @@ ShowErrors:
     ''' Same checks for Tone 1 of address 8 on channel 5. It shares the error flags with every other
     ''' tone box on the page.
     ''' </summary>
-    Private Sub Ch5Address8Tone1MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch5Address8Tone1MaskedTextBox.Validated
+    Private Sub Ch5Address8Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch5Address8Tone1MaskedTextBox.Validated
 
         If Ch5Address8Tone1MaskedTextBox.Text = "    ." Then 'Mask blank.
             Ch5Address8Tone1MaskedTextBox.Text = ""
@@ -466,7 +466,7 @@ ShowErrors:
     ''' <summary>
     ''' Same checks for Tone 2 of address 8. A blank entry clears both tones of address 8.
     ''' </summary>
-    Private Sub Ch5Address8Tone2MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch5Address8Tone2MaskedTextBox.Validated
+    Private Sub Ch5Address8Tone2MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch5Address8Tone2MaskedTextBox.Validated
 
         If Ch5Address8Tone2MaskedTextBox.Text = "    ." Then 'Mask blank.
             Ch5Address8Tone1MaskedTextBox.Text = ""

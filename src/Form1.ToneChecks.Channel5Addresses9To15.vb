@@ -14,7 +14,7 @@ Partial Public Class Form1
     ''' message. Every tone handler on the page writes the same public error flags, so the flags
     ''' only describe the box validated last.
     ''' </summary>
-    Private Sub Ch5Address9Tone1MaskedTextBox_Validating(ByVal _
+    Private Sub Ch5Address9Tone1MaskedTextBox_Validated(ByVal _
     sender As System.Object, ByVal e As System.EventArgs) _
     Handles Ch5Address9Tone1MaskedTextBox.Validated
         'if period was input then all entries must be equal to nothing and the address ignored'
@@ -90,7 +90,7 @@ CheckToneFrequencyError:
     ''' Same steps as the Tone1 handler above. A period in either tone box clears both tones of the
     ''' address.
     ''' </summary>
-    Private Sub Ch5Address9Tone2MaskedTextBox_Validating(ByVal _
+    Private Sub Ch5Address9Tone2MaskedTextBox_Validated(ByVal _
     sender As System.Object, ByVal e As System.EventArgs) _
     Handles Ch5Address9Tone2MaskedTextBox.Validated
         'if period was input then all entries must be equal to nothing and the address ignored'
@@ -148,7 +148,7 @@ CheckToneFrequencyError:
     ''' Address 10 follows the same steps as address 9, and a period in its first box clears both of
     ''' its tones.
     ''' </summary>
-    Private Sub Ch5Address10Tone1MaskedTextBox_Validating(ByVal _
+    Private Sub Ch5Address10Tone1MaskedTextBox_Validated(ByVal _
     sender As System.Object, ByVal e As System.EventArgs) _
     Handles Ch5Address10Tone1MaskedTextBox.Validated
         'if period was input then all entries must be equal to nothing and the address ignored'
@@ -203,7 +203,7 @@ CheckToneFrequencyError:
     ''' Same steps as the address 10 Tone1 handler. A period in either box clears both tones and
     ''' disables the address.
     ''' </summary>
-    Private Sub Ch5Address10Tone2MaskedTextBox_Validating(ByVal _
+    Private Sub Ch5Address10Tone2MaskedTextBox_Validated(ByVal _
     sender As System.Object, ByVal e As System.EventArgs) _
     Handles Ch5Address10Tone2MaskedTextBox.Validated
         'if period was input then all entries must be equal to nothing and the address ignored'
@@ -258,7 +258,7 @@ CheckToneFrequencyError:
     ''' Single-tone address. The period clears only this tone box, the address text box and the Yes
     ''' box. The numeric, range and spacing checks match the two-tone handlers.
     ''' </summary>
-    Private Sub Ch5Address11Tone1MaskedTextBox_Validating(ByVal _
+    Private Sub Ch5Address11Tone1MaskedTextBox_Validated(ByVal _
     sender As System.Object, ByVal e As System.EventArgs) _
     Handles Ch5Address11Tone1MaskedTextBox.Validated
         'if period was input then all entries must be equal to nothing and the address ignored'
@@ -314,7 +314,7 @@ CheckToneFrequencyError:
     ''' <summary>
     ''' Same checks as the address 11 handler, for a single-tone address.
     ''' </summary>
-    Private Sub Ch5Address12Tone1MaskedTextBox_Validating(ByVal _
+    Private Sub Ch5Address12Tone1MaskedTextBox_Validated(ByVal _
     sender As System.Object, ByVal e As System.EventArgs) _
     Handles Ch5Address12Tone1MaskedTextBox.Validated
         'if period was input then all entries must be equal to nothing and the address ignored'
@@ -367,7 +367,7 @@ CheckToneFrequencyError:
     ''' <summary>
     ''' Same checks as the address 11 handler, for a single-tone address.
     ''' </summary>
-    Private Sub Ch5Address13Tone1MaskedTextBox_Validating(ByVal _
+    Private Sub Ch5Address13Tone1MaskedTextBox_Validated(ByVal _
     sender As System.Object, ByVal e As System.EventArgs) _
     Handles Ch5Address13Tone1MaskedTextBox.Validated
         'if period was input then all entries must be equal to nothing and the address ignored'
@@ -420,7 +420,7 @@ CheckToneFrequencyError:
     ''' <summary>
     ''' Same checks as the address 11 handler, for a single-tone address.
     ''' </summary>
-    Private Sub Ch5Address14Tone1MaskedTextBox_Validating(ByVal _
+    Private Sub Ch5Address14Tone1MaskedTextBox_Validated(ByVal _
     sender As System.Object, ByVal e As System.EventArgs) _
     Handles Ch5Address14Tone1MaskedTextBox.Validated
         'if period was input then all entries must be equal to nothing and the address ignored'
@@ -473,7 +473,7 @@ CheckToneFrequencyError:
     ''' <summary>
     ''' Same checks as the address 11 handler, for a single-tone address.
     ''' </summary>
-    Private Sub Ch5Address15Tone1MaskedTextBox_Validating(ByVal _
+    Private Sub Ch5Address15Tone1MaskedTextBox_Validated(ByVal _
     sender As System.Object, ByVal e As System.EventArgs) _
     Handles Ch5Address15Tone1MaskedTextBox.Validated
         'if period was input then all entries must be equal to nothing and the address ignored'

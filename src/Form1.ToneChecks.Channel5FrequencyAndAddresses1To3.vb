@@ -210,7 +210,7 @@ Ch5FrequencyValidatingRoutineError:
     ''' the handler refocuses the box and switches back to the page by hand. The four
     ''' General5ToneFrequency flags are shared by every tone box on this page.
     ''' </summary>
-    Private Sub Ch5Address1Tone1MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch5Address1Tone1MaskedTextBox.Validated
+    Private Sub Ch5Address1Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch5Address1Tone1MaskedTextBox.Validated
 
         ' A blank masked box reads as four empty digit slots plus the literal point. Blanking
         ' either tone disables the whole address: both tones, its text and its Yes box are
@@ -297,7 +297,7 @@ General5ToneFrequencyValidationOK:
     ''' Same flow as the first-tone handler. A blank second tone also clears the first tone, so
     ''' blanking either box disables address 1.
     ''' </summary>
-    Private Sub Ch5Address1Tone2MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch5Address1Tone2MaskedTextBox.Validated
+    Private Sub Ch5Address1Tone2MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch5Address1Tone2MaskedTextBox.Validated
 
 
         If Ch5Address1Tone2MaskedTextBox.Text = "    ." Then
@@ -366,7 +366,7 @@ General5ToneFrequencyValidationOK:
     ''' Same flow as address 1. Each address has its own pair of handlers that differ only in the
     ''' boxes they touch.
     ''' </summary>
-    Private Sub Ch5Address2Tone1MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch5Address2Tone1MaskedTextBox.Validated
+    Private Sub Ch5Address2Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch5Address2Tone1MaskedTextBox.Validated
 
 
         If Ch5Address2Tone1MaskedTextBox.Text = "    ." Then
@@ -430,7 +430,7 @@ General5ToneFrequencyValidationOK:
 
     End Sub
 
-    Private Sub Ch5Address2Tone2MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch5Address2Tone2MaskedTextBox.Validated
+    Private Sub Ch5Address2Tone2MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch5Address2Tone2MaskedTextBox.Validated
 
 
         If Ch5Address2Tone2MaskedTextBox.Text = "    ." Then
@@ -494,7 +494,7 @@ General5ToneFrequencyValidationOK:
 
     End Sub
 
-    Private Sub Ch5Address3Tone1MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch5Address3Tone1MaskedTextBox.Validated
+    Private Sub Ch5Address3Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch5Address3Tone1MaskedTextBox.Validated
 
 
         If Ch5Address3Tone1MaskedTextBox.Text = "    ." Then
@@ -559,7 +559,7 @@ General5ToneFrequencyValidationOK:
     End Sub
 
 
-    Private Sub Ch5Address3Tone2MaskedTextBox_Validating(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch5Address3Tone2MaskedTextBox.Validated
+    Private Sub Ch5Address3Tone2MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch5Address3Tone2MaskedTextBox.Validated
 
 
         If Ch5Address3Tone2MaskedTextBox.Text = "    ." Then

@@ -101,9 +101,9 @@ Partial Public Class Form1
         If DataBuffer(DataBufferLocation) = 0 And DataBuffer(DataBufferLocation + 1) = 0 Then
             RestoreDataBufferToneInValue = "    ."
         Else
-            ' The tone is tenths, low byte first, with SetVersionLocation as the 256 weight of the
+            ' The tone is tenths, low byte first, with 256 as the weight of the
             ' high byte: bytes 210 and 4 give 1234, which is 123.4.
-            ToneValue = CSng(CDec(CInt(DataBuffer(DataBufferLocation)) + (CInt(DataBuffer(DataBufferLocation + 1))) * SetVersionLocation) / 10)
+            ToneValue = CSng(CDec(CInt(DataBuffer(DataBufferLocation)) + (CInt(DataBuffer(DataBufferLocation + 1))) * 256) / 10)
             ToneInString = Format(ToneValue, "0000.0")
             ' Only the first character is checked, so "0123.4" becomes " 123.4" but "0067.0"
             ' becomes " 067.0".
@@ -152,9 +152,8 @@ Partial Public Class Form1
     ''' remaining bit, and a second call on the same byte finds the bits already gone.
     ''' </summary>
     Function RestoreDataBufferPriority(ByVal DataBufferLocation As Integer) As Boolean
-        ' SerialNumberLocation serves as the value of bit 128 here; that bit is dropped before bit
-        ' 64 is tested.
-        If Int(DataBuffer(DataBufferLocation) / SerialNumberLocation) <> 0 Then DataBuffer(DataBufferLocation) -= SerialNumberLocation
+        ' Bit 128 is dropped before bit 64 is tested.
+        If Int(DataBuffer(DataBufferLocation) / &H80) <> 0 Then DataBuffer(DataBufferLocation) -= &H80
         If Int(DataBuffer(DataBufferLocation) / 64) <> 0 Then
             DataBuffer(DataBufferLocation) -= 64
             RestoreDataBufferPriority = True

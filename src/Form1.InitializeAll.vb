@@ -646,9 +646,8 @@ Partial Public Class Form1
         AbilityProtectMessageLabel.Visible = True
         MessageNumberOrder.Visible = True
         MessageNumberOrderLabel.Visible = True
-        ' The label's Y position comes from MiddleFrequencyBandLocation, but RecordingMode uses a
-        ' literal 207. A change to that value moves only the label, not the control beside it.
-        RecordingModeLabel.Location = New Point(69, MiddleFrequencyBandLocation)
+        ' The label sits at Y 210 and RecordingMode beside it at 207.
+        RecordingModeLabel.Location = New Point(69, 210)
         RecordingMode.Location = New Point(242, 207)
         EnableVoiceRecording.CheckState = CheckState.Checked
         ' Voice recording, message delete and message protect all start enabled.
@@ -673,16 +672,14 @@ Partial Public Class Form1
         ScanBackTimeLabel.Location = New Point(79, 103)
         ScanBackTimeForPriorityScan.Location = New Point(303, 100)
         ScanBackTimemsecLabel.Location = New Point(398, 103)
-        ' The Y position of both staying-time labels comes from VHFE138143Min, while the field
-        ' between them uses a literal 135. Changing that value moves the labels but not the field.
-        StayingTimeLabel.Location = New Point(79, VHFE138143Min)
+        ' Both staying-time labels sit at Y 138 and the field between them at 135.
+        StayingTimeLabel.Location = New Point(79, 138)
         StayingTimeOnF2ForPriorityScan.Location = New Point(303, 135)
-        StayingTimesecLabel.Location = New Point(398, VHFE138143Min)
+        StayingTimesecLabel.Location = New Point(398, 138)
 
-        ' The width comes from ScanWaitingTimeLocation, so changing that value also resizes this
-        ' box. For users the height is changed again to 155 further down, while the width stays as
-        ' set here.
-        ScanRichTextBox.Size = New Size(ScanWaitingTimeLocation, 150)
+        ' For users the height is changed again to 155 further down, while the width stays as set
+        ' here.
+        ScanRichTextBox.Size = New Size(401, 150)
 
         ' The F1 switch position uses channel 1 and F2 uses channel 2, matching the "F1 tone
         ' alert" and "F2 vibrate alert" switch texts. Both channel scan and priority scan start
@@ -811,9 +808,8 @@ Partial Public Class Form1
             ModeOfReset.Location = New Point(189, 179)
             NFactorSettingLabel.Location = New Point(77, 213)
             NFactorSetting.Location = New Point(254, 211)
-            ' This label takes its Y from ID3Location, while its neighbours use literal values
-            ' (NFactorSetting at 211). Changing ID3Location moves only this label.
-            NFactorSettingsecLabel.Location = New Point(344, ID3Location)
+            ' This label sits at Y 214, its neighbours at 213 and 211.
+            NFactorSettingsecLabel.Location = New Point(344, 214)
             TimeOutTimerLabel.Location = New Point(77, 246)
             TimeOutTimer.Location = New Point(254, 243)
             TimeOutTimersecLabel.Location = New Point(344, 247)

@@ -421,11 +421,11 @@ Partial Public Class Form1
         Ch4Yes.Checked = False
         Ch5Yes.Checked = False
         ' The tab width here depends on whether the factory page is shown. With it hidden,
-        ' Menu2ndFrequency (22) is used.
+        ' 22 is used.
         If Form2.UserCYDEVEXVersion = False Then
             TabControl2.Padding = New Point(34, 3)
         Else
-            TabControl2.Padding = New Point(Menu2ndFrequency, 3)
+            TabControl2.Padding = New Point(22, 3)
         End If
         ReconfigurateTwoFrequencyConfigurationTabPage()
 

@@ -122,7 +122,7 @@ Partial Public Class Form1
 
         ' The header padding differs depending on whether the factory page is shown.
         If Not Form2.UserCYDEVEXVersion Then
-            TabControl2.Padding = New System.Drawing.Point(LcdContrastValueLocation, 3)
+            TabControl2.Padding = New System.Drawing.Point(21, 3)
         Else
             TabControl2.Padding = New System.Drawing.Point(33, 3)
         End If

@@ -9,7 +9,7 @@ Partial Public Class Form1
         Dim Tempstring As String = ""
 
         '   Checks for end bits that tell the program it is a DRADATO radio.
-        If DataBuffer(0) <> &H55 Or DataBuffer(1) <> &HAA Or DataBuffer(ID3Location) <> &H0 Or DataBuffer(ID4Location) <> &HFF Then
+        If DataBuffer(ID1Location) <> ID1Value Or DataBuffer(ID2Location) <> ID2Value Or DataBuffer(ID3Location) <> ID3Value Or DataBuffer(ID4Location) <> ID4Value Then
             ' Reached when any of the four markers differs: 0x55 in byte 0, 0xAA in byte 1, 0x00
             ' at ID3Location or 0xFF at ID4Location. VB's Or does not short-circuit, so all four
             ' bytes are indexed even when the first already fails. ID3Location and ID4Location
@@ -291,10 +291,10 @@ Partial Public Class Form1
             ' 5 down to 1, peeled off largest first. Example: 11 ticks channel 4 and leaves 3,
             ' then ticks channel 2 and leaves 1, then ticks channel 1.
             Tempbyte = DataBuffer(PriorityScanChannelLocation)
-            ' A zero mask, or one equal to SetVersionLocation, falls back to channel 1 plus every
+            ' A zero mask, or one equal to 256, falls back to channel 1 plus every
             ' channel whose ChNYes box is ticked. The Ch2Yes to Ch5Yes boxes must therefore be
             ' restored before this point, or the fallback would use the previous load's settings.
-            If Tempbyte = 0 Or Tempbyte = SetVersionLocation Then
+            If Tempbyte = 0 Or Tempbyte = 256 Then
                 PriorityScanCh1.CheckState = System.Windows.Forms.CheckState.Checked
                 If Ch2Yes.Checked = True Then
                     PriorityScanCh2.CheckState = System.Windows.Forms.CheckState.Checked
@@ -338,7 +338,7 @@ Partial Public Class Form1
             ' The channel scan byte uses the same mask layout and the same fallback as the
             ' priority scan byte. Example: 6 ticks channel 3, leaves 2, then ticks channel 2.
             Tempbyte = DataBuffer(ChannelScanChannelLocation)
-            If Tempbyte = 0 Or Tempbyte = SetVersionLocation Then
+            If Tempbyte = 0 Or Tempbyte = 256 Then
                 ChannelScanCh1.CheckState = System.Windows.Forms.CheckState.Checked
                 If Ch2Yes.Checked = True Then
                     ChannelScanCh2.CheckState = System.Windows.Forms.CheckState.Checked
@@ -427,7 +427,7 @@ Partial Public Class Form1
         If Int(DataBuffer(FunctionSet1Location) / &H80) <> 0 Then
             ' The reduced value is written back into DataBuffer. After a load, anything that reads
             ' this byte sees only what is left, not the value read from the receiver.
-            DataBuffer(FunctionSet1Location) = DataBuffer(FunctionSet1Location) - SerialNumberLocation
+            DataBuffer(FunctionSet1Location) = DataBuffer(FunctionSet1Location) - &H80
             EnableVoiceRecording.Checked = True
         Else
             EnableVoiceRecording.Checked = False
@@ -515,7 +515,7 @@ Partial Public Class Form1
         ScanWaitingTimeInScan.SelectedIndex = ScanWaitingTime.SelectedIndex
         ' Bring in Function Set 2
         If Int(DataBuffer(FunctionSet2Location) / &H80) <> 0 Then
-            DataBuffer(FunctionSet2Location) = DataBuffer(FunctionSet2Location) - SerialNumberLocation
+            DataBuffer(FunctionSet2Location) = DataBuffer(FunctionSet2Location) - &H80
         End If
 
         If Int(DataBuffer(FunctionSet2Location) / &H40) <> 0 Then
@@ -568,7 +568,7 @@ Partial Public Class Form1
         LongToneLength.SelectedIndex = ((DataBuffer(LongToneLengthLocation) Mod 33) - 4)
         ' This value is read from the fixed byte 422 rather than a named location, so moving the
         ' layout constants does not move this field.
-        LongToneIgnoreErrorTonePeriod.SelectedIndex = DataBuffer(422)
+        LongToneIgnoreErrorTonePeriod.SelectedIndex = DataBuffer(LongToneIgnoreErrorTonePeriodLocation)
         ' A stored 1 selects index 0 for both reset mode and N factor. Neither value is
         ' range-checked, so 0 gives -1 and leaves nothing selected.
         ModeOfReset.SelectedIndex = DataBuffer(ModeOfResetLocation) - 1
@@ -587,7 +587,7 @@ Partial Public Class Form1
 
         '   Begin Function SET #3
         If Int(DataBuffer(FunctionSet3Location) / &H80) <> 0 Then
-            DataBuffer(FunctionSet3Location) = DataBuffer(FunctionSet3Location) - SerialNumberLocation
+            DataBuffer(FunctionSet3Location) = DataBuffer(FunctionSet3Location) - &H80
             EnableLowBatteryDisplay.Checked = True
         Else
             EnableLowBatteryDisplay.Checked = False
@@ -652,7 +652,7 @@ Partial Public Class Form1
         '   Begin battery voltage level set up
         Try
             ' MHigh To MLow Low
-            MHighToMLowVoltage.SelectedIndex = CInt(((DataBuffer(430) - 150) * 2) / 5)
+            MHighToMLowVoltage.SelectedIndex = CInt(((DataBuffer(MHighToMLowLocation) - 150) * 2) / 5)
         Catch ex As Exception
             ' If DataBuffer is not setup - Set to the default value
             MHighToMLowVoltage.SelectedIndex = 14
@@ -668,11 +668,11 @@ Partial Public Class Form1
             HighToMHighVoltage.SelectedIndex = CInt(((DataBuffer(HighToMHighLocation) - 150) * 2) / 5)
         Catch ex As Exception
             ' If DataBuffer is not setup - Set to the default value
-            HighToMHighVoltage.SelectedIndex = DefaultScanModeLocation
+            HighToMHighVoltage.SelectedIndex = 18
         End Try
 
         '   Begin channel Frequency set up
-        CH1Frequency.Text = RestoreDataBufferChannelFrequencyInBCD(512)
+        CH1Frequency.Text = RestoreDataBufferChannelFrequencyInBCD(Ch1FrequencyLocation)
         ' Channel 1's frequency above reads the fixed offset 512, while channels 2 to 5 use named
         ' locations.
         Ch2Frequency.Text = RestoreDataBufferChannelFrequencyInBCD(Ch2FrequencyLocation)

@@ -62,18 +62,18 @@ Partial Public Class Form1
 
             AlertVolumeOptionLabel.Location = New Point(79, 366)
             NumberOfPowerUpBeepLabel.Location = New Point(79, 397)
-            NumberOfPowerUpVibrateLabel.Location = New Point(79, FunctionSet3Location)
+            NumberOfPowerUpVibrateLabel.Location = New Point(79, 428)
 
             AlertVolumeOption.Location = New Point(255, 363)
             NumberOfPowerUpBeep.Location = New Point(255, 394)
-            NumberOfPowerUpVibrate.Location = New Point(255, TimeOutTimerLocation)
+            NumberOfPowerUpVibrate.Location = New Point(255, 425)
 
             AlertLabel.Location = New Point(59, 340)
-            AlertRichTextBox.Size = New Point(ScanWaitingTimeLocation, 111)
-            PrivateOptionRichTextBox.Location = New Point(464, position3AlertLocation)
+            AlertRichTextBox.Size = New Point(401, 111)
+            PrivateOptionRichTextBox.Location = New Point(464, 269)
             EnablePrivateOptionLabel.Location = New Point(495, 298)
             EnablePrivateOption.Location = New Point(631, 300)
-            PrivateOptionLabel.Location = New Point(475, position1FunctionLocation)
+            PrivateOptionLabel.Location = New Point(475, 262)
             PrivateOptionRichTextBox.Size = New Point(199, 58)
         End With
 
@@ -126,21 +126,21 @@ Partial Public Class Form1
             ' group moves under it at the left margin.
             AlertRichTextBox.Location = New Point(48, 238)
 
-            AlertVolumeOptionLabel.Location = New Point(79, position1AlertLocation)
+            AlertVolumeOptionLabel.Location = New Point(79, 267)
             NumberOfPowerUpBeepLabel.Location = New Point(79, 298)
             NumberOfPowerUpVibrateLabel.Location = New Point(79, 331)
 
-            AlertVolumeOption.Location = New Point(378, position3FunctionLocation)
-            NumberOfPowerUpBeep.Location = New Point(SetVersionLocation, 295)
-            NumberOfPowerUpVibrate.Location = New Point(SetVersionLocation, 328)
+            AlertVolumeOption.Location = New Point(378, 264)
+            NumberOfPowerUpBeep.Location = New Point(256, 295)
+            NumberOfPowerUpVibrate.Location = New Point(256, 328)
 
             AlertLabel.Location = New Point(59, 229)
             AlertRichTextBox.Size = New Point(503, 132)
             PrivateOptionRichTextBox.Location = New Point(48, 396)
-            EnablePrivateOptionLabel.Location = New Point(79, TimeOutTimerLocation)
-            EnablePrivateOption.Location = New Point(SelectiveScanBSOffTimeLocation, ScanBackTimeForPriorityScanLocation)
+            EnablePrivateOptionLabel.Location = New Point(79, 425)
+            EnablePrivateOption.Location = New Point(282, 426)
             PrivateOptionLabel.Location = New Point(59, 389)
-            PrivateOptionRichTextBox.Size = New Point(F2ChannelLocation, 58)
+            PrivateOptionRichTextBox.Size = New Point(284, 58)
         End With
     End Sub
  
@@ -180,9 +180,9 @@ Partial Public Class Form1
         BatteryPowerOnTimeLabel.Location = New Point(41, 109)
         BatteryPowerOffTimeLabel.Location = New Point(41, 142)
         EnableBatterySaving.Location = New Point(188, 79)
-        BatteryPowerOnTime.Location = New Point(FunctionSet1Location, 106)
+        BatteryPowerOnTime.Location = New Point(220, 106)
         BatteryPowerOnTime.Size = New Size(51, 24)
-        BatteryPowerOffTime.Location = New Point(FunctionSet1Location, 139)
+        BatteryPowerOffTime.Location = New Point(220, 139)
         BatteryPowerOffTime.Size = New Size(51, 24)
 
         BatteryPowerOnTimemsecLabel.Location = New Point(398, 109)
@@ -263,7 +263,7 @@ Partial Public Class Form1
             MLowToLowVLabel.Location = New Point(304, 383)
             EnableLOWBATTERYAlarmLabel.Location = New Point(59, 288)
             EnableLowBatteryAlarm.Location = New Point(391, 289)
-            LowBatteryRichTextBox.Size = New Size(UHFK406414Min, 196)
+            LowBatteryRichTextBox.Size = New Size(406, 196)
         Else
             ' Non-J10, non-CYDEVEX variants always show the scan off times. Nothing here hides them
             ' for the other cases.

@@ -218,13 +218,13 @@ Partial Public Class Form1
 
         DataBuffer(RecordingModeLocation) = CByte(RecordingMode.SelectedIndex)
         'set id1 and id 2 for 0xaa5555
-        DataBuffer(0) = &H55
+        DataBuffer(ID1Location) = ID1Value
         ' Bytes 0, 1, ID3 and ID4 get the same values on every build, including the user version,
         ' where the buffer is otherwise not cleared.
-        DataBuffer(1) = &HAA
-        DataBuffer(ID3Location) = 0
+        DataBuffer(ID2Location) = ID2Value
+        DataBuffer(ID3Location) = ID3Value
 
-        DataBuffer(ID4Location) = &HFF
+        DataBuffer(ID4Location) = ID4Value
 
 
         'spool in some values to databuffer
@@ -268,7 +268,7 @@ Partial Public Class Form1
         ' Voice recording is only flagged for model codes other than these five. And evaluates
         ' every Mid call, which does not throw on a short name.
         If EnableVoiceRecording.Checked And Not Mid(ModelName.Text, 8, 4) = "2124" And Not Mid(ModelName.Text, 8, 4) = "2125" And Not Mid(ModelName.Text, 8, 4) = "2133" And Not Mid(ModelName.Text, 8, 4) = "7124" And Not Mid(ModelName.Text, 8, 4) = "7125" Then
-            DataBuffer(FunctionSet1Location) += SerialNumberLocation
+            DataBuffer(FunctionSet1Location) += &H80
 
         End If
         If EnableBatterySaving.Checked = True Then
@@ -369,7 +369,7 @@ Partial Public Class Form1
         DataBuffer(Tone2DetectingTimeLocation) = CByte(CDbl(Tone2DetectingTime.Text) / 20)
 
         ' The fixed offset 422 holds the long-tone ignore period, also in units of 250.
-        DataBuffer(422) = CByte(CDbl(LongToneIgnoreErrorTonePeriod.Text) / 250)
+        DataBuffer(LongToneIgnoreErrorTonePeriodLocation) = CByte(CDbl(LongToneIgnoreErrorTonePeriod.Text) / 250)
 
 
         ' Stored as four times the entry: "2.5" gives 10, and 63.75 is the largest entry that
@@ -396,7 +396,7 @@ Partial Public Class Form1
         DataBuffer(FunctionSet3Location) = 0
 
         If EnableLowBatteryDisplay.Checked Then
-            DataBuffer(FunctionSet3Location) += SerialNumberLocation
+            DataBuffer(FunctionSet3Location) += &H80
         End If
         If EnableLowBatteryAlarm.Checked Then
             DataBuffer(FunctionSet3Location) += 64
@@ -422,12 +422,12 @@ Partial Public Class Form1
         ' 5.1 is the largest entry that fits. The middle threshold goes to the fixed offset 430
         ' below.
         DataBuffer(MLowToLowLocation) = CByte((CDbl(MLowToLowVoltage.Text) * 100) / 2)
-        DataBuffer(430) = CByte((CDbl(MHighToMLowVoltage.Text) * 100) / 2)
+        DataBuffer(MHighToMLowLocation) = CByte((CDbl(MHighToMLowVoltage.Text) * 100) / 2)
         DataBuffer(HighToMHighLocation) = CByte((CDbl(HighToMHighVoltage.Text) * 100) / 2)
 
 
         'spool channel frequency name
-        Call SpoolDataBufferChannelFrequencyInBCD(512, Len(CH1Frequency.Text), CH1Frequency.Text)
+        Call SpoolDataBufferChannelFrequencyInBCD(Ch1FrequencyLocation, Len(CH1Frequency.Text), CH1Frequency.Text)
         ' Channel 1's frequency goes at the fixed offset 512 above; channels 2 to 5 use named
         ' locations.
         Call SpoolDataBufferChannelFrequencyInBCD(Ch2FrequencyLocation, Len(Ch2Frequency.Text), Ch2Frequency.Text)

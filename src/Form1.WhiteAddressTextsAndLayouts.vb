@@ -481,10 +481,9 @@ Partial Public Class Form1
         ' is at Y 68 and the box at 65, the label at 101 and the box at 98, and the label at 135
         ' and the box at 132.
         AlertVolumeOption.Location = New Point(378, 65)
-        ' The beep and vibrate boxes take their X from SetVersionLocation, so changing that value
-        ' moves both; the volume box keeps a fixed X of 378.
-        NumberOfPowerUpBeep.Location = New Point(SetVersionLocation, 98)
-        NumberOfPowerUpVibrate.Location = New Point(SetVersionLocation, 132)
+        ' The beep and vibrate boxes sit at X 256; the volume box at 378.
+        NumberOfPowerUpBeep.Location = New Point(256, 98)
+        NumberOfPowerUpVibrate.Location = New Point(256, 132)
         ' 27 + 2 = 29 puts the alert caption 7 px above the top of its frame at Y 36; the
         ' private-option caption at 190 keeps the same 7 px over its frame at 197.
         AlertLabel.Location = New Point(59, 27 + 2)
@@ -493,13 +492,10 @@ Partial Public Class Form1
         AlertRichTextBox.Size = New Size(523 - 10 - 10, 100 + 8 + 16 + 8)
         PrivateOptionRichTextBox.Location = New Point(48, 197)
         EnablePrivateOptionLabel.Location = New Point(79, 226)
-        ' Position comes from SelectiveScanBSOffTimeLocation and LcdHoldTimeLocation, so changing
-        ' either of those moves this control too.
-        EnablePrivateOption.Location = New Point(SelectiveScanBSOffTimeLocation, LcdHoldTimeLocation)
+        EnablePrivateOption.Location = New Point(282, 225)
         PrivateOptionLabel.Location = New Point(59, 190)
-        ' Height 42 + 11 + 5 = 58, so the private-option frame spans Y 197 to 255; its width comes
-        ' from F2ChannelLocation.
-        PrivateOptionRichTextBox.Size = New Size(F2ChannelLocation, 42 + 11 + 5)
+        ' Height 42 + 11 + 5 = 58, so the private-option frame spans Y 197 to 255.
+        PrivateOptionRichTextBox.Size = New Size(284, 42 + 11 + 5)
         ' The frame, the headers and all twenty per-channel scan controls (F1, F2, priority and
         ' channel scan for channels 1 to 5) are hidden one by one. A control added to the scan
         ' table needs its own line here.
@@ -573,15 +569,13 @@ Partial Public Class Form1
             ScanBackTimeLabel.Location = New Point(79, 103)
             ScanBackTimeForPriorityScan.Location = New Point(303, 100)
             ScanBackTimemsecLabel.Location = New Point(398, 103)
-            ' The label and its sec label take their Y from VHFE138143Min while the box uses a
-            ' fixed 135, so whether the row lines up depends on that value.
-            StayingTimeLabel.Location = New Point(79, VHFE138143Min)
+            ' The label and its sec label sit at Y 138 and the box at 135.
+            StayingTimeLabel.Location = New Point(79, 138)
             StayingTimeOnF2ForPriorityScan.Location = New Point(303, 135)
-            StayingTimesecLabel.Location = New Point(398, VHFE138143Min)
+            StayingTimesecLabel.Location = New Point(398, 138)
 
-            ' Width comes from ScanWaitingTimeLocation; the height of 150 is 5 less than the other
-            ' edition's frame.
-            ScanRichTextBox.Size = New Size(ScanWaitingTimeLocation, 150)
+            ' The height of 150 is 5 less than the other edition's frame.
+            ScanRichTextBox.Size = New Size(401, 150)
         Else
             ScanOthersTabPage.Text = "Scan & Others"
             DefaultScanModeLabel.Visible = False

@@ -125,8 +125,8 @@ Partial Public Class Form1
         SerialPort1.Write("XXX")
 
         StartTime = My.Computer.Clock.TickCount
-        ' UHFA450458Min is reused as the delay argument between the two wake strings.
-        Do Until IsTimeUp(StartTime, UHFA450458Min)
+        ' 450 ms between the two wake strings.
+        Do Until IsTimeUp(StartTime, 450)
         Loop
         SerialPort1.Write("XXXWriteJ10")
         ProgressBar1.Increment(1)
@@ -181,9 +181,9 @@ Partial Public Class Form1
             SerialPort1.Write("W")
             ' Splits the offset into two bytes by dividing by 256. For example, index 10 gives
             ' offset 320, so the high byte is 1 and the low byte is 64.
-            Bufferz(0) = index * 32 \ SetVersionLocation
+            Bufferz(0) = index * 32 \ 256
             SerialPort1.Write(Bufferz, 0, 1)
-            Bufferz(0) = index * 32 Mod SetVersionLocation
+            Bufferz(0) = index * 32 Mod 256
             SerialPort1.Write(Bufferz, 0, 1)
             Bufferz(0) = 32
             SerialPort1.Write(Bufferz, 0, 1)
@@ -296,7 +296,7 @@ Partial Public Class Form1
         SerialPort1.DiscardInBuffer()
         SerialPort1.Write("XXX")
         StartTime = My.Computer.Clock.TickCount
-        Do Until IsTimeUp(StartTime, UHFA450458Min)
+        Do Until IsTimeUp(StartTime, 450)
         Loop
         SerialPort1.Write("XXXReadJ10")
         ProgressBar1.Increment(1)
@@ -367,12 +367,12 @@ Partial Public Class Form1
                     ' DataBuffer. For example, header bytes 2, 64, 32 fill offsets 576 to 607.
                     If Bufferz(index2) = 87 And Bufferz(index2 + 1) < 16 And Bufferz(index2 + 3) <> 0 _
                         AndAlso Bufferz(index2 + 3) <= 32 _
-                        AndAlso Bufferz(index2 + 1) * SetVersionLocation + Bufferz(index2 + 2) + Bufferz(index2 + 3) <= DataBuffer.Length Then
+                        AndAlso Bufferz(index2 + 1) * 256 + Bufferz(index2 + 2) + Bufferz(index2 + 3) <= DataBuffer.Length Then
                         ' Each record is 4 header bytes plus a 32-byte data area. When the length
                         ' is below 32, the data bytes past that length are ignored.
                         For index = 0 To Bufferz(index2 + 3) - 1
 
-                            DataBuffer(Bufferz(index2 + 1) * SetVersionLocation + Bufferz(index2 + 2) + index) = Bufferz(index + index2 + 4)
+                            DataBuffer(Bufferz(index2 + 1) * 256 + Bufferz(index2 + 2) + index) = Bufferz(index + index2 + 4)
                         Next
                     Else
                         Notice.Text = "Communication Error"

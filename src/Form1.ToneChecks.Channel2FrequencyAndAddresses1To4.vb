@@ -16,11 +16,11 @@ Partial Public Class Form1
         Dim CH2lo As String = Nothing
         Dim CH2hi As String = Nothing
         Dim Freq2 As Single
-        Dim DataMS5 As Single
+        Dim FrequencyValue As Single
         ' CSng throws InvalidCastException on text that is not a number, and that is the only
         ' failure caught here.
         Try
-            DataMS5 = CSng(Ch2Frequency.Text)
+            FrequencyValue = CSng(Ch2Frequency.Text)
         Catch ex As InvalidCastException
             Ch2FrequencyExceptionError = True
             GoTo Label1
@@ -200,7 +200,7 @@ Label1:
     ''' handler resets them for its own entry.
     ''' </summary>
     Private Sub CH2Address1Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch2Address1Tone1MaskedTextBox.Validated
-        Dim DataMS7 As Single
+        Dim ToneValue As Single
 
         ' "    ." is the mask's text with every digit position empty. Blanking either tone clears
         ' both tones and the address text and unchecks the address, so one blank tone disables the
@@ -215,7 +215,7 @@ Label1:
             ' A non-numeric entry makes CSng throw InvalidCastException. The exception flag then
             ' routes straight to the error message at Label1, skipping shading and formatting.
             Try
-                DataMS7 = CSng(Ch2Address1Tone1MaskedTextBox.Text)
+                ToneValue = CSng(Ch2Address1Tone1MaskedTextBox.Text)
             Catch ex As InvalidCastException
                 Ch2Address1Tone1MaskedTextBox.Focus()
                 Ch2Address1Tone1MaskedTextBox.Cursor = Cursors.IBeam
@@ -276,7 +276,7 @@ Label1:
     ''' Same steps as the address 1 Tone1 handler, applied to Tone2.
     ''' </summary>
     Private Sub CH2Address1Tone2MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch2Address1Tone2MaskedTextBox.Validated
-        Dim DataMS8 As Single
+        Dim ToneValue As Single
 
         ' Blanking Tone2 also clears Tone1, so the address is never left with a single tone.
         If Ch2Address1Tone2MaskedTextBox.Text = "    ." Then
@@ -287,7 +287,7 @@ Label1:
             Exit Sub
         Else
             Try
-                DataMS8 = CSng(Ch2Address1Tone2MaskedTextBox.Text)
+                ToneValue = CSng(Ch2Address1Tone2MaskedTextBox.Text)
             Catch ex As InvalidCastException
                 Ch2Address1Tone2MaskedTextBox.Focus()
                 Ch2Address1Tone2MaskedTextBox.Cursor = Cursors.IBeam
@@ -330,7 +330,7 @@ Label1:
     ''' Same steps as the address 1 Tone1 handler, for address 2.
     ''' </summary>
     Private Sub CH2Address2Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch2Address2Tone1MaskedTextBox.Validated
-        Dim DataMS9 As Single
+        Dim ToneValue As Single
 
         If Ch2Address2Tone1MaskedTextBox.Text = "    ." Then
             Ch2Address2Tone1MaskedTextBox.Text = ""
@@ -340,7 +340,7 @@ Label1:
             Exit Sub
         Else
             Try
-                DataMS9 = CSng(Ch2Address2Tone1MaskedTextBox.Text)
+                ToneValue = CSng(Ch2Address2Tone1MaskedTextBox.Text)
             Catch ex As InvalidCastException
                 Ch2Address2Tone1MaskedTextBox.Focus()
                 Ch2Address2Tone1MaskedTextBox.Cursor = Cursors.IBeam
@@ -384,7 +384,7 @@ Label1:
     ''' Tone1.
     ''' </summary>
     Private Sub CH2Address2Tone2MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch2Address2Tone2MaskedTextBox.Validated
-        Dim DataMS10 As Single
+        Dim ToneValue As Single
 
         If Ch2Address2Tone2MaskedTextBox.Text = "    ." Then
             Ch2Address2Tone1MaskedTextBox.Text = ""
@@ -394,7 +394,7 @@ Label1:
             Exit Sub
         Else
             Try
-                DataMS10 = CSng(Ch2Address2Tone2MaskedTextBox.Text)
+                ToneValue = CSng(Ch2Address2Tone2MaskedTextBox.Text)
             Catch ex As InvalidCastException
                 Ch2Address2Tone2MaskedTextBox.Focus()
                 Ch2Address2Tone2MaskedTextBox.Cursor = Cursors.IBeam
@@ -438,7 +438,7 @@ Label1:
     ''' Same steps as the address 1 Tone1 handler, for address 3.
     ''' </summary>
     Private Sub CH2Address3Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch2Address3Tone1MaskedTextBox.Validated
-        Dim DataMS11 As Single
+        Dim ToneValue As Single
 
         If Ch2Address3Tone1MaskedTextBox.Text = "    ." Then
             Ch2Address3Tone1MaskedTextBox.Text = ""
@@ -448,7 +448,7 @@ Label1:
             Exit Sub
         Else
             Try
-                DataMS11 = CSng(Ch2Address3Tone1MaskedTextBox.Text)
+                ToneValue = CSng(Ch2Address3Tone1MaskedTextBox.Text)
             Catch ex As InvalidCastException
                 Ch2Address3Tone1MaskedTextBox.Focus()
                 Ch2Address3Tone1MaskedTextBox.Cursor = Cursors.IBeam
@@ -493,7 +493,7 @@ Label1:
     ''' Tone1.
     ''' </summary>
     Private Sub CH2Address3Tone2MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch2Address3Tone2MaskedTextBox.Validated
-        Dim DataMS12 As Single
+        Dim ToneValue As Single
 
         If Ch2Address3Tone2MaskedTextBox.Text = "    ." Then
             Ch2Address3Tone1MaskedTextBox.Text = ""
@@ -503,7 +503,7 @@ Label1:
             Exit Sub
         Else
             Try
-                DataMS12 = CSng(Ch2Address3Tone2MaskedTextBox.Text)
+                ToneValue = CSng(Ch2Address3Tone2MaskedTextBox.Text)
             Catch ex As InvalidCastException
                 Ch2Address3Tone2MaskedTextBox.Focus()
                 Ch2Address3Tone2MaskedTextBox.Cursor = Cursors.IBeam
@@ -546,7 +546,7 @@ Label1:
     ''' Same steps as the address 1 Tone1 handler, for address 4.
     ''' </summary>
     Private Sub CH2Address4Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ch2Address4Tone1MaskedTextBox.Validated
-        Dim DataMS13 As Single
+        Dim ToneValue As Single
 
         If Ch2Address4Tone1MaskedTextBox.Text = "    ." Then
             Ch2Address4Tone1MaskedTextBox.Text = ""
@@ -556,7 +556,7 @@ Label1:
             Exit Sub
         Else
             Try
-                DataMS13 = CSng(Ch2Address4Tone1MaskedTextBox.Text)
+                ToneValue = CSng(Ch2Address4Tone1MaskedTextBox.Text)
             Catch ex As InvalidCastException
 
                 Ch2Address4Tone1MaskedTextBox.Focus()

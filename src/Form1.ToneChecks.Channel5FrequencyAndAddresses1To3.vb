@@ -2,8 +2,8 @@ Partial Public Class Form1
 
     Private Sub Ch5Frequency_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Ch5Frequency.Validating
 
-        Dim ForTransmitAdjustBandLower As String
-        Dim ForTransmitAdjustBandUpper As String
+        Dim BandLower As String
+        Dim BandUpper As String
         Dim FreqTest As Single
 
         ' Only tests that the text parses. A non-numeric entry sets the exception flag and skips
@@ -24,17 +24,17 @@ Partial Public Class Form1
         ' The band text is read as three digits, one separator and three digits. For example,
         ' "136-174" gives lower "136" and upper "174.0000". Any other layout makes the CDec calls
         ' below throw.
-        ForTransmitAdjustBandLower = Mid(Ch5Band.Text, 1, 3)
-        ForTransmitAdjustBandUpper = Mid(Ch5Band.Text, 5, 3) + ".0000"
+        BandLower = Mid(Ch5Band.Text, 1, 3)
+        BandUpper = Mid(Ch5Band.Text, 5, 3) + ".0000"
 
         Select Case Ch5Frequency.Text
 
             ' Inclusive at both ends, so a frequency exactly on a band edge counts as in band.
-            Case CDec(ForTransmitAdjustBandLower) To CDec(ForTransmitAdjustBandUpper)
+            Case CDec(BandLower) To CDec(BandUpper)
 
                 ' Bands whose upper edge is 175 or below use the VHF step check. All higher bands
                 ' use the UHF one.
-                If CDec(ForTransmitAdjustBandUpper) <= 175 Then
+                If CDec(BandUpper) <= 175 Then
 
                     If VHFDivisionCheckOk(CDbl(Ch5Frequency.Text)) Then GoTo StepSizeCheckOk
 
@@ -61,8 +61,8 @@ StepSizeCheckOk:
 
         ' For example, 146.5 is rewritten as "146.5000" and 50.1 as "050.1000". Single holds about
         ' seven significant digits, enough for three whole and four decimal places.
-        Dim DatabaseColumnConvert As Single = CSng(Ch5Frequency.Text)
-        Ch5Frequency.Text = Format(DatabaseColumnConvert, "000.0000")
+        Dim FrequencyValue As Single = CSng(Ch5Frequency.Text)
+        Ch5Frequency.Text = Format(FrequencyValue, "000.0000")
 
         Exit Sub
 

@@ -10,7 +10,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub WriteButton_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles WriteButton.MouseUp
-        Dim Bufferz(40) As Byte
+        Dim SerialBuffer(40) As Byte
         Dim StartTime As Integer
         Dim index As Byte
         Dim TempJ10OldVersion As Boolean
@@ -70,7 +70,7 @@ Partial Public Class Form1
         End If
 
         Beep()
-        Dim AST5 As String
+        Dim ModelNameRead As String
 
         If Form2.UserCYDEVEXVersion Then
             ProgressBar1.Maximum = 160
@@ -99,10 +99,10 @@ Partial Public Class Form1
                     Exit Sub
                 End If
             End If
-            AST5 = RestoreDataBufferInHex(ModelNameLocation, 16)
+            ModelNameRead = RestoreDataBufferInHex(ModelNameLocation, 16)
             ' Compares characters 8 to 11 of the model name just read from the radio with the name
             ' on the form.
-            If Mid(AST5, 8, 4) <> Mid(ModelName.Text, 8, 4) Then
+            If Mid(ModelNameRead, 8, 4) <> Mid(ModelName.Text, 8, 4) Then
                 Notice.Text = "Different Model Name. Error"
                 Beep()
                 ProgressBar1.Value = 0
@@ -137,9 +137,9 @@ Partial Public Class Form1
         While IsTimeUp(StartTime, 4000) = False
             ' Exactly 6 bytes must be waiting. The read code accepts 6 or more.
             If SerialPort1.BytesToRead = 6 Then
-                SerialPort1.Read(Bufferz, 0, 6)
+                SerialPort1.Read(SerialBuffer, 0, 6)
                 SerialPort1.DiscardInBuffer()
-                If Bufferz(0) = 87 And Bufferz(1) = 86 Then
+                If SerialBuffer(0) = 87 And SerialBuffer(1) = 86 Then
                     Responded = True
                     Exit While
                 End If
@@ -181,12 +181,12 @@ Partial Public Class Form1
             SerialPort1.Write("W")
             ' Splits the offset into two bytes by dividing by 256. For example, index 10 gives
             ' offset 320, so the high byte is 1 and the low byte is 64.
-            Bufferz(0) = index * 32 \ 256
-            SerialPort1.Write(Bufferz, 0, 1)
-            Bufferz(0) = index * 32 Mod 256
-            SerialPort1.Write(Bufferz, 0, 1)
-            Bufferz(0) = 32
-            SerialPort1.Write(Bufferz, 0, 1)
+            SerialBuffer(0) = index * 32 \ 256
+            SerialPort1.Write(SerialBuffer, 0, 1)
+            SerialBuffer(0) = index * 32 Mod 256
+            SerialPort1.Write(SerialBuffer, 0, 1)
+            SerialBuffer(0) = 32
+            SerialPort1.Write(SerialBuffer, 0, 1)
             SerialPort1.Write(DataBuffer, index * 32, 32)
             StartTime = My.Computer.Clock.TickCount
             Do Until IsTimeUp(StartTime, 50)
@@ -195,12 +195,12 @@ Partial Public Class Form1
         Next
 
         SerialPort1.Write("W")
-        Bufferz(0) = 0
-        SerialPort1.Write(Bufferz, 0, 1)
-        Bufferz(0) = 18
-        SerialPort1.Write(Bufferz, 0, 1)
-        Bufferz(0) = 4
-        SerialPort1.Write(Bufferz, 0, 1)
+        SerialBuffer(0) = 0
+        SerialPort1.Write(SerialBuffer, 0, 1)
+        SerialBuffer(0) = 18
+        SerialPort1.Write(SerialBuffer, 0, 1)
+        SerialBuffer(0) = 4
+        SerialPort1.Write(SerialBuffer, 0, 1)
         SerialPort1.Write(DataBuffer, 18, 4)
         ProgressBar1.Increment(1)
         StartTime = My.Computer.Clock.TickCount
@@ -208,12 +208,12 @@ Partial Public Class Form1
         Loop
 
         SerialPort1.Write("W")
-        Bufferz(0) = 0
-        SerialPort1.Write(Bufferz, 0, 1)
-        Bufferz(0) = 0
-        SerialPort1.Write(Bufferz, 0, 1)
-        Bufferz(0) = 2
-        SerialPort1.Write(Bufferz, 0, 1)
+        SerialBuffer(0) = 0
+        SerialPort1.Write(SerialBuffer, 0, 1)
+        SerialBuffer(0) = 0
+        SerialPort1.Write(SerialBuffer, 0, 1)
+        SerialBuffer(0) = 2
+        SerialPort1.Write(SerialBuffer, 0, 1)
         SerialPort1.Write(DataBuffer, 0, 2)
         StartTime = My.Computer.Clock.TickCount
         Do Until IsTimeUp(StartTime, 50)
@@ -224,11 +224,11 @@ Partial Public Class Form1
         SerialPort1.Write("W")
         ' A zero-length frame whose two address bytes are both 240. The "OK" check below waits for
         ' the radio's reply after this frame.
-        Bufferz(0) = 240
-        SerialPort1.Write(Bufferz, 0, 1)
-        SerialPort1.Write(Bufferz, 0, 1)
-        Bufferz(0) = 0
-        SerialPort1.Write(Bufferz, 0, 1)
+        SerialBuffer(0) = 240
+        SerialPort1.Write(SerialBuffer, 0, 1)
+        SerialPort1.Write(SerialBuffer, 0, 1)
+        SerialBuffer(0) = 0
+        SerialPort1.Write(SerialBuffer, 0, 1)
 
         ' Drops any bytes that arrived during the block writes, so only the two-byte reply is
         ' examined.
@@ -241,8 +241,8 @@ Partial Public Class Form1
             ' Exactly 2 bytes must be waiting. If more arrive, this never matches and the loop
             ' runs until the 4000 timeout.
             If SerialPort1.BytesToRead = 2 Then
-                SerialPort1.Read(Bufferz, 0, 2)
-                If Bufferz(0) = 79 And Bufferz(1) = 75 Then
+                SerialPort1.Read(SerialBuffer, 0, 2)
+                If SerialBuffer(0) = 79 And SerialBuffer(1) = 75 Then
                     Responded = True
                     Exit While
                 End If
@@ -269,7 +269,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub ReadButton_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles ReadButton.MouseUp
-        Dim Bufferz(40) As Byte
+        Dim SerialBuffer(40) As Byte
 
         If ReadButton.ForeColor = Drawing.Color.Gray Then Exit Sub
         ProgressBar1.Maximum = 140
@@ -286,7 +286,7 @@ Partial Public Class Form1
         Dim Data_Pointer As Byte
         Dim index As Byte
         Dim index2 As Integer
-        Dim Bufferz(40) As Byte
+        Dim SerialBuffer(40) As Byte
         Dim StartTime As Integer
         Dim IncrementProgressBar1 As Boolean
         Dim Received As Boolean
@@ -306,19 +306,19 @@ Partial Public Class Form1
         StartTime = My.Computer.Clock.TickCount
         While IsTimeUp(StartTime, 4000) = False
             If SerialPort1.BytesToRead >= 6 Then
-                SerialPort1.Read(Bufferz, 0, 6)
+                SerialPort1.Read(SerialBuffer, 0, 6)
                 ' If the first six bytes are not the expected reply, the read stops with
                 ' CYDEVEXReadCompleted still False.
-                If Bufferz(0) = 87 And Bufferz(1) = 86 Then
+                If SerialBuffer(0) = 87 And SerialBuffer(1) = 86 Then
                     If J10Version = True Then
 
                         ' Byte 2 and byte 4 of the reply are version characters. Major "4" with
                         ' minor above "7", or major "5" with minor below "1", marks the old
                         ' version. Every other reply clears the flag. When J10Version is False,
                         ' the flag keeps its earlier value.
-                        Select Case Bufferz(2)
+                        Select Case SerialBuffer(2)
                             Case Asc(CStr(4))
-                                If Bufferz(4) > Asc(CStr(7)) Then
+                                If SerialBuffer(4) > Asc(CStr(7)) Then
                                     J10OldVersion = True
                                 Else
                                     J10OldVersion = False
@@ -326,7 +326,7 @@ Partial Public Class Form1
                             Case Is < Asc(CStr(4))
                                 J10OldVersion = False
                             Case Asc(CStr(5))
-                                If Bufferz(4) >= Asc(CStr(1)) Then
+                                If SerialBuffer(4) >= Asc(CStr(1)) Then
                                     J10OldVersion = False
                                 Else
                                     J10OldVersion = True
@@ -361,18 +361,18 @@ Partial Public Class Form1
             While IsTimeUp(StartTime, 4000) = False
                 If SerialPort1.BytesToRead >= 36 Then
                     index2 = 0
-                    SerialPort1.Read(Bufferz, index2, 36)
+                    SerialPort1.Read(SerialBuffer, index2, 36)
                     ' A record is accepted only if its first byte is 87, its high address byte is
                     ' below 16, its length is 1 to 32, and high*256 + low + length fits in
                     ' DataBuffer. For example, header bytes 2, 64, 32 fill offsets 576 to 607.
-                    If Bufferz(index2) = 87 And Bufferz(index2 + 1) < 16 And Bufferz(index2 + 3) <> 0 _
-                        AndAlso Bufferz(index2 + 3) <= 32 _
-                        AndAlso Bufferz(index2 + 1) * 256 + Bufferz(index2 + 2) + Bufferz(index2 + 3) <= DataBuffer.Length Then
+                    If SerialBuffer(index2) = 87 And SerialBuffer(index2 + 1) < 16 And SerialBuffer(index2 + 3) <> 0 _
+                        AndAlso SerialBuffer(index2 + 3) <= 32 _
+                        AndAlso SerialBuffer(index2 + 1) * 256 + SerialBuffer(index2 + 2) + SerialBuffer(index2 + 3) <= DataBuffer.Length Then
                         ' Each record is 4 header bytes plus a 32-byte data area. When the length
                         ' is below 32, the data bytes past that length are ignored.
-                        For index = 0 To Bufferz(index2 + 3) - 1
+                        For index = 0 To SerialBuffer(index2 + 3) - 1
 
-                            DataBuffer(Bufferz(index2 + 1) * 256 + Bufferz(index2 + 2) + index) = Bufferz(index + index2 + 4)
+                            DataBuffer(SerialBuffer(index2 + 1) * 256 + SerialBuffer(index2 + 2) + index) = SerialBuffer(index + index2 + 4)
                         Next
                     Else
                         Notice.Text = "Communication Error"

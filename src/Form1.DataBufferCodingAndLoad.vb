@@ -57,10 +57,10 @@ Partial Public Class Form1
 
     Function RestoreDataBufferTestFrequencyInBCD(ByVal DataBufferLocation As Integer) As String
         RestoreDataBufferTestFrequencyInBCD = ""
-        RestoreDataBufferTestFrequencyInBCD = RestoreDataBufferTestFrequencyInBCD & Hex(CDec(DataBuffer(DataBufferLocation + 1) \ 16))
-        RestoreDataBufferTestFrequencyInBCD = RestoreDataBufferTestFrequencyInBCD & Hex(CDec(DataBuffer(DataBufferLocation + 1) Mod 16))
-        RestoreDataBufferTestFrequencyInBCD = RestoreDataBufferTestFrequencyInBCD & Hex(CDec(DataBuffer(DataBufferLocation) \ 16))
-        RestoreDataBufferTestFrequencyInBCD = RestoreDataBufferTestFrequencyInBCD & Hex(CDec(DataBuffer(DataBufferLocation) Mod 16))
+        RestoreDataBufferTestFrequencyInBCD = RestoreDataBufferTestFrequencyInBCD & Hex(DataBuffer(DataBufferLocation + 1) \ 16)
+        RestoreDataBufferTestFrequencyInBCD = RestoreDataBufferTestFrequencyInBCD & Hex(DataBuffer(DataBufferLocation + 1) Mod 16)
+        RestoreDataBufferTestFrequencyInBCD = RestoreDataBufferTestFrequencyInBCD & Hex(DataBuffer(DataBufferLocation) \ 16)
+        RestoreDataBufferTestFrequencyInBCD = RestoreDataBufferTestFrequencyInBCD & Hex(DataBuffer(DataBufferLocation) Mod 16)
     End Function
 
     Sub SpoolDataBufferChannelFrequencyInBCD(ByVal DataBufferLocation As Integer, ByVal DataLengthInByte As Byte, ByVal SpoolDataMemory As String)
@@ -78,13 +78,13 @@ Partial Public Class Form1
     Function RestoreDataBufferChannelFrequencyInBCD(ByVal DataBufferLocation As Integer) As String
         Dim ChannelFrequency As Single
         RestoreDataBufferChannelFrequencyInBCD = ""
-        RestoreDataBufferChannelFrequencyInBCD = RestoreDataBufferChannelFrequencyInBCD & Hex(CDec(DataBuffer(DataBufferLocation + 3) \ 16))
-        RestoreDataBufferChannelFrequencyInBCD = RestoreDataBufferChannelFrequencyInBCD & Hex(CDec(DataBuffer(DataBufferLocation + 3) Mod 16))
-        RestoreDataBufferChannelFrequencyInBCD = RestoreDataBufferChannelFrequencyInBCD & Hex(CDec(DataBuffer(DataBufferLocation + 2) \ 16))
-        RestoreDataBufferChannelFrequencyInBCD = RestoreDataBufferChannelFrequencyInBCD & Hex(CDec(DataBuffer(DataBufferLocation + 2) Mod 16))
-        RestoreDataBufferChannelFrequencyInBCD = RestoreDataBufferChannelFrequencyInBCD & Hex(CDec(DataBuffer(DataBufferLocation + 1) \ 16))
-        RestoreDataBufferChannelFrequencyInBCD = RestoreDataBufferChannelFrequencyInBCD & Hex(CDec(DataBuffer(DataBufferLocation + 1) Mod 16))
-        RestoreDataBufferChannelFrequencyInBCD = RestoreDataBufferChannelFrequencyInBCD & Hex(CDec(DataBuffer(DataBufferLocation + 0) \ 16))
+        RestoreDataBufferChannelFrequencyInBCD = RestoreDataBufferChannelFrequencyInBCD & Hex(DataBuffer(DataBufferLocation + 3) \ 16)
+        RestoreDataBufferChannelFrequencyInBCD = RestoreDataBufferChannelFrequencyInBCD & Hex(DataBuffer(DataBufferLocation + 3) Mod 16)
+        RestoreDataBufferChannelFrequencyInBCD = RestoreDataBufferChannelFrequencyInBCD & Hex(DataBuffer(DataBufferLocation + 2) \ 16)
+        RestoreDataBufferChannelFrequencyInBCD = RestoreDataBufferChannelFrequencyInBCD & Hex(DataBuffer(DataBufferLocation + 2) Mod 16)
+        RestoreDataBufferChannelFrequencyInBCD = RestoreDataBufferChannelFrequencyInBCD & Hex(DataBuffer(DataBufferLocation + 1) \ 16)
+        RestoreDataBufferChannelFrequencyInBCD = RestoreDataBufferChannelFrequencyInBCD & Hex(DataBuffer(DataBufferLocation + 1) Mod 16)
+        RestoreDataBufferChannelFrequencyInBCD = RestoreDataBufferChannelFrequencyInBCD & Hex(DataBuffer(DataBufferLocation + 0) \ 16)
         ' Seven digits shifted four places: "1465200" becomes 146.52, which is formatted as
         ' "146.5200".
         RestoreDataBufferChannelFrequencyInBCD = CDbl(RestoreDataBufferChannelFrequencyInBCD) / 10000

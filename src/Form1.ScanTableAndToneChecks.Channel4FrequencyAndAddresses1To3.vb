@@ -139,7 +139,7 @@ Private Sub Ch4Frequency_Validating(ByVal sender As Object, ByVal e As System.Co
         searching_value = CSng(Ch4Frequency.Text)
     Catch ex As InvalidCastException
         Ch4FrequencyExceptionError = True
-        GoTo 9000
+        GoTo FrequencyError
     End Try
     Ch4FrequencyExceptionError = False
     Ch4FrequencyDivisionError = False
@@ -159,14 +159,14 @@ Private Sub Ch4Frequency_Validating(ByVal sender As Object, ByVal e As System.Co
                 Else
                     Ch4FrequencyDivisionError = True
                     ' This skips the formatting below, so the entry stays exactly as typed.
-                    GoTo 9000
+                    GoTo FrequencyError
                 End If
             Else
                 'conduct UHF divison check
                 If UHFDivisionCheckOk(CDbl(Ch4Frequency.Text)) Then
                 Else
                     Ch4FrequencyDivisionError = True
-                    GoTo 9000
+                    GoTo FrequencyError
                 End If
             End If
         ' An out-of-band frequency shows a message and sets Ch4FrequencyRangeError, which Save
@@ -180,7 +180,7 @@ Private Sub Ch4Frequency_Validating(ByVal sender As Object, ByVal e As System.Co
     ' "099.1000".
     Ch4Frequency.Text = Format(make_sure_input_valid, "000.0000")
     Exit Sub
-9000:
+FrequencyError:
     TabControl2.SelectedTab = General4TabPage
     Ch4Frequency.Focus()
     Beep()
@@ -326,7 +326,7 @@ Private Sub Ch4Address1Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVa
         Ch4Address1Tone1MaskedTextBox.Focus()
         Ch4Address1Tone1MaskedTextBox.Cursor = Cursors.IBeam
         General4ToneFrequencyExceptionError = True
-        GoTo 9000
+        GoTo ToneErrorCheck
     End Try
 
     General4ToneFrequencyExceptionError = False
@@ -338,7 +338,7 @@ Private Sub Ch4Address1Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVa
     ' A tone of 0 converts to False here, so zero skips both the range and the separation check
     ' but is still formatted below.
     If CSng(Ch4Address1Tone1MaskedTextBox.Text) Then
-        ' A range error only sets the flag. The message is shown after label 9000, and the text is
+        ' A range error only sets the flag. The message is shown after ToneErrorCheck, and the text is
         ' still passed through ToneFormat.
         If CSng(Ch4Address1Tone1MaskedTextBox.Text) > ToneFrequencyMaximum Or _
             CSng(Ch4Address1Tone1MaskedTextBox.Text) < ToneFrequencyMinimum Then
@@ -354,18 +354,18 @@ Private Sub Ch4Address1Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVa
     ' This is also reached on a range or separation error, so an out-of-range value is
     ' reformatted, not cleared.
     Ch4Address1Tone1MaskedTextBox.Text = ToneFormat(Ch4Address1Tone1MaskedTextBox.Text)
-9000:
+ToneErrorCheck:
     ' The handler is removed first so the AddHandler below can never attach
     ' TabControl2_Deselecting twice, since removing a handler that is not attached does nothing.
     ' On a clean entry it stays detached.
     RemoveHandler TabControl2.Deselecting, AddressOf TabControl2_Deselecting
     ' A parse failure goes straight to the Else branch, while a separation or range error jumps
-    ' into it through label 1000. Both paths lead to the same message.
+    ' into it through ShowToneError. Both paths lead to the same message.
     If General4ToneFrequencyExceptionError = False Then
-        If General4ToneFrequencySeparationError = True Then GoTo 1000
-        If General4ToneFrequencyRangeError = True Then GoTo 1000
+        If General4ToneFrequencySeparationError = True Then GoTo ShowToneError
+        If General4ToneFrequencyRangeError = True Then GoTo ShowToneError
     Else
-1000:
+ShowToneError:
         Beep()
         TabControl2.SelectedTab = General4TabPage
         MsgBox(ToneFrequencyErrorMessage, , ToneFrequencyErrorTitle)
@@ -392,7 +392,7 @@ Private Sub Ch4Address1Tone2MaskedTextBox_Validated(ByVal sender As Object, ByVa
         Ch4Address1Tone2MaskedTextBox.Focus()
         Ch4Address1Tone2MaskedTextBox.Cursor = Cursors.IBeam
         General4ToneFrequencyExceptionError = True
-        GoTo 9000
+        GoTo ToneErrorCheck
     End Try
 
     General4ToneFrequencyExceptionError = False
@@ -411,13 +411,13 @@ Private Sub Ch4Address1Tone2MaskedTextBox_Validated(ByVal sender As Object, ByVa
         WholeChannel4ToneFrequencySeparationCheckOk()
     End If
     Ch4Address1Tone2MaskedTextBox.Text = ToneFormat(Ch4Address1Tone2MaskedTextBox.Text)
-9000:
+ToneErrorCheck:
     RemoveHandler TabControl2.Deselecting, AddressOf TabControl2_Deselecting
     If General4ToneFrequencyExceptionError = False Then
-        If General4ToneFrequencySeparationError = True Then GoTo 1000
-        If General4ToneFrequencyRangeError = True Then GoTo 1000
+        If General4ToneFrequencySeparationError = True Then GoTo ShowToneError
+        If General4ToneFrequencyRangeError = True Then GoTo ShowToneError
     Else
-1000:
+ShowToneError:
         Beep()
         TabControl2.SelectedTab = General4TabPage
         MsgBox(ToneFrequencyErrorMessage, , ToneFrequencyErrorTitle)
@@ -442,7 +442,7 @@ Private Sub Ch4Address2Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVa
         Ch4Address2Tone1MaskedTextBox.Focus()
         Ch4Address2Tone1MaskedTextBox.Cursor = Cursors.IBeam
         General4ToneFrequencyExceptionError = True
-        GoTo 9000
+        GoTo ToneErrorCheck
     End Try
 
     General4ToneFrequencyExceptionError = False
@@ -461,13 +461,13 @@ Private Sub Ch4Address2Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVa
         WholeChannel4ToneFrequencySeparationCheckOk()
     End If
     Ch4Address2Tone1MaskedTextBox.Text = ToneFormat(Ch4Address2Tone1MaskedTextBox.Text)
-9000:
+ToneErrorCheck:
     RemoveHandler TabControl2.Deselecting, AddressOf TabControl2_Deselecting
     If General4ToneFrequencyExceptionError = False Then
-        If General4ToneFrequencySeparationError = True Then GoTo 1000
-        If General4ToneFrequencyRangeError = True Then GoTo 1000
+        If General4ToneFrequencySeparationError = True Then GoTo ShowToneError
+        If General4ToneFrequencyRangeError = True Then GoTo ShowToneError
     Else
-1000:
+ShowToneError:
         Beep()
         TabControl2.SelectedTab = General4TabPage
         MsgBox(ToneFrequencyErrorMessage, , ToneFrequencyErrorTitle)
@@ -492,7 +492,7 @@ Private Sub Ch4Address2Tone2MaskedTextBox_Validated(ByVal sender As Object, ByVa
         Ch4Address2Tone2MaskedTextBox.Focus()
         Ch4Address2Tone2MaskedTextBox.Cursor = Cursors.IBeam
         General4ToneFrequencyExceptionError = True
-        GoTo 9000
+        GoTo ToneErrorCheck
     End Try
 
     General4ToneFrequencyExceptionError = False
@@ -510,13 +510,13 @@ Private Sub Ch4Address2Tone2MaskedTextBox_Validated(ByVal sender As Object, ByVa
         WholeChannel4ToneFrequencySeparationCheckOk()
     End If
     Ch4Address2Tone2MaskedTextBox.Text = ToneFormat(Ch4Address2Tone2MaskedTextBox.Text)
-9000:
+ToneErrorCheck:
     RemoveHandler TabControl2.Deselecting, AddressOf TabControl2_Deselecting
     If General4ToneFrequencyExceptionError = False Then
-        If General4ToneFrequencySeparationError = True Then GoTo 1000
-        If General4ToneFrequencyRangeError = True Then GoTo 1000
+        If General4ToneFrequencySeparationError = True Then GoTo ShowToneError
+        If General4ToneFrequencyRangeError = True Then GoTo ShowToneError
     Else
-1000:
+ShowToneError:
         Beep()
         TabControl2.SelectedTab = General4TabPage
         MsgBox(ToneFrequencyErrorMessage, , ToneFrequencyErrorTitle)
@@ -541,7 +541,7 @@ Private Sub Ch4Address3Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVa
         Ch4Address3Tone1MaskedTextBox.Focus()
         Ch4Address3Tone1MaskedTextBox.Cursor = Cursors.IBeam
         General4ToneFrequencyExceptionError = True
-        GoTo 9000
+        GoTo ToneErrorCheck
     End Try
 
     General4ToneFrequencyExceptionError = False
@@ -559,13 +559,13 @@ Private Sub Ch4Address3Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVa
         WholeChannel4ToneFrequencySeparationCheckOk()
     End If
     Ch4Address3Tone1MaskedTextBox.Text = ToneFormat(Ch4Address3Tone1MaskedTextBox.Text)
-9000:
+ToneErrorCheck:
     RemoveHandler TabControl2.Deselecting, AddressOf TabControl2_Deselecting
     If General4ToneFrequencyExceptionError = False Then
-        If General4ToneFrequencySeparationError = True Then GoTo 1000
-        If General4ToneFrequencyRangeError = True Then GoTo 1000
+        If General4ToneFrequencySeparationError = True Then GoTo ShowToneError
+        If General4ToneFrequencyRangeError = True Then GoTo ShowToneError
     Else
-1000:
+ShowToneError:
         Beep()
         TabControl2.SelectedTab = General4TabPage
         MsgBox(ToneFrequencyErrorMessage, , ToneFrequencyErrorTitle)
@@ -590,7 +590,7 @@ Private Sub Ch4Address3Tone2MaskedTextBox_Validated(ByVal sender As Object, ByVa
         Ch4Address3Tone2MaskedTextBox.Focus()
         Ch4Address3Tone2MaskedTextBox.Cursor = Cursors.IBeam
         General4ToneFrequencyExceptionError = True
-        GoTo 9000
+        GoTo ToneErrorCheck
     End Try
 
     General4ToneFrequencyExceptionError = False
@@ -608,13 +608,13 @@ Private Sub Ch4Address3Tone2MaskedTextBox_Validated(ByVal sender As Object, ByVa
         WholeChannel4ToneFrequencySeparationCheckOk()
     End If
     Ch4Address3Tone2MaskedTextBox.Text = ToneFormat(Ch4Address3Tone2MaskedTextBox.Text)
-9000:
+ToneErrorCheck:
     RemoveHandler TabControl2.Deselecting, AddressOf TabControl2_Deselecting
     If General4ToneFrequencyExceptionError = False Then
-        If General4ToneFrequencySeparationError = True Then GoTo 1000
-        If General4ToneFrequencyRangeError = True Then GoTo 1000
+        If General4ToneFrequencySeparationError = True Then GoTo ShowToneError
+        If General4ToneFrequencyRangeError = True Then GoTo ShowToneError
     Else
-1000:
+ShowToneError:
         Beep()
         TabControl2.SelectedTab = General4TabPage
         MsgBox(ToneFrequencyErrorMessage, , ToneFrequencyErrorTitle)

@@ -46,7 +46,7 @@ Partial Public Class Form1
 
                 ' Jumps past the range check, separation check and formatting, so non-numeric text
                 ' stays as typed. The exception flag alone raises the message.
-                GoTo label
+                GoTo ToneErrorCheck
             End Try
             ' Reached only when the text parsed, so a good entry clears an exception flag left by
             ' any earlier box.
@@ -79,7 +79,7 @@ Partial Public Class Form1
             Ch2Address9Tone2MaskedTextBox.Text = ToneFormat((Ch2Address9Tone2MaskedTextBox.Text))
 
             'Temperarily disable the tab deselection event.
-label:      RemoveHandler TabControl2.Deselecting, AddressOf TabControl2_Deselecting
+ToneErrorCheck:      RemoveHandler TabControl2.Deselecting, AddressOf TabControl2_Deselecting
 
             ' One message and title serve all three error kinds, so the text does not say which
             ' check failed. The flags are form-wide, so a separation flag left set by another
@@ -121,7 +121,7 @@ label:      RemoveHandler TabControl2.Deselecting, AddressOf TabControl2_Deselec
                 Ch2Address10Tone1MaskedTextBox.Focus()
                 Ch2Address10Tone1MaskedTextBox.Cursor = Cursors.IBeam()
                 General2ToneFrequencyExceptionError = True
-                GoTo label
+                GoTo ToneErrorCheck
             End Try
             General2ToneFrequencyExceptionError = False
             ResumeGeneral2PageColor()
@@ -147,7 +147,7 @@ label:      RemoveHandler TabControl2.Deselecting, AddressOf TabControl2_Deselec
             Ch2Address10Tone1MaskedTextBox.Text = ToneFormat((Ch2Address10Tone1MaskedTextBox.Text))
 
             'Temperarily disable the tab deselection event.
-label:      RemoveHandler TabControl2.Deselecting, AddressOf TabControl2_Deselecting
+ToneErrorCheck:      RemoveHandler TabControl2.Deselecting, AddressOf TabControl2_Deselecting
 
             ' Any flag, including one left by another box, raises the shared message.
             If General2ToneFrequencyExceptionError = True Or General2ToneFrequencySeparationError = True Or General2ToneFrequencyRangeError = True Then
@@ -180,7 +180,7 @@ label:      RemoveHandler TabControl2.Deselecting, AddressOf TabControl2_Deselec
                 Ch2Address10Tone2MaskedTextBox.Focus()
                 Ch2Address10Tone2MaskedTextBox.Cursor = Cursors.IBeam()
                 General2ToneFrequencyExceptionError = True
-                GoTo label
+                GoTo ToneErrorCheck
             End Try
             General2ToneFrequencyExceptionError = False
             ResumeGeneral2PageColor()
@@ -207,7 +207,7 @@ label:      RemoveHandler TabControl2.Deselecting, AddressOf TabControl2_Deselec
             Ch2Address10Tone2MaskedTextBox.Text = ToneFormat((Ch2Address10Tone2MaskedTextBox.Text))
 
             'Temperarily disable the tab deselection event.
-label:      RemoveHandler TabControl2.Deselecting, AddressOf TabControl2_Deselecting
+ToneErrorCheck:      RemoveHandler TabControl2.Deselecting, AddressOf TabControl2_Deselecting
 
             ' Any of the three shared flags raises the message.
             If General2ToneFrequencyExceptionError = True Or General2ToneFrequencySeparationError = True Or General2ToneFrequencyRangeError = True Then
@@ -237,7 +237,7 @@ label:      RemoveHandler TabControl2.Deselecting, AddressOf TabControl2_Deselec
                 Ch2Address11Tone1MaskedTextBox.Focus()
                 Ch2Address11Tone1MaskedTextBox.Cursor = Cursors.IBeam()
                 General2ToneFrequencyExceptionError = True
-                GoTo label
+                GoTo ToneErrorCheck
             End Try
             General2ToneFrequencyExceptionError = False
             ResumeGeneral2PageColor()
@@ -263,7 +263,7 @@ label:      RemoveHandler TabControl2.Deselecting, AddressOf TabControl2_Deselec
             Ch2Address11Tone1MaskedTextBox.Text = ToneFormat((Ch2Address11Tone1MaskedTextBox.Text))
 
             'Temperarily disable the tab deselection event.
-label:      RemoveHandler TabControl2.Deselecting, AddressOf TabControl2_Deselecting
+ToneErrorCheck:      RemoveHandler TabControl2.Deselecting, AddressOf TabControl2_Deselecting
 
             ' Any of the three shared flags raises the message.
             If General2ToneFrequencyExceptionError = True Or General2ToneFrequencySeparationError = True Or General2ToneFrequencyRangeError = True Then
@@ -293,7 +293,7 @@ label:      RemoveHandler TabControl2.Deselecting, AddressOf TabControl2_Deselec
                 Ch2Address12Tone1MaskedTextBox.Focus()
                 Ch2Address12Tone1MaskedTextBox.Cursor = Cursors.IBeam()
                 General2ToneFrequencyExceptionError = True
-                GoTo label
+                GoTo ToneErrorCheck
             End Try
             General2ToneFrequencyExceptionError = False
             ResumeGeneral2PageColor()
@@ -317,7 +317,7 @@ label:      RemoveHandler TabControl2.Deselecting, AddressOf TabControl2_Deselec
             Ch2Address12Tone1MaskedTextBox.Text = ToneFormat((Ch2Address12Tone1MaskedTextBox.Text))
 
             'Temperarily disable the tab deselection event.
-label:      RemoveHandler TabControl2.Deselecting, AddressOf TabControl2_Deselecting
+ToneErrorCheck:      RemoveHandler TabControl2.Deselecting, AddressOf TabControl2_Deselecting
 
             If General2ToneFrequencyExceptionError = True Or General2ToneFrequencySeparationError = True Or General2ToneFrequencyRangeError = True Then
                 Beep()
@@ -346,7 +346,7 @@ label:      RemoveHandler TabControl2.Deselecting, AddressOf TabControl2_Deselec
                 Ch2Address13Tone1MaskedTextBox.Focus()
                 Ch2Address13Tone1MaskedTextBox.Cursor = Cursors.IBeam()
                 General2ToneFrequencyExceptionError = True
-                GoTo label
+                GoTo ToneErrorCheck
             End Try
             General2ToneFrequencyExceptionError = False
             ResumeGeneral2PageColor()
@@ -370,7 +370,7 @@ label:      RemoveHandler TabControl2.Deselecting, AddressOf TabControl2_Deselec
             Ch2Address13Tone1MaskedTextBox.Text = ToneFormat((Ch2Address13Tone1MaskedTextBox.Text))
 
             'Temperarily disable the tab deselection event.
-label:      RemoveHandler TabControl2.Deselecting, AddressOf TabControl2_Deselecting
+ToneErrorCheck:      RemoveHandler TabControl2.Deselecting, AddressOf TabControl2_Deselecting
 
             If General2ToneFrequencyExceptionError = True Or General2ToneFrequencySeparationError = True Or General2ToneFrequencyRangeError = True Then
                 Beep()
@@ -399,7 +399,7 @@ label:      RemoveHandler TabControl2.Deselecting, AddressOf TabControl2_Deselec
                 Ch2Address14Tone1MaskedTextBox.Focus()
                 Ch2Address14Tone1MaskedTextBox.Cursor = Cursors.IBeam()
                 General2ToneFrequencyExceptionError = True
-                GoTo label
+                GoTo ToneErrorCheck
             End Try
             General2ToneFrequencyExceptionError = False
             ResumeGeneral2PageColor()
@@ -423,7 +423,7 @@ label:      RemoveHandler TabControl2.Deselecting, AddressOf TabControl2_Deselec
             Ch2Address14Tone1MaskedTextBox.Text = ToneFormat((Ch2Address14Tone1MaskedTextBox.Text))
 
             'Temperarily disable the tab deselection event.
-label:      RemoveHandler TabControl2.Deselecting, AddressOf TabControl2_Deselecting
+ToneErrorCheck:      RemoveHandler TabControl2.Deselecting, AddressOf TabControl2_Deselecting
 
             If General2ToneFrequencyExceptionError = True Or General2ToneFrequencySeparationError = True Or General2ToneFrequencyRangeError = True Then
                 Beep()
@@ -452,7 +452,7 @@ label:      RemoveHandler TabControl2.Deselecting, AddressOf TabControl2_Deselec
                 Ch2Address15Tone1MaskedTextBox.Focus()
                 Ch2Address15Tone1MaskedTextBox.Cursor = Cursors.IBeam()
                 General2ToneFrequencyExceptionError = True
-                GoTo label
+                GoTo ToneErrorCheck
             End Try
             General2ToneFrequencyExceptionError = False
             ResumeGeneral2PageColor()
@@ -476,7 +476,7 @@ label:      RemoveHandler TabControl2.Deselecting, AddressOf TabControl2_Deselec
             Ch2Address15Tone1MaskedTextBox.Text = ToneFormat((Ch2Address15Tone1MaskedTextBox.Text))
 
             'Temperarily disable the tab deselection event.
-label:      RemoveHandler TabControl2.Deselecting, AddressOf TabControl2_Deselecting
+ToneErrorCheck:      RemoveHandler TabControl2.Deselecting, AddressOf TabControl2_Deselecting
 
             If General2ToneFrequencyExceptionError = True Or General2ToneFrequencySeparationError = True Or General2ToneFrequencyRangeError = True Then
                 Beep()

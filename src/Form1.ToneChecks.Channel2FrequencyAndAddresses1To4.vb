@@ -23,7 +23,7 @@ Partial Public Class Form1
             FrequencyValue = CSng(Ch2Frequency.Text)
         Catch ex As InvalidCastException
             Ch2FrequencyExceptionError = True
-            GoTo Label1
+            GoTo FrequencyError
         End Try
         ' The flags are cleared only after the text has parsed, so each pass starts clean instead
         ' of keeping the result of an earlier entry.
@@ -47,12 +47,12 @@ Partial Public Class Form1
                 If CDec(CH2hi) <= 175 Then
                     If Not VHFDivisionCheckOk(CDbl(Ch2Frequency.Text)) Then
                         Ch2FrequencyDivisionError = True
-                        GoTo Label1
+                        GoTo FrequencyError
                     End If
                 Else
                     If Not UHFDivisionCheckOk(CDbl(Ch2Frequency.Text)) Then
                         Ch2FrequencyDivisionError = True
-                        GoTo Label1
+                        GoTo FrequencyError
                     End If
                 End If
             ' An out-of-band frequency shows a message and sets the range flag, which Save refuses.
@@ -67,7 +67,7 @@ Partial Public Class Form1
         Ch2Frequency.Text = Format(Freq2, "000.0000")
         Exit Sub
 ' Error exit: brings the General 2 tab forward, returns focus to the frequency field and beeps.
-Label1:
+FrequencyError:
         TabControl2.SelectedTab = General2TabPage
         Ch2Frequency.Focus()
         Beep()
@@ -204,7 +204,7 @@ Label1:
 
         ' "    ." is the mask's text with every digit position empty. Blanking either tone clears
         ' both tones and the address text and unchecks the address, so one blank tone disables the
-        ' whole address. This exit skips Label1, so no message is shown.
+        ' whole address. This exit skips ToneErrorCheck, so no message is shown.
         If Ch2Address1Tone1MaskedTextBox.Text = "    ." Then
             Ch2Address1Tone1MaskedTextBox.Text = ""
             Ch2Address1Tone2MaskedTextBox.Text = ""
@@ -213,14 +213,14 @@ Label1:
             Exit Sub
         Else
             ' A non-numeric entry makes CSng throw InvalidCastException. The exception flag then
-            ' routes straight to the error message at Label1, skipping shading and formatting.
+            ' routes straight to the error message at ToneErrorCheck, skipping shading and formatting.
             Try
                 ToneValue = CSng(Ch2Address1Tone1MaskedTextBox.Text)
             Catch ex As InvalidCastException
                 Ch2Address1Tone1MaskedTextBox.Focus()
                 Ch2Address1Tone1MaskedTextBox.Cursor = Cursors.IBeam
                 General2ToneFrequencyExceptionError = True
-                GoTo Label1
+                GoTo ToneErrorCheck
             End Try
             General2ToneFrequencyExceptionError = False
 
@@ -243,7 +243,7 @@ Label1:
 
                 End If
                 ' The separation flag is cleared just before the whole-channel check. The return
-                ' value of WholeChannel2ToneFrequencySeparationCheckOk is discarded, and Label1
+                ' value of WholeChannel2ToneFrequencySeparationCheckOk is discarded, and ToneErrorCheck
                 ' looks only at the flag.
                 General2ToneFrequencySeparationError = False
                 WholeChannel2ToneFrequencySeparationCheckOk()
@@ -254,7 +254,7 @@ Label1:
             Ch2Address1Tone1MaskedTextBox.Text = ToneFormat(Ch2Address1Tone1MaskedTextBox.Text)
         End If
 ' Reached both after the checks and directly from a parse failure.
-Label1:
+ToneErrorCheck:
         ' Deselecting is detached before SelectedTab is set, so the forced switch back to General
         ' 2 does not run TabControl2_Deselecting.
         RemoveHandler TabControl2.Deselecting, AddressOf TabControl2_Deselecting
@@ -292,7 +292,7 @@ Label1:
                 Ch2Address1Tone2MaskedTextBox.Focus()
                 Ch2Address1Tone2MaskedTextBox.Cursor = Cursors.IBeam
                 General2ToneFrequencyExceptionError = True
-                GoTo Label1
+                GoTo ToneErrorCheck
             End Try
             General2ToneFrequencyExceptionError = False
 
@@ -313,7 +313,7 @@ Label1:
 
             Ch2Address1Tone2MaskedTextBox.Text = ToneFormat(Ch2Address1Tone2MaskedTextBox.Text)
         End If
-Label1:
+ToneErrorCheck:
         RemoveHandler TabControl2.Deselecting, AddressOf TabControl2_Deselecting
         If General2ToneFrequencyExceptionError = True OrElse
             General2ToneFrequencySeparationError = True OrElse
@@ -345,7 +345,7 @@ Label1:
                 Ch2Address2Tone1MaskedTextBox.Focus()
                 Ch2Address2Tone1MaskedTextBox.Cursor = Cursors.IBeam
                 General2ToneFrequencyExceptionError = True
-                GoTo Label1
+                GoTo ToneErrorCheck
             End Try
             General2ToneFrequencyExceptionError = False
 
@@ -366,7 +366,7 @@ Label1:
 
             Ch2Address2Tone1MaskedTextBox.Text = ToneFormat(Ch2Address2Tone1MaskedTextBox.Text)
         End If
-Label1:
+ToneErrorCheck:
         RemoveHandler TabControl2.Deselecting, AddressOf TabControl2_Deselecting
         If General2ToneFrequencyExceptionError = True OrElse
             General2ToneFrequencySeparationError = True OrElse
@@ -399,7 +399,7 @@ Label1:
                 Ch2Address2Tone2MaskedTextBox.Focus()
                 Ch2Address2Tone2MaskedTextBox.Cursor = Cursors.IBeam
                 General2ToneFrequencyExceptionError = True
-                GoTo Label1
+                GoTo ToneErrorCheck
             End Try
             General2ToneFrequencyExceptionError = False
 
@@ -420,7 +420,7 @@ Label1:
 
             Ch2Address2Tone2MaskedTextBox.Text = ToneFormat(Ch2Address2Tone2MaskedTextBox.Text)
         End If
-Label1:
+ToneErrorCheck:
         RemoveHandler TabControl2.Deselecting, AddressOf TabControl2_Deselecting
         If General2ToneFrequencyExceptionError = True OrElse
            General2ToneFrequencySeparationError = True OrElse
@@ -453,7 +453,7 @@ Label1:
                 Ch2Address3Tone1MaskedTextBox.Focus()
                 Ch2Address3Tone1MaskedTextBox.Cursor = Cursors.IBeam
                 General2ToneFrequencyExceptionError = True
-                GoTo Label1
+                GoTo ToneErrorCheck
             End Try
             General2ToneFrequencyExceptionError = False
 
@@ -474,7 +474,7 @@ Label1:
 
             Ch2Address3Tone1MaskedTextBox.Text = ToneFormat(Ch2Address3Tone1MaskedTextBox.Text)
         End If
-Label1:
+ToneErrorCheck:
         RemoveHandler TabControl2.Deselecting, AddressOf TabControl2_Deselecting
         If General2ToneFrequencyExceptionError = True OrElse
            General2ToneFrequencySeparationError = True OrElse
@@ -508,7 +508,7 @@ Label1:
                 Ch2Address3Tone2MaskedTextBox.Focus()
                 Ch2Address3Tone2MaskedTextBox.Cursor = Cursors.IBeam
                 General2ToneFrequencyExceptionError = True
-                GoTo Label1
+                GoTo ToneErrorCheck
             End Try
             General2ToneFrequencyExceptionError = False
 
@@ -529,7 +529,7 @@ Label1:
 
             Ch2Address3Tone2MaskedTextBox.Text = ToneFormat(Ch2Address3Tone2MaskedTextBox.Text)
         End If
-Label1:
+ToneErrorCheck:
         RemoveHandler TabControl2.Deselecting, AddressOf TabControl2_Deselecting
         If General2ToneFrequencyExceptionError = True OrElse
             General2ToneFrequencySeparationError = True OrElse
@@ -562,7 +562,7 @@ Label1:
                 Ch2Address4Tone1MaskedTextBox.Focus()
                 Ch2Address4Tone1MaskedTextBox.Cursor = Cursors.IBeam
                 General2ToneFrequencyExceptionError = True
-                GoTo Label1
+                GoTo ToneErrorCheck
             End Try
             General2ToneFrequencyExceptionError = False
 
@@ -583,7 +583,7 @@ Label1:
 
             Ch2Address4Tone1MaskedTextBox.Text = ToneFormat(Ch2Address4Tone1MaskedTextBox.Text)
         End If
-Label1:
+ToneErrorCheck:
         RemoveHandler TabControl2.Deselecting, AddressOf TabControl2_Deselecting
         If General2ToneFrequencyExceptionError = True OrElse
             General2ToneFrequencySeparationError = True OrElse

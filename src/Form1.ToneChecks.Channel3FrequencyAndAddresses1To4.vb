@@ -23,7 +23,7 @@ Partial Public Class Form1
         Catch ex As InvalidCastException
             ' The other two flags are not reset on this path, so they keep whatever an earlier run
             ' left in them.
-            Ch3FrequencyExceptionError = True : GoTo i
+            Ch3FrequencyExceptionError = True : GoTo FrequencyError
         End Try
         ' The flags are cleared only once the text parses as a number.
         Ch3FrequencyExceptionError = False
@@ -45,11 +45,11 @@ Partial Public Class Form1
                         If VHFDivisionCheckOk(Me.Ch3Frequency.Text) = False Then
                             ' A step failure skips the reformat below, so the entered text is left
                             ' as typed.
-                            Ch3FrequencyDivisionError = True : GoTo i
+                            Ch3FrequencyDivisionError = True : GoTo FrequencyError
                         End If
                     Case Else
                         If UHFDivisionCheckOk(Me.Ch3Frequency.Text) = False Then
-                            Ch3FrequencyDivisionError = True : GoTo i
+                            Ch3FrequencyDivisionError = True : GoTo FrequencyError
                         End If
                 End Select
             ' An out-of-band value shows a message and sets the range flag, which Save refuses.
@@ -63,7 +63,7 @@ Partial Public Class Form1
         ' The success path leaves here, so the tab switch, focus and beep run only on an error.
         Exit Sub
 ' Brings the user back to this field on the General 3 page after a parse or step error.
-i:      Me.TabControl2.SelectedTab = Me.General3TabPage : Me.Ch3Frequency.Focus() : Beep()
+FrequencyError:      Me.TabControl2.SelectedTab = Me.General3TabPage : Me.Ch3Frequency.Focus() : Beep()
     End Sub
 
 #End Region
@@ -201,7 +201,7 @@ i:      Me.TabControl2.SelectedTab = Me.General3TabPage : Me.Ch3Frequency.Focus(
         Catch ex As InvalidCastException
             Ch3Address1Tone1MaskedTextBox.Focus()
             Ch3Address1Tone1MaskedTextBox.Cursor = Cursors.IBeam
-            General3ToneFrequencyExceptionError = True : GoTo j
+            General3ToneFrequencyExceptionError = True : GoTo ToneErrorCheck
         End Try
         ' These General3 flags are shared by every channel 3 tone box, so they hold whatever the
         ' most recent handler set.
@@ -232,7 +232,7 @@ i:      Me.TabControl2.SelectedTab = Me.General3TabPage : Me.Ch3Frequency.Focus(
         Ch3Address1Tone1MaskedTextBox.Text = ToneFormat(Ch3Address1Tone1MaskedTextBox.Text)
 ' Any one of the three flags is enough to send the user back to the General 3 page with the tone
 ' error message.
-j:      If General3ToneFrequencyExceptionError = True Or General3ToneFrequencySeparationError = True Or General3ToneFrequencyRangeError = True Then
+ToneErrorCheck:      If General3ToneFrequencyExceptionError = True Or General3ToneFrequencySeparationError = True Or General3ToneFrequencyRangeError = True Then
             ' Setting SelectedTab raises TabControl2.Deselecting on the current page. Detaching
             ' the handler keeps TabControl2_Deselecting from acting on this forced switch or while
             ' the message box is open.
@@ -264,7 +264,7 @@ j:      If General3ToneFrequencyExceptionError = True Or General3ToneFrequencySe
         Catch ex As InvalidCastException
             Ch3Address1Tone2MaskedTextBox.Focus()
             Ch3Address1Tone2MaskedTextBox.Cursor = Cursors.IBeam
-            General3ToneFrequencyExceptionError = True : GoTo j
+            General3ToneFrequencyExceptionError = True : GoTo ToneErrorCheck
         End Try
         General3ToneFrequencyExceptionError = False
         ResumeGeneral3PageColor()
@@ -282,7 +282,7 @@ j:      If General3ToneFrequencyExceptionError = True Or General3ToneFrequencySe
             Call WholeChannel3ToneFrequencySeparationCheckOk()
         End If
         Ch3Address1Tone2MaskedTextBox.Text = ToneFormat(Ch3Address1Tone2MaskedTextBox.Text)
-j:      If General3ToneFrequencyExceptionError = True Or General3ToneFrequencySeparationError = True Or General3ToneFrequencyRangeError = True Then
+ToneErrorCheck:      If General3ToneFrequencyExceptionError = True Or General3ToneFrequencySeparationError = True Or General3ToneFrequencyRangeError = True Then
             RemoveHandler TabControl2.Deselecting, New System.Windows.Forms.TabControlCancelEventHandler(AddressOf Me.TabControl2_Deselecting)
             Beep()
             TabControl2.SelectedTab = General3TabPage
@@ -308,7 +308,7 @@ j:      If General3ToneFrequencyExceptionError = True Or General3ToneFrequencySe
         Catch ex As InvalidCastException
             Ch3Address2Tone1MaskedTextBox.Focus()
             Ch3Address2Tone1MaskedTextBox.Cursor = Cursors.IBeam
-            General3ToneFrequencyExceptionError = True : GoTo j
+            General3ToneFrequencyExceptionError = True : GoTo ToneErrorCheck
         End Try
         General3ToneFrequencyExceptionError = False
         ResumeGeneral3PageColor()
@@ -326,7 +326,7 @@ j:      If General3ToneFrequencyExceptionError = True Or General3ToneFrequencySe
             Call WholeChannel3ToneFrequencySeparationCheckOk()
         End If
         Ch3Address2Tone1MaskedTextBox.Text = ToneFormat(Ch3Address2Tone1MaskedTextBox.Text)
-j:      If General3ToneFrequencyExceptionError = True Or General3ToneFrequencySeparationError = True Or General3ToneFrequencyRangeError = True Then
+ToneErrorCheck:      If General3ToneFrequencyExceptionError = True Or General3ToneFrequencySeparationError = True Or General3ToneFrequencyRangeError = True Then
             RemoveHandler TabControl2.Deselecting, New System.Windows.Forms.TabControlCancelEventHandler(AddressOf Me.TabControl2_Deselecting)
             Beep()
             TabControl2.SelectedTab = General3TabPage
@@ -352,7 +352,7 @@ j:      If General3ToneFrequencyExceptionError = True Or General3ToneFrequencySe
         Catch ex As InvalidCastException
             Ch3Address2Tone2MaskedTextBox.Focus()
             Ch3Address2Tone2MaskedTextBox.Cursor = Cursors.IBeam
-            General3ToneFrequencyExceptionError = True : GoTo j
+            General3ToneFrequencyExceptionError = True : GoTo ToneErrorCheck
         End Try
         General3ToneFrequencyExceptionError = False
         ResumeGeneral3PageColor()
@@ -370,7 +370,7 @@ j:      If General3ToneFrequencyExceptionError = True Or General3ToneFrequencySe
             Call WholeChannel3ToneFrequencySeparationCheckOk()
         End If
         Ch3Address2Tone2MaskedTextBox.Text = ToneFormat(Ch3Address2Tone2MaskedTextBox.Text)
-j:      If General3ToneFrequencyExceptionError = True Or General3ToneFrequencySeparationError = True Or General3ToneFrequencyRangeError = True Then
+ToneErrorCheck:      If General3ToneFrequencyExceptionError = True Or General3ToneFrequencySeparationError = True Or General3ToneFrequencyRangeError = True Then
             RemoveHandler TabControl2.Deselecting, New System.Windows.Forms.TabControlCancelEventHandler(AddressOf Me.TabControl2_Deselecting)
             Beep()
             TabControl2.SelectedTab = General3TabPage
@@ -396,7 +396,7 @@ j:      If General3ToneFrequencyExceptionError = True Or General3ToneFrequencySe
         Catch ex As InvalidCastException
             Ch3Address3Tone1MaskedTextBox.Focus()
             Ch3Address3Tone1MaskedTextBox.Cursor = Cursors.IBeam
-            General3ToneFrequencyExceptionError = True : GoTo j
+            General3ToneFrequencyExceptionError = True : GoTo ToneErrorCheck
         End Try
         General3ToneFrequencyExceptionError = False
         ResumeGeneral3PageColor()
@@ -414,7 +414,7 @@ j:      If General3ToneFrequencyExceptionError = True Or General3ToneFrequencySe
             Call WholeChannel3ToneFrequencySeparationCheckOk()
         End If
         Ch3Address3Tone1MaskedTextBox.Text = ToneFormat(Ch3Address3Tone1MaskedTextBox.Text)
-j:      If General3ToneFrequencyExceptionError = True Or General3ToneFrequencySeparationError = True Or General3ToneFrequencyRangeError = True Then
+ToneErrorCheck:      If General3ToneFrequencyExceptionError = True Or General3ToneFrequencySeparationError = True Or General3ToneFrequencyRangeError = True Then
             RemoveHandler TabControl2.Deselecting, New System.Windows.Forms.TabControlCancelEventHandler(AddressOf Me.TabControl2_Deselecting)
             Beep()
             TabControl2.SelectedTab = General3TabPage
@@ -440,7 +440,7 @@ j:      If General3ToneFrequencyExceptionError = True Or General3ToneFrequencySe
         Catch ex As InvalidCastException
             Ch3Address3Tone2MaskedTextBox.Focus()
             Ch3Address3Tone2MaskedTextBox.Cursor = Cursors.IBeam
-            General3ToneFrequencyExceptionError = True : GoTo j
+            General3ToneFrequencyExceptionError = True : GoTo ToneErrorCheck
         End Try
         General3ToneFrequencyExceptionError = False
         ResumeGeneral3PageColor()
@@ -458,7 +458,7 @@ j:      If General3ToneFrequencyExceptionError = True Or General3ToneFrequencySe
             Call WholeChannel3ToneFrequencySeparationCheckOk()
         End If
         Ch3Address3Tone2MaskedTextBox.Text = ToneFormat(Ch3Address3Tone2MaskedTextBox.Text)
-j:      If General3ToneFrequencyExceptionError = True Or General3ToneFrequencySeparationError = True Or General3ToneFrequencyRangeError = True Then
+ToneErrorCheck:      If General3ToneFrequencyExceptionError = True Or General3ToneFrequencySeparationError = True Or General3ToneFrequencyRangeError = True Then
             RemoveHandler TabControl2.Deselecting, New System.Windows.Forms.TabControlCancelEventHandler(AddressOf Me.TabControl2_Deselecting)
             Beep()
             TabControl2.SelectedTab = General3TabPage
@@ -484,7 +484,7 @@ j:      If General3ToneFrequencyExceptionError = True Or General3ToneFrequencySe
         Catch ex As InvalidCastException
             Ch3Address4Tone1MaskedTextBox.Focus()
             Ch3Address4Tone1MaskedTextBox.Cursor = Cursors.IBeam
-            General3ToneFrequencyExceptionError = True : GoTo j
+            General3ToneFrequencyExceptionError = True : GoTo ToneErrorCheck
         End Try
         General3ToneFrequencyExceptionError = False
         ResumeGeneral3PageColor()
@@ -502,7 +502,7 @@ j:      If General3ToneFrequencyExceptionError = True Or General3ToneFrequencySe
             Call WholeChannel3ToneFrequencySeparationCheckOk()
         End If
         Ch3Address4Tone1MaskedTextBox.Text = ToneFormat(Ch3Address4Tone1MaskedTextBox.Text)
-j:      If General3ToneFrequencyExceptionError = True Or General3ToneFrequencySeparationError = True Or General3ToneFrequencyRangeError = True Then
+ToneErrorCheck:      If General3ToneFrequencyExceptionError = True Or General3ToneFrequencySeparationError = True Or General3ToneFrequencyRangeError = True Then
             RemoveHandler TabControl2.Deselecting, New System.Windows.Forms.TabControlCancelEventHandler(AddressOf Me.TabControl2_Deselecting)
             Beep()
             TabControl2.SelectedTab = General3TabPage

@@ -520,7 +520,7 @@ LabelError: TabControl2.SelectedTab = General1TabPage
 
             ' Both limits are inclusive. An out-of-range value is still formatted, and the error
             ' is reported below.
-            If CSng(Ch1Address1Tone1MaskedTextBox.Text) > CSng(ToneFrequencyMaximum) Or CSng(Ch1Address1Tone1MaskedTextBox.Text) < CSng(ToneFrequencyMinimum) Then
+            If CSng(Ch1Address1Tone1MaskedTextBox.Text) > ToneFrequencyMaximum Or CSng(Ch1Address1Tone1MaskedTextBox.Text) < ToneFrequencyMinimum Then
                 Ch1Address1Tone1MaskedTextBox.Focus()
                 Ch1Address1Tone1MaskedTextBox.Cursor = Cursors.IBeam
 
@@ -587,7 +587,7 @@ LabelError:
 
         Else
 
-            If CSng(Ch1Address1Tone2MaskedTextBox.Text) > CSng(ToneFrequencyMaximum) Or CSng(Ch1Address1Tone2MaskedTextBox.Text) < CSng(ToneFrequencyMinimum) Then
+            If CSng(Ch1Address1Tone2MaskedTextBox.Text) > ToneFrequencyMaximum Or CSng(Ch1Address1Tone2MaskedTextBox.Text) < ToneFrequencyMinimum Then
                 Ch1Address1Tone2MaskedTextBox.Focus()
                 Ch1Address1Tone2MaskedTextBox.Cursor = Cursors.IBeam
 

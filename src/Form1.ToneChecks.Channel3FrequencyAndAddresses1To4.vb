@@ -194,8 +194,8 @@ FrequencyError:      Me.TabControl2.SelectedTab = Me.General3TabPage : Me.Ch3Fre
             Ch3Address1Yes.CheckState = CheckState.Unchecked
             Exit Sub
         End If
-        ' CSng throws InvalidCastException on text it cannot parse. The jump to j skips the range
-        ' check and the formatting, and the exception flag makes the message show.
+        ' CSng throws InvalidCastException on text it cannot parse. The jump to ToneErrorCheck skips
+        ' the range check and the formatting, and the exception flag makes the message show.
         Try
             Dim testvar As Single = CSng(Ch3Address1Tone1MaskedTextBox.Text)
         Catch ex As InvalidCastException
@@ -219,11 +219,11 @@ FrequencyError:      Me.TabControl2.SelectedTab = Me.General3TabPage : Me.Ch3Fre
                 Ch3Address1Tone1MaskedTextBox.Focus()
                 Ch3Address1Tone1MaskedTextBox.Cursor = Cursors.IBeam
                 ' An out-of-range value is not rejected here. It is still formatted below, and the
-                ' flag raises the message at j.
+                ' flag raises the message at ToneErrorCheck.
                 General3ToneFrequencyRangeError = True
             End If
             ' The separation flag is cleared just before the whole-channel check runs. The check's
-            ' return value is discarded, so only the flag carries its outcome to j.
+            ' return value is discarded, so only the flag carries its outcome to ToneErrorCheck.
             General3ToneFrequencySeparationError = False
             Call WholeChannel3ToneFrequencySeparationCheckOk()
         End If

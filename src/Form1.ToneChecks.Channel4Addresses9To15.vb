@@ -56,7 +56,6 @@ Partial Public Class Form1
         ResumeGeneral4PageColor()                                                       'restore general 4 page to black
         'tone frequency range check area
         General4ToneFrequencyRangeError = False                                         'assume tone within range
-        General4ToneFrequencySeparationError = False
         General4ToneFrequencySeparationError = False                                    'assume no error in tone separation
         ' A tone of zero skips both the range and the separation check, so 0 is accepted. The
         ' range and separation flags were already cleared above, so zero also clears them.

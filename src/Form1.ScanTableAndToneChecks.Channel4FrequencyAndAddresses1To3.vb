@@ -346,9 +346,7 @@ Private Sub Ch4Address1Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVa
             Ch4Address1Tone1MaskedTextBox.Cursor = Cursors.IBeam
             General4ToneFrequencyRangeError = True
         End If
-        'the point is to set the ToneFrequencySeparationError to false before check tone frequency, 
-        'dont move them around, it stores the separation check result which can pop-up when 
-        General4ToneFrequencySeparationError = False
+        ' The separation flag was set to False above, before this check stores its result in it.
         WholeChannel4ToneFrequencySeparationCheckOk()
     End If
     ' This is also reached on a range or separation error, so an out-of-range value is
@@ -407,7 +405,6 @@ Private Sub Ch4Address1Tone2MaskedTextBox_Validated(ByVal sender As Object, ByVa
             Ch4Address1Tone2MaskedTextBox.Cursor = Cursors.IBeam
             General4ToneFrequencyRangeError = True
         End If
-        General4ToneFrequencySeparationError = False
         WholeChannel4ToneFrequencySeparationCheckOk()
     End If
     Ch4Address1Tone2MaskedTextBox.Text = ToneFormat(Ch4Address1Tone2MaskedTextBox.Text)
@@ -457,7 +454,6 @@ Private Sub Ch4Address2Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVa
             Ch4Address2Tone1MaskedTextBox.Cursor = Cursors.IBeam
             General4ToneFrequencyRangeError = True
         End If
-        General4ToneFrequencySeparationError = False
         WholeChannel4ToneFrequencySeparationCheckOk()
     End If
     Ch4Address2Tone1MaskedTextBox.Text = ToneFormat(Ch4Address2Tone1MaskedTextBox.Text)
@@ -506,7 +502,6 @@ Private Sub Ch4Address2Tone2MaskedTextBox_Validated(ByVal sender As Object, ByVa
             Ch4Address2Tone2MaskedTextBox.Cursor = Cursors.IBeam
             General4ToneFrequencyRangeError = True
         End If
-        General4ToneFrequencySeparationError = False
         WholeChannel4ToneFrequencySeparationCheckOk()
     End If
     Ch4Address2Tone2MaskedTextBox.Text = ToneFormat(Ch4Address2Tone2MaskedTextBox.Text)
@@ -555,7 +550,6 @@ Private Sub Ch4Address3Tone1MaskedTextBox_Validated(ByVal sender As Object, ByVa
             Ch4Address3Tone1MaskedTextBox.Cursor = Cursors.IBeam
             General4ToneFrequencyRangeError = True
         End If
-        General4ToneFrequencySeparationError = False
         WholeChannel4ToneFrequencySeparationCheckOk()
     End If
     Ch4Address3Tone1MaskedTextBox.Text = ToneFormat(Ch4Address3Tone1MaskedTextBox.Text)
@@ -604,7 +598,6 @@ Private Sub Ch4Address3Tone2MaskedTextBox_Validated(ByVal sender As Object, ByVa
             Ch4Address3Tone2MaskedTextBox.Cursor = Cursors.IBeam
             General4ToneFrequencyRangeError = True
         End If
-        General4ToneFrequencySeparationError = False
         WholeChannel4ToneFrequencySeparationCheckOk()
     End If
     Ch4Address3Tone2MaskedTextBox.Text = ToneFormat(Ch4Address3Tone2MaskedTextBox.Text)

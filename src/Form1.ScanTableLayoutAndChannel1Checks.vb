@@ -527,10 +527,6 @@ LabelError: TabControl2.SelectedTab = General1TabPage
                 General1ToneFrequencyRangeError = 1
             End If
 
-            ' Cleared before the whole-channel check runs, so a result from an earlier check is
-            ' not shown again.
-            General1ToneFrequencySeparationError = 0
-
             WholeChannel1ToneFrequencySeparationCheckOk()
 
 
@@ -593,8 +589,6 @@ LabelError:
 
                 General1ToneFrequencyRangeError = 1
             End If
-
-            General1ToneFrequencySeparationError = 0
 
             WholeChannel1ToneFrequencySeparationCheckOk()
 

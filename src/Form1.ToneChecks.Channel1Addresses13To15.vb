@@ -48,10 +48,8 @@ Partial Public Class Form1
                 General1ToneFrequencyRangeError = True
             End If
 
-            ' The separation flag is reset even after a range failure, so the separation check
-            ' always runs for a non-zero value and both errors can be reported together.
-            General1ToneFrequencySeparationError = False
-
+            ' The separation check runs even after a range failure, so both errors can be reported
+            ' together.
             WholeChannel1ToneFrequencySeparationCheckOk()
 
         End If
@@ -109,8 +107,6 @@ ShowToneError:
                 General1ToneFrequencyRangeError = True
             End If
 
-            General1ToneFrequencySeparationError = False
-
             WholeChannel1ToneFrequencySeparationCheckOk()
 
         End If
@@ -165,8 +161,6 @@ ShowToneError:
                 Ch1Address15Tone1MaskedTextBox.Cursor = Cursors.IBeam
                 General1ToneFrequencyRangeError = True
             End If
-
-            General1ToneFrequencySeparationError = False
 
             WholeChannel1ToneFrequencySeparationCheckOk()
 

@@ -52,9 +52,6 @@ Partial Public Class Form1
                 Ch1Address2Tone1MaskedTextBox.Cursor = Cursors.IBeam
                 General1ToneFrequencyRangeError = True
             End If
-            ' Cleared so that a separation result from an earlier box is not read as this box's
-            ' result.
-            General1ToneFrequencySeparationError = False
             WholeChannel1ToneFrequencySeparationCheckOk()
         End If
         ' Runs even after a range error, so an out-of-range entry is formatted and kept while the
@@ -121,7 +118,6 @@ ToneErrorCheck:
                 Ch1Address2Tone2MaskedTextBox.Cursor = Cursors.IBeam
                 General1ToneFrequencyRangeError = True
             End If
-            General1ToneFrequencySeparationError = False
             ' The separation check covers the whole of channel 1, so a second tone is compared
             ' across every address too, not only against its own first tone.
             WholeChannel1ToneFrequencySeparationCheckOk()
@@ -183,7 +179,6 @@ ToneErrorCheck:
                 Ch1Address3Tone1MaskedTextBox.Cursor = Cursors.IBeam
                 General1ToneFrequencyRangeError = True
             End If
-            General1ToneFrequencySeparationError = False
             WholeChannel1ToneFrequencySeparationCheckOk()
         End If
         Ch1Address3Tone1MaskedTextBox.Text = ToneFormat(Ch1Address3Tone1MaskedTextBox.Text)
@@ -240,7 +235,6 @@ ToneErrorCheck:
                 Ch1Address3Tone2MaskedTextBox.Cursor = Cursors.IBeam
                 General1ToneFrequencyRangeError = True
             End If
-            General1ToneFrequencySeparationError = False
             WholeChannel1ToneFrequencySeparationCheckOk()
         End If
         Ch1Address3Tone2MaskedTextBox.Text = ToneFormat(Ch1Address3Tone2MaskedTextBox.Text)
@@ -298,7 +292,6 @@ ToneErrorCheck:
                 Ch1Address4Tone1MaskedTextBox.Cursor = Cursors.IBeam
                 General1ToneFrequencyRangeError = True
             End If
-            General1ToneFrequencySeparationError = False
             WholeChannel1ToneFrequencySeparationCheckOk()
         End If
         Ch1Address4Tone1MaskedTextBox.Text = ToneFormat(Ch1Address4Tone1MaskedTextBox.Text)
@@ -355,7 +348,6 @@ ToneErrorCheck:
                 Ch1Address4Tone2MaskedTextBox.Cursor = Cursors.IBeam
                 General1ToneFrequencyRangeError = True
             End If
-            General1ToneFrequencySeparationError = False
             WholeChannel1ToneFrequencySeparationCheckOk()
         End If
         Ch1Address4Tone2MaskedTextBox.Text = ToneFormat(Ch1Address4Tone2MaskedTextBox.Text)
@@ -413,7 +405,6 @@ ToneErrorCheck:
                 Ch1Address5Tone1MaskedTextBox.Cursor = Cursors.IBeam
                 General1ToneFrequencyRangeError = True
             End If
-            General1ToneFrequencySeparationError = False
             WholeChannel1ToneFrequencySeparationCheckOk()
         End If
         Ch1Address5Tone1MaskedTextBox.Text = ToneFormat(Ch1Address5Tone1MaskedTextBox.Text)
@@ -470,7 +461,6 @@ ToneErrorCheck:
                 Ch1Address5Tone2MaskedTextBox.Cursor = Cursors.IBeam
                 General1ToneFrequencyRangeError = True
             End If
-            General1ToneFrequencySeparationError = False
             WholeChannel1ToneFrequencySeparationCheckOk()
         End If
         Ch1Address5Tone2MaskedTextBox.Text = ToneFormat(Ch1Address5Tone2MaskedTextBox.Text)
@@ -528,7 +518,6 @@ ToneErrorCheck:
                 Ch1Address6Tone1MaskedTextBox.Cursor = Cursors.IBeam
                 General1ToneFrequencyRangeError = True
             End If
-            General1ToneFrequencySeparationError = False
             WholeChannel1ToneFrequencySeparationCheckOk()
         End If
         Ch1Address6Tone1MaskedTextBox.Text = ToneFormat(Ch1Address6Tone1MaskedTextBox.Text)
@@ -585,7 +574,6 @@ ToneErrorCheck:
                 Ch1Address6Tone2MaskedTextBox.Cursor = Cursors.IBeam
                 General1ToneFrequencyRangeError = True
             End If
-            General1ToneFrequencySeparationError = False
             WholeChannel1ToneFrequencySeparationCheckOk()
         End If
         Ch1Address6Tone2MaskedTextBox.Text = ToneFormat(Ch1Address6Tone2MaskedTextBox.Text)

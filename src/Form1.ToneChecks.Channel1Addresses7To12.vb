@@ -65,9 +65,6 @@ Partial Public Class Form1
                 ' ErrorCheck.
                 General1ToneFrequencyRangeError = True
             End If
-            ' Reset just before the channel-wide check runs. For an entry that converts to 0 this
-            ' reset is skipped, and ErrorCheck reads whatever value the flag already held.
-            General1ToneFrequencySeparationError = False
             WholeChannel1ToneFrequencySeparationCheckOk()
         End If
 
@@ -141,7 +138,6 @@ ErrorExist:
                 Ch1Address7Tone2MaskedTextBox.Cursor = Cursors.IBeam
                 General1ToneFrequencyRangeError = True
             End If
-            General1ToneFrequencySeparationError = False
             WholeChannel1ToneFrequencySeparationCheckOk()
         End If
 
@@ -205,7 +201,6 @@ ErrorExist:
                 Ch1Address8Tone1MaskedTextBox.Cursor = Cursors.IBeam
                 General1ToneFrequencyRangeError = True
             End If
-            General1ToneFrequencySeparationError = False
             WholeChannel1ToneFrequencySeparationCheckOk()
         End If
 
@@ -268,7 +263,6 @@ ErrorExist:
                 Ch1Address8Tone2MaskedTextBox.Cursor = Cursors.IBeam
                 General1ToneFrequencyRangeError = True
             End If
-            General1ToneFrequencySeparationError = False
             WholeChannel1ToneFrequencySeparationCheckOk()
         End If
 
@@ -332,7 +326,6 @@ ErrorExist:
                 Ch1Address9Tone1MaskedTextBox.Cursor = Cursors.IBeam
                 General1ToneFrequencyRangeError = True
             End If
-            General1ToneFrequencySeparationError = False
             WholeChannel1ToneFrequencySeparationCheckOk()
         End If
 
@@ -395,7 +388,6 @@ ErrorExist:
                 Ch1Address9Tone2MaskedTextBox.Cursor = Cursors.IBeam
                 General1ToneFrequencyRangeError = True
             End If
-            General1ToneFrequencySeparationError = False
             WholeChannel1ToneFrequencySeparationCheckOk()
         End If
 
@@ -459,7 +451,6 @@ ErrorExist:
                 Ch1Address10Tone1MaskedTextBox.Cursor = Cursors.IBeam
                 General1ToneFrequencyRangeError = True
             End If
-            General1ToneFrequencySeparationError = False
             WholeChannel1ToneFrequencySeparationCheckOk()
         End If
 
@@ -522,7 +513,6 @@ ErrorExist:
                 Ch1Address10Tone2MaskedTextBox.Cursor = Cursors.IBeam
                 General1ToneFrequencyRangeError = True
             End If
-            General1ToneFrequencySeparationError = False
             WholeChannel1ToneFrequencySeparationCheckOk()
         End If
 
@@ -585,7 +575,6 @@ ErrorExist:
                 Ch1Address11Tone1MaskedTextBox.Cursor = Cursors.IBeam
                 General1ToneFrequencyRangeError = True
             End If
-            General1ToneFrequencySeparationError = False
             WholeChannel1ToneFrequencySeparationCheckOk()
         End If
 
@@ -648,7 +637,6 @@ ErrorExist:
                 Ch1Address12Tone1MaskedTextBox.Cursor = Cursors.IBeam
                 General1ToneFrequencyRangeError = True
             End If
-            General1ToneFrequencySeparationError = False
             WholeChannel1ToneFrequencySeparationCheckOk()
         End If
 

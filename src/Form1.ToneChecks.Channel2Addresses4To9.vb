@@ -49,9 +49,6 @@ Partial Public Class Form1
                 Ch2Address4Tone2MaskedTextBox.Cursor = Cursors.IBeam
                 General2ToneFrequencyRangeError = True
             End If
-            ' Cleared just before the whole-channel check so a result left by another box does not
-            ' carry over. A zero entry skips this, but the flag was already cleared above.
-            General2ToneFrequencySeparationError = False
             WholeChannel2ToneFrequencySeparationCheckOk()
         End If
 
@@ -109,7 +106,6 @@ TestDone:
                 Ch2Address5Tone1MaskedTextBox.Cursor = Cursors.IBeam
                 General2ToneFrequencyRangeError = True
             End If
-            General2ToneFrequencySeparationError = False
             WholeChannel2ToneFrequencySeparationCheckOk()
         End If
 
@@ -162,7 +158,6 @@ TestDone:
                 Ch2Address5Tone2MaskedTextBox.Cursor = Cursors.IBeam
                 General2ToneFrequencyRangeError = True
             End If
-            General2ToneFrequencySeparationError = False
             WholeChannel2ToneFrequencySeparationCheckOk()
         End If
 
@@ -214,7 +209,6 @@ TestDone:
                 Ch2Address6Tone1MaskedTextBox.Cursor = Cursors.IBeam
                 General2ToneFrequencyRangeError = True
             End If
-            General2ToneFrequencySeparationError = False
             WholeChannel2ToneFrequencySeparationCheckOk()
         End If
 
@@ -265,7 +259,6 @@ TestDone:
                 Ch2Address6Tone2MaskedTextBox.Cursor = Cursors.IBeam
                 General2ToneFrequencyRangeError = True
             End If
-            General2ToneFrequencySeparationError = False
             WholeChannel2ToneFrequencySeparationCheckOk()
         End If
 
@@ -317,7 +310,6 @@ TestDone:
                 Ch2Address7Tone1MaskedTextBox.Cursor = Cursors.IBeam
                 General2ToneFrequencyRangeError = True
             End If
-            General2ToneFrequencySeparationError = False
             WholeChannel2ToneFrequencySeparationCheckOk()
         End If
 
@@ -368,7 +360,6 @@ TestDone:
                 Ch2Address7Tone2MaskedTextBox.Cursor = Cursors.IBeam
                 General2ToneFrequencyRangeError = True
             End If
-            General2ToneFrequencySeparationError = False
             WholeChannel2ToneFrequencySeparationCheckOk()
         End If
 
@@ -420,7 +411,6 @@ TestDone:
                 Ch2Address8Tone1MaskedTextBox.Cursor = Cursors.IBeam
                 General2ToneFrequencyRangeError = True
             End If
-            General2ToneFrequencySeparationError = False
             WholeChannel2ToneFrequencySeparationCheckOk()
         End If
 
@@ -471,7 +461,6 @@ TestDone:
                 Ch2Address8Tone2MaskedTextBox.Cursor = Cursors.IBeam
                 General2ToneFrequencyRangeError = True
             End If
-            General2ToneFrequencySeparationError = False
             WholeChannel2ToneFrequencySeparationCheckOk()
         End If
 
@@ -524,7 +513,6 @@ TestDone:
                 Ch2Address9Tone1MaskedTextBox.Cursor = Cursors.IBeam
                 General2ToneFrequencyRangeError = True
             End If
-            General2ToneFrequencySeparationError = False
             WholeChannel2ToneFrequencySeparationCheckOk()
         End If
 

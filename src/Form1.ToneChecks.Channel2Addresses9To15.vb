@@ -69,9 +69,7 @@ Partial Public Class Form1
                 End If
 
                 'Check for possible unit gain because of tone separation
-                General2ToneFrequencySeparationError = False
-                ' The separation flag is cleared just before this call. The call's return value is
-                ' not used.
+                ' The call's return value is not used.
                 WholeChannel2ToneFrequencySeparationCheckOk()
             End If
 
@@ -139,7 +137,6 @@ ToneErrorCheck:      RemoveHandler TabControl2.Deselecting, AddressOf TabControl
                 End If
 
                 'Check for possible unit gain because of tone separation
-                General2ToneFrequencySeparationError = False
                 WholeChannel2ToneFrequencySeparationCheckOk()
             End If
 
@@ -197,7 +194,6 @@ ToneErrorCheck:      RemoveHandler TabControl2.Deselecting, AddressOf TabControl
                 End If
 
                 'Check for possible unit gain because of tone separation
-                General2ToneFrequencySeparationError = False
 
                 WholeChannel2ToneFrequencySeparationCheckOk()
             End If
@@ -254,7 +250,6 @@ ToneErrorCheck:      RemoveHandler TabControl2.Deselecting, AddressOf TabControl
                 End If
 
                 'Check for possible unit gain because of tone separation
-                General2ToneFrequencySeparationError = False
 
                 WholeChannel2ToneFrequencySeparationCheckOk()
             End If
@@ -309,7 +304,6 @@ ToneErrorCheck:      RemoveHandler TabControl2.Deselecting, AddressOf TabControl
                 End If
 
                 'Check for possible unit gain because of tone separation
-                General2ToneFrequencySeparationError = False
                 WholeChannel2ToneFrequencySeparationCheckOk()
             End If
 
@@ -362,7 +356,6 @@ ToneErrorCheck:      RemoveHandler TabControl2.Deselecting, AddressOf TabControl
                 End If
 
                 'Check for possible unit gain because of tone separation
-                General2ToneFrequencySeparationError = False
                 WholeChannel2ToneFrequencySeparationCheckOk()
             End If
 
@@ -415,7 +408,6 @@ ToneErrorCheck:      RemoveHandler TabControl2.Deselecting, AddressOf TabControl
                 End If
 
                 'Check for possible unit gain because of tone separation
-                General2ToneFrequencySeparationError = False
                 WholeChannel2ToneFrequencySeparationCheckOk()
             End If
 
@@ -468,7 +460,6 @@ ToneErrorCheck:      RemoveHandler TabControl2.Deselecting, AddressOf TabControl
                 End If
 
                 'Check for possible unit gain because of tone separation
-                General2ToneFrequencySeparationError = False
                 WholeChannel2ToneFrequencySeparationCheckOk()
             End If
 

@@ -242,10 +242,8 @@ FrequencyError:
                     General2ToneFrequencyRangeError = True
 
                 End If
-                ' The separation flag is cleared just before the whole-channel check. The return
-                ' value of WholeChannel2ToneFrequencySeparationCheckOk is discarded, and ToneErrorCheck
-                ' looks only at the flag.
-                General2ToneFrequencySeparationError = False
+                ' The return value of WholeChannel2ToneFrequencySeparationCheckOk is discarded, and
+                ' ToneErrorCheck looks only at the flag.
                 WholeChannel2ToneFrequencySeparationCheckOk()
             End If
 
@@ -307,7 +305,6 @@ ToneErrorCheck:
                     General2ToneFrequencyRangeError = True
 
                 End If
-                General2ToneFrequencySeparationError = False
                 WholeChannel2ToneFrequencySeparationCheckOk()
             End If
 
@@ -360,7 +357,6 @@ ToneErrorCheck:
                     General2ToneFrequencyRangeError = True
 
                 End If
-                General2ToneFrequencySeparationError = False
                 WholeChannel2ToneFrequencySeparationCheckOk()
             End If
 
@@ -414,7 +410,6 @@ ToneErrorCheck:
                     General2ToneFrequencyRangeError = True
 
                 End If
-                General2ToneFrequencySeparationError = False
                 WholeChannel2ToneFrequencySeparationCheckOk()
             End If
 
@@ -468,7 +463,6 @@ ToneErrorCheck:
                     General2ToneFrequencyRangeError = True
 
                 End If
-                General2ToneFrequencySeparationError = False
                 WholeChannel2ToneFrequencySeparationCheckOk()
             End If
 
@@ -523,7 +517,6 @@ ToneErrorCheck:
                     General2ToneFrequencyRangeError = True
 
                 End If
-                General2ToneFrequencySeparationError = False
                 WholeChannel2ToneFrequencySeparationCheckOk()
             End If
 
@@ -577,7 +570,6 @@ ToneErrorCheck:
                     General2ToneFrequencyRangeError = True
 
                 End If
-                General2ToneFrequencySeparationError = False
                 WholeChannel2ToneFrequencySeparationCheckOk()
             End If
 

@@ -57,10 +57,7 @@ Partial Public Class Form1
             General3ToneFrequencyRangeError = True
         End If
 
-        ' Cleared before the whole-channel check so that a result from an earlier edit does not
-        ' decide the test below. The check runs even when a range error was just raised.
-        General3ToneFrequencySeparationError = False
-
+        ' The whole-channel check runs even when a range error was just raised.
         WholeChannel3ToneFrequencySeparationCheckOk()
 
 bypass3:
@@ -146,8 +143,6 @@ bypass3:
             General3ToneFrequencyRangeError = True
         End If
 
-        General3ToneFrequencySeparationError = False
-
         WholeChannel3ToneFrequencySeparationCheckOk()
 
 bypass3:
@@ -222,8 +217,6 @@ bypass3:
             Ch3Address5Tone2MaskedTextBox.Cursor() = System.Windows.Forms.Cursors.IBeam
             General3ToneFrequencyRangeError = True
         End If
-
-        General3ToneFrequencySeparationError = False
 
         ' Runs only for a parseable, non-zero value, and runs even when the range check just
         ' failed.
@@ -300,8 +293,6 @@ bypass3:
             General3ToneFrequencyRangeError = True
         End If
 
-        General3ToneFrequencySeparationError = False
-
         WholeChannel3ToneFrequencySeparationCheckOk()
 
 bypass3:
@@ -374,9 +365,7 @@ bypass3:
             General3ToneFrequencyRangeError = True
         End If
 
-        General3ToneFrequencySeparationError = False
-
-        ' The separation flag was cleared just above, so only this check can set it again.
+        ' The separation flag was cleared above, so only this check can set it again.
         WholeChannel3ToneFrequencySeparationCheckOk()
 
 bypass3:
@@ -450,8 +439,6 @@ bypass3:
             General3ToneFrequencyRangeError = True
         End If
 
-        General3ToneFrequencySeparationError = False
-
         WholeChannel3ToneFrequencySeparationCheckOk()
 
 bypass3:
@@ -523,8 +510,6 @@ bypass3:
             Ch3Address7Tone2MaskedTextBox.Cursor() = System.Windows.Forms.Cursors.IBeam
             General3ToneFrequencyRangeError = True
         End If
-
-        General3ToneFrequencySeparationError = False
 
         WholeChannel3ToneFrequencySeparationCheckOk()
 
@@ -598,8 +583,6 @@ bypass3:
             General3ToneFrequencyRangeError = True
         End If
 
-        General3ToneFrequencySeparationError = False
-
         WholeChannel3ToneFrequencySeparationCheckOk()
 
 bypass3:
@@ -670,8 +653,6 @@ bypass3:
             Ch3Address8Tone2MaskedTextBox.Cursor() = System.Windows.Forms.Cursors.IBeam
             General3ToneFrequencyRangeError = True
         End If
-
-        General3ToneFrequencySeparationError = False
 
         WholeChannel3ToneFrequencySeparationCheckOk()
 
@@ -746,8 +727,6 @@ bypass3:
             Ch3Address9Tone1MaskedTextBox.Cursor() = System.Windows.Forms.Cursors.IBeam
             General3ToneFrequencyRangeError = True
         End If
-
-        General3ToneFrequencySeparationError = False
 
         ' A clean result here decides whether the page is unlocked, because the flags checked
         ' below are shared by all boxes.

@@ -54,9 +54,6 @@ Partial Public Class Form1
                         Ch3Address9Tone2MaskedTextBox.Cursor = Cursors.IBeam
                         General3ToneFrequencyRangeError = True
                     End If
-                    ' Cleared just before the whole-channel check so that a separation error left
-                    ' by an earlier entry does not carry into this one.
-                    General3ToneFrequencySeparationError = False
                     WholeChannel3ToneFrequencySeparationCheckOk()
                 End If
 
@@ -125,8 +122,6 @@ Partial Public Class Form1
                         Ch3Address10Tone1MaskedTextBox.Cursor = Cursors.IBeam
                         General3ToneFrequencyRangeError = True
                     End If
-                    ' Reset here so the whole-channel check decides the separation flag afresh.
-                    General3ToneFrequencySeparationError = False
                     WholeChannel3ToneFrequencySeparationCheckOk()
                 End If
 
@@ -184,7 +179,6 @@ Partial Public Class Form1
                         Ch3Address10Tone2MaskedTextBox.Cursor = Cursors.IBeam
                         General3ToneFrequencyRangeError = True
                     End If
-                    General3ToneFrequencySeparationError = False
                     ' This separation check covers the whole channel, so an error found here may
                     ' involve a box other than the one just edited.
                     WholeChannel3ToneFrequencySeparationCheckOk()
@@ -243,7 +237,6 @@ Partial Public Class Form1
                         Ch3Address11Tone1MaskedTextBox.Cursor = Cursors.IBeam
                         General3ToneFrequencyRangeError = True
                     End If
-                    General3ToneFrequencySeparationError = False
                     WholeChannel3ToneFrequencySeparationCheckOk()
                 End If
 
@@ -300,7 +293,6 @@ Partial Public Class Form1
                         Ch3Address12Tone1MaskedTextBox.Cursor = Cursors.IBeam
                         General3ToneFrequencyRangeError = True
                     End If
-                    General3ToneFrequencySeparationError = False
                     WholeChannel3ToneFrequencySeparationCheckOk()
                 End If
 
@@ -357,7 +349,6 @@ Partial Public Class Form1
                         Ch3Address13Tone1MaskedTextBox.Cursor = Cursors.IBeam
                         General3ToneFrequencyRangeError = True
                     End If
-                    General3ToneFrequencySeparationError = False
                     WholeChannel3ToneFrequencySeparationCheckOk()
                 End If
 
@@ -414,7 +405,6 @@ Partial Public Class Form1
                         Ch3Address14Tone1MaskedTextBox.Cursor = Cursors.IBeam
                         General3ToneFrequencyRangeError = True
                     End If
-                    General3ToneFrequencySeparationError = False
                     WholeChannel3ToneFrequencySeparationCheckOk()
                 End If
 
@@ -471,7 +461,6 @@ Partial Public Class Form1
                         Ch3Address15Tone1MaskedTextBox.Cursor = Cursors.IBeam
                         General3ToneFrequencyRangeError = True
                     End If
-                    General3ToneFrequencySeparationError = False
                     WholeChannel3ToneFrequencySeparationCheckOk()
                 End If
 

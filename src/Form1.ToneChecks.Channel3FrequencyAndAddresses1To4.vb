@@ -222,9 +222,8 @@ FrequencyError:      Me.TabControl2.SelectedTab = Me.General3TabPage : Me.Ch3Fre
                 ' flag raises the message at ToneErrorCheck.
                 General3ToneFrequencyRangeError = True
             End If
-            ' The separation flag is cleared just before the whole-channel check runs. The check's
-            ' return value is discarded, so only the flag carries its outcome to ToneErrorCheck.
-            General3ToneFrequencySeparationError = False
+            ' The check's return value is discarded, so only the flag carries its outcome to
+            ' ToneErrorCheck.
             Call WholeChannel3ToneFrequencySeparationCheckOk()
         End If
         ' Formatting runs for zero, in-range and out-of-range values alike. Only a parse failure
@@ -278,7 +277,6 @@ ToneErrorCheck:      If General3ToneFrequencyExceptionError = True Or General3To
                 Ch3Address1Tone2MaskedTextBox.Cursor = Cursors.IBeam
                 General3ToneFrequencyRangeError = True
             End If
-            General3ToneFrequencySeparationError = False
             Call WholeChannel3ToneFrequencySeparationCheckOk()
         End If
         Ch3Address1Tone2MaskedTextBox.Text = ToneFormat(Ch3Address1Tone2MaskedTextBox.Text)
@@ -322,7 +320,6 @@ ToneErrorCheck:      If General3ToneFrequencyExceptionError = True Or General3To
                 Ch3Address2Tone1MaskedTextBox.Cursor = Cursors.IBeam
                 General3ToneFrequencyRangeError = True
             End If
-            General3ToneFrequencySeparationError = False
             Call WholeChannel3ToneFrequencySeparationCheckOk()
         End If
         Ch3Address2Tone1MaskedTextBox.Text = ToneFormat(Ch3Address2Tone1MaskedTextBox.Text)
@@ -366,7 +363,6 @@ ToneErrorCheck:      If General3ToneFrequencyExceptionError = True Or General3To
                 Ch3Address2Tone2MaskedTextBox.Cursor = Cursors.IBeam
                 General3ToneFrequencyRangeError = True
             End If
-            General3ToneFrequencySeparationError = False
             Call WholeChannel3ToneFrequencySeparationCheckOk()
         End If
         Ch3Address2Tone2MaskedTextBox.Text = ToneFormat(Ch3Address2Tone2MaskedTextBox.Text)
@@ -410,7 +406,6 @@ ToneErrorCheck:      If General3ToneFrequencyExceptionError = True Or General3To
                 Ch3Address3Tone1MaskedTextBox.Cursor = Cursors.IBeam
                 General3ToneFrequencyRangeError = True
             End If
-            General3ToneFrequencySeparationError = False
             Call WholeChannel3ToneFrequencySeparationCheckOk()
         End If
         Ch3Address3Tone1MaskedTextBox.Text = ToneFormat(Ch3Address3Tone1MaskedTextBox.Text)
@@ -454,7 +449,6 @@ ToneErrorCheck:      If General3ToneFrequencyExceptionError = True Or General3To
                 Ch3Address3Tone2MaskedTextBox.Cursor = Cursors.IBeam
                 General3ToneFrequencyRangeError = True
             End If
-            General3ToneFrequencySeparationError = False
             Call WholeChannel3ToneFrequencySeparationCheckOk()
         End If
         Ch3Address3Tone2MaskedTextBox.Text = ToneFormat(Ch3Address3Tone2MaskedTextBox.Text)
@@ -498,7 +492,6 @@ ToneErrorCheck:      If General3ToneFrequencyExceptionError = True Or General3To
                 Ch3Address4Tone1MaskedTextBox.Cursor = Cursors.IBeam
                 General3ToneFrequencyRangeError = True
             End If
-            General3ToneFrequencySeparationError = False
             Call WholeChannel3ToneFrequencySeparationCheckOk()
         End If
         Ch3Address4Tone1MaskedTextBox.Text = ToneFormat(Ch3Address4Tone1MaskedTextBox.Text)

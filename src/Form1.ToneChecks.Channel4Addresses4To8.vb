@@ -76,9 +76,6 @@ Partial Public Class Form1
 					General4ToneFrequencyRangeError = True
 
 				End If
-				' Cleared just before the separation check so a result left by an earlier
-				' entry does not carry into this one.
-				General4ToneFrequencySeparationError = False
 				WholeChannel4ToneFrequencySeparationCheckOk()
 			End If
 		End If
@@ -160,9 +157,7 @@ Skip4ToneFrequency:
 					General4ToneFrequencyRangeError = True
 
 				End If
-				General4ToneFrequencySeparationError = False
-				' The separation flag was cleared just above, so only this check can set it
-				' again.
+				' The separation flag was cleared above, so only this check can set it again.
 				WholeChannel4ToneFrequencySeparationCheckOk()
 			End If
 		End If
@@ -228,7 +223,6 @@ Skip4ToneFrequency:
 					General4ToneFrequencyRangeError = True
 
 				End If
-				General4ToneFrequencySeparationError = False
 				WholeChannel4ToneFrequencySeparationCheckOk()
 			End If
 		End If
@@ -296,7 +290,6 @@ Skip4ToneFrequency:
 
 				End If
 
-				General4ToneFrequencySeparationError = False
 				WholeChannel4ToneFrequencySeparationCheckOk()
 			End If
 		End If
@@ -361,7 +354,6 @@ Skip4ToneFrequency:
 					General4ToneFrequencyRangeError = True
 
 				End If
-				General4ToneFrequencySeparationError = False
 				WholeChannel4ToneFrequencySeparationCheckOk()
 			End If
 		End If
@@ -426,7 +418,6 @@ Skip4ToneFrequency:
 					General4ToneFrequencyRangeError = True
 
 				End If
-				General4ToneFrequencySeparationError = False
 				WholeChannel4ToneFrequencySeparationCheckOk()
 			End If
 		End If
@@ -491,7 +482,6 @@ Skip4ToneFrequency:
 					General4ToneFrequencyRangeError = True
 
 				End If
-				General4ToneFrequencySeparationError = False
 				WholeChannel4ToneFrequencySeparationCheckOk()
 			End If
 		End If
@@ -556,7 +546,6 @@ Skip4ToneFrequency:
 					General4ToneFrequencyRangeError = True
 
 				End If
-				General4ToneFrequencySeparationError = False
 				WholeChannel4ToneFrequencySeparationCheckOk()
 			End If
 		End If
@@ -621,7 +610,6 @@ Skip4ToneFrequency:
 					General4ToneFrequencyRangeError = True
 
 				End If
-				General4ToneFrequencySeparationError = False
 				WholeChannel4ToneFrequencySeparationCheckOk()
 			End If
 		End If
@@ -686,7 +674,6 @@ Skip4ToneFrequency:
 					General4ToneFrequencyRangeError = True
 
 				End If
-				General4ToneFrequencySeparationError = False
 				WholeChannel4ToneFrequencySeparationCheckOk()
 			End If
 		End If

@@ -70,10 +70,7 @@ Partial Public Class Form1
                 Ch4Address9Tone1MaskedTextBox.Cursor = Cursors.IBeam
                 General4ToneFrequencyRangeError = True                                  'tone out of range
             End If
-            ' Cleared just before the whole-channel check, so a True afterwards comes from that
-            ' call and not from an earlier box. The check runs even when this tone is out of
-            ' range.
-            General4ToneFrequencySeparationError = False                                'assume no error in tone separation
+            ' The check runs even when this tone is out of range.
             WholeChannel4ToneFrequencySeparationCheckOk()
         End If
         ' Formatting runs on an out-of-range tone as well, so that text is still rewritten by
@@ -138,7 +135,6 @@ ToneErrorCheck:
                 Ch4Address9Tone2MaskedTextBox.Cursor = Cursors.IBeam
                 General4ToneFrequencyRangeError = True                                  'tone out of range
             End If
-            General4ToneFrequencySeparationError = False                                'assume no error in tone separation
             WholeChannel4ToneFrequencySeparationCheckOk()
         End If
         Ch4Address9Tone2MaskedTextBox.Text = ToneFormat(Ch4Address9Tone2MaskedTextBox.Text)
@@ -189,7 +185,6 @@ ToneErrorCheck:
                 Ch4Address10Tone1MaskedTextBox.Cursor = Cursors.IBeam
                 General4ToneFrequencyRangeError = True                                  'tone out of range
             End If
-            General4ToneFrequencySeparationError = False                                'assume no error in tone separation
             WholeChannel4ToneFrequencySeparationCheckOk()
         End If
         Ch4Address10Tone1MaskedTextBox.Text = ToneFormat(Ch4Address10Tone1MaskedTextBox.Text)
@@ -240,7 +235,6 @@ ToneErrorCheck:
                 Ch4Address10Tone2MaskedTextBox.Cursor = Cursors.IBeam
                 General4ToneFrequencyRangeError = True                                  'tone out of range
             End If
-            General4ToneFrequencySeparationError = False                                'assume no error in tone separation
             WholeChannel4ToneFrequencySeparationCheckOk()
         End If
         Ch4Address10Tone2MaskedTextBox.Text = ToneFormat(Ch4Address10Tone2MaskedTextBox.Text)
@@ -290,7 +284,6 @@ ToneErrorCheck:
                 Ch4Address11Tone1MaskedTextBox.Cursor = Cursors.IBeam
                 General4ToneFrequencyRangeError = True                                  'tone out of range
             End If
-            General4ToneFrequencySeparationError = False                                'assume no error in tone separation
             WholeChannel4ToneFrequencySeparationCheckOk()
         End If
         Ch4Address11Tone1MaskedTextBox.Text = ToneFormat(Ch4Address11Tone1MaskedTextBox.Text)
@@ -340,7 +333,6 @@ ToneErrorCheck:
                 Ch4Address12Tone1MaskedTextBox.Cursor = Cursors.IBeam
                 General4ToneFrequencyRangeError = True                                  'tone out of range
             End If
-            General4ToneFrequencySeparationError = False                                'assume no error in tone separation
             WholeChannel4ToneFrequencySeparationCheckOk()
         End If
         Ch4Address12Tone1MaskedTextBox.Text = ToneFormat(Ch4Address12Tone1MaskedTextBox.Text)
@@ -390,7 +382,6 @@ ToneErrorCheck:
                 Ch4Address13Tone1MaskedTextBox.Cursor = Cursors.IBeam
                 General4ToneFrequencyRangeError = True                                  'tone out of range
             End If
-            General4ToneFrequencySeparationError = False                                'assume no error in tone separation
             WholeChannel4ToneFrequencySeparationCheckOk()
         End If
         Ch4Address13Tone1MaskedTextBox.Text = ToneFormat(Ch4Address13Tone1MaskedTextBox.Text)
@@ -440,7 +431,6 @@ ToneErrorCheck:
                 Ch4Address14Tone1MaskedTextBox.Cursor = Cursors.IBeam
                 General4ToneFrequencyRangeError = True                                  'tone out of range
             End If
-            General4ToneFrequencySeparationError = False                                'assume no error in tone separation
             WholeChannel4ToneFrequencySeparationCheckOk()
         End If
         Ch4Address14Tone1MaskedTextBox.Text = ToneFormat(Ch4Address14Tone1MaskedTextBox.Text)
@@ -491,7 +481,6 @@ ToneErrorCheck:
                 Ch4Address15Tone1MaskedTextBox.Cursor = Cursors.IBeam
                 General4ToneFrequencyRangeError = True                                  'tone out of range
             End If
-            General4ToneFrequencySeparationError = False                                'assume no error in tone separation
             WholeChannel4ToneFrequencySeparationCheckOk()
         End If
         Ch4Address15Tone1MaskedTextBox.Text = ToneFormat(Ch4Address15Tone1MaskedTextBox.Text)

@@ -55,9 +55,6 @@ Partial Public Class Form1
                     Ch5Address4Tone1MaskedTextBox.Cursor = Cursors.IBeam
                     General5ToneFrequencyRangeError = True
                 End If
-                ' Cleared just before the check so this entry is judged on that check's own
-                ' result.
-                General5ToneFrequencySeparationError = False
                 WholeChannel5ToneFrequencySeparationCheckOk()
             End If
             Ch5Address4Tone1MaskedTextBox.Text = ToneFormat(Ch5Address4Tone1MaskedTextBox.Text) 'Must be after the comparison statement " = 0.0."
@@ -113,7 +110,6 @@ ShowErrors:
                     Ch5Address4Tone2MaskedTextBox.Cursor = Cursors.IBeam
                     General5ToneFrequencyRangeError = True
                 End If
-                General5ToneFrequencySeparationError = False
                 WholeChannel5ToneFrequencySeparationCheckOk()
             End If
             Ch5Address4Tone2MaskedTextBox.Text = ToneFormat(Ch5Address4Tone2MaskedTextBox.Text) 'Must be after the comparison statement " = 0.0."
@@ -161,7 +157,6 @@ ShowErrors:
                     Ch5Address5Tone1MaskedTextBox.Cursor = Cursors.IBeam
                     General5ToneFrequencyRangeError = True
                 End If
-                General5ToneFrequencySeparationError = False
                 WholeChannel5ToneFrequencySeparationCheckOk()
             End If
             Ch5Address5Tone1MaskedTextBox.Text = ToneFormat(Ch5Address5Tone1MaskedTextBox.Text) 'Must be after the comparison statement " = 0.0."
@@ -208,7 +203,6 @@ ShowErrors:
                     Ch5Address5Tone2MaskedTextBox.Cursor = Cursors.IBeam
                     General5ToneFrequencyRangeError = True
                 End If
-                General5ToneFrequencySeparationError = False
                 WholeChannel5ToneFrequencySeparationCheckOk()
             End If
             Ch5Address5Tone2MaskedTextBox.Text = ToneFormat(Ch5Address5Tone2MaskedTextBox.Text) 'Must be after the comparison statement " = 0.0."
@@ -256,7 +250,6 @@ ShowErrors:
                     Ch5Address6Tone1MaskedTextBox.Cursor = Cursors.IBeam
                     General5ToneFrequencyRangeError = True
                 End If
-                General5ToneFrequencySeparationError = False
                 WholeChannel5ToneFrequencySeparationCheckOk()
             End If
             Ch5Address6Tone1MaskedTextBox.Text = ToneFormat(Ch5Address6Tone1MaskedTextBox.Text) 'Must be after the comparison statement " = 0.0."
@@ -303,7 +296,6 @@ ShowErrors:
                     Ch5Address6Tone2MaskedTextBox.Cursor = Cursors.IBeam
                     General5ToneFrequencyRangeError = True
                 End If
-                General5ToneFrequencySeparationError = False
                 WholeChannel5ToneFrequencySeparationCheckOk()
             End If
             Ch5Address6Tone2MaskedTextBox.Text = ToneFormat(Ch5Address6Tone2MaskedTextBox.Text) 'Must be after the comparison statement " = 0.0."
@@ -351,7 +343,6 @@ ShowErrors:
                     Ch5Address7Tone1MaskedTextBox.Cursor = Cursors.IBeam
                     General5ToneFrequencyRangeError = True
                 End If
-                General5ToneFrequencySeparationError = False
                 WholeChannel5ToneFrequencySeparationCheckOk()
             End If
             Ch5Address7Tone1MaskedTextBox.Text = ToneFormat(Ch5Address7Tone1MaskedTextBox.Text) 'Must be after the comparison statement " = 0.0."
@@ -398,7 +389,6 @@ ShowErrors:
                     Ch5Address7Tone2MaskedTextBox.Cursor = Cursors.IBeam
                     General5ToneFrequencyRangeError = True
                 End If
-                General5ToneFrequencySeparationError = False
                 WholeChannel5ToneFrequencySeparationCheckOk()
             End If
             Ch5Address7Tone2MaskedTextBox.Text = ToneFormat(Ch5Address7Tone2MaskedTextBox.Text) 'Must be after the comparison statement " = 0.0."
@@ -447,7 +437,6 @@ ShowErrors:
                     Ch5Address8Tone1MaskedTextBox.Cursor = Cursors.IBeam
                     General5ToneFrequencyRangeError = True
                 End If
-                General5ToneFrequencySeparationError = False
                 WholeChannel5ToneFrequencySeparationCheckOk()
             End If
             Ch5Address8Tone1MaskedTextBox.Text = ToneFormat(Ch5Address8Tone1MaskedTextBox.Text) 'Must be after the comparison statement " = 0.0."
@@ -494,7 +483,6 @@ ShowErrors:
                     Ch5Address8Tone2MaskedTextBox.Cursor = Cursors.IBeam
                     General5ToneFrequencyRangeError = True
                 End If
-                General5ToneFrequencySeparationError = False
                 WholeChannel5ToneFrequencySeparationCheckOk()
             End If
             Ch5Address8Tone2MaskedTextBox.Text = ToneFormat(Ch5Address8Tone2MaskedTextBox.Text) 'Must be after the comparison statement " = 0.0."

@@ -62,8 +62,7 @@ Partial Public Class Form1
                 General5ToneFrequencyRangeError = True
             End If
             'call the function to check tone frequency spacing'
-            General5ToneFrequencySeparationError = False
-            ' Only the flag decides the outcome afterwards, so it is cleared just before the call.
+            ' Only the flag, cleared above, decides the outcome afterwards.
             ' A value that already failed the range check is still spacing-checked.
             WholeChannel5ToneFrequencySeparationCheckOk()
         End If
@@ -127,7 +126,6 @@ CheckToneFrequencyError:
                 General5ToneFrequencyRangeError = True
             End If
             'call the function to check tone frequency spacing'
-            General5ToneFrequencySeparationError = False
             WholeChannel5ToneFrequencySeparationCheckOk()
         End If
         'take the entered value and reformat it to the original format'
@@ -182,7 +180,6 @@ CheckToneFrequencyError:
                 General5ToneFrequencyRangeError = True
             End If
             'call the function to check tone frequency spacing'
-            General5ToneFrequencySeparationError = False
             WholeChannel5ToneFrequencySeparationCheckOk()
         End If
         'take the entered value and reformat it to the original format'
@@ -237,7 +234,6 @@ CheckToneFrequencyError:
                 General5ToneFrequencyRangeError = True
             End If
             'call the function to check tone frequency spacing'
-            General5ToneFrequencySeparationError = False
             WholeChannel5ToneFrequencySeparationCheckOk()
         End If
         'take the entered value and reformat it to the original format'
@@ -292,7 +288,6 @@ CheckToneFrequencyError:
                 General5ToneFrequencyRangeError = True
             End If
             'call the function to check tone frequency spacing'
-            General5ToneFrequencySeparationError = False
             ' The spacing check runs over the whole channel. Changing this single tone can
             ' therefore raise or clear a spacing error that involves another address.
             WholeChannel5ToneFrequencySeparationCheckOk()
@@ -347,7 +342,6 @@ CheckToneFrequencyError:
                 General5ToneFrequencyRangeError = True
             End If
             'call the function to check tone frequency spacing'
-            General5ToneFrequencySeparationError = False
             WholeChannel5ToneFrequencySeparationCheckOk()
         End If
         'take the entered value and reformat it to the original format'
@@ -400,7 +394,6 @@ CheckToneFrequencyError:
                 General5ToneFrequencyRangeError = True
             End If
             'call the function to check tone frequency spacing'
-            General5ToneFrequencySeparationError = False
             WholeChannel5ToneFrequencySeparationCheckOk()
         End If
         'take the entered value and reformat it to the original format'
@@ -453,7 +446,6 @@ CheckToneFrequencyError:
                 General5ToneFrequencyRangeError = True
             End If
             'call the function to check tone frequency spacing'
-            General5ToneFrequencySeparationError = False
             WholeChannel5ToneFrequencySeparationCheckOk()
         End If
         'take the entered value and reformat it to the original format'
@@ -506,7 +498,6 @@ CheckToneFrequencyError:
                 General5ToneFrequencyRangeError = True
             End If
             'call the function to check tone frequency spacing'
-            General5ToneFrequencySeparationError = False
             WholeChannel5ToneFrequencySeparationCheckOk()
         End If
         'take the entered value and reformat it to the original format'

@@ -253,10 +253,6 @@ Ch5FrequencyValidatingRoutineError:
             General5ToneFrequencyRangeError = True
         End If
 
-        ' Cleared just before the whole-channel check because the flag is shared with every other
-        ' tone box. Otherwise a value left over from an earlier box could be reported here.
-        General5ToneFrequencySeparationError = False
-
         WholeChannel5ToneFrequencySeparationCheckOk()
 
 General5ToneFrequencySeparationCheckOk:
@@ -333,8 +329,6 @@ General5ToneFrequencyValidationOK:
             General5ToneFrequencyRangeError = True
         End If
 
-        General5ToneFrequencySeparationError = False
-
         WholeChannel5ToneFrequencySeparationCheckOk()
 
 General5ToneFrequencySeparationCheckOk:
@@ -401,8 +395,6 @@ General5ToneFrequencyValidationOK:
             General5ToneFrequencyRangeError = True
         End If
 
-        General5ToneFrequencySeparationError = False
-
         WholeChannel5ToneFrequencySeparationCheckOk()
 
 General5ToneFrequencySeparationCheckOk:
@@ -464,8 +456,6 @@ General5ToneFrequencyValidationOK:
             Ch5Address2Tone2MaskedTextBox.Cursor = Cursors.IBeam
             General5ToneFrequencyRangeError = True
         End If
-
-        General5ToneFrequencySeparationError = False
 
         WholeChannel5ToneFrequencySeparationCheckOk()
 
@@ -529,8 +519,6 @@ General5ToneFrequencyValidationOK:
             General5ToneFrequencyRangeError = True
         End If
 
-        General5ToneFrequencySeparationError = False
-
         WholeChannel5ToneFrequencySeparationCheckOk()
 
 General5ToneFrequencySeparationCheckOk:
@@ -593,8 +581,6 @@ General5ToneFrequencyValidationOK:
             Ch5Address3Tone2MaskedTextBox.Cursor = Cursors.IBeam
             General5ToneFrequencyRangeError = True
         End If
-
-        General5ToneFrequencySeparationError = False
 
         WholeChannel5ToneFrequencySeparationCheckOk()
 

@@ -6,13 +6,15 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Checks every tone field of channel 1 against the others and marks any conflicts. Nothing is
-    ''' returned. The outcome is the red box colours plus General1ToneFrequencySeparationError. The
+    ''' returned. The outcome is the red box colours plus General1ToneFrequencySeparationError, or
+    ''' General1ToneFrequencyExceptionError when a tone does not convert. The
     ''' flag is only ever set to True here and boxes are only ever turned red, never back to normal.
     ''' A caller that wants a fresh result must clear the flag and restore the colours before
     ''' calling. No check exits early, so one call marks every conflicting field, not just the first
     ''' one found.
     ''' </summary>
     Public Sub WholeChannel1ToneFrequencySeparationCheckOk()
+        Try
 
         ' First pass. The two tones of each of addresses 1 to 10 are compared as one unit against
         ' the two tones of every later address. With 10 addresses that is 10 × 9 / 2 = 45
@@ -2350,6 +2352,11 @@ Partial Public Class Form1
             End If
         End If
 
+        Catch ex As System.InvalidCastException
+            ' A tone box left holding text that does not read as a number stops the checks here.
+            ' It counts as the page's exception error, whichever tone box called this.
+            General1ToneFrequencyExceptionError = True
+        End Try
     End Sub
 
 #End Region

@@ -8,19 +8,21 @@ Partial Public Class Form1
     ''' Checks channel 2 addresses 1 to 15 against each other and turns every box involved in a
     ''' conflict red. Addresses 1 to 10 have a Tone1 and a Tone2 box. Addresses 11 to 15 have only a
     ''' Tone1 box. This method only ever sets BackColor to Red and
-    ''' General2ToneFrequencySeparationError to True. Nothing here restores a colour or clears the
+    ''' General2ToneFrequencySeparationError to True, or General2ToneFrequencyExceptionError when a
+    ''' tone does not convert. Nothing here restores a colour or clears the
     ''' flag, so a red box or a True flag from an earlier run stays unless it is reset before the
     ''' call. No check ends the run early, so one call marks every conflict, not just the first.
     ''' With every box filled, the method makes 45 pair calls and 300 single-tone calls.
     ''' </summary>
     Public Sub WholeChannel2ToneFrequencySeparationCheckOk()
+        Try
         '1------------------------------------------------------------------------------------------------------------------------------------------------------------------
         If ToneFrequencyPairNotEqualCheckOK(Ch2Address1Tone1MaskedTextBox.Text, Ch2Address1Tone2MaskedTextBox.Text, Ch2Address2Tone1MaskedTextBox.Text, Ch2Address2Tone2MaskedTextBox.Text) = False Then
             ' The helper judges the two addresses' pairs as a whole and reports no single box, so
             ' all four boxes of both addresses go red. This section has no blank or zero gate. The
             ' raw text of all four boxes goes to the helper, so the helper alone decides whether
-            ' two unused addresses count as a match. Nothing here is inside a Try: if a pair
-            ' helper throws, no separation check below runs.
+            ' two unused addresses count as a match. If a pair helper throws, no separation check
+            ' below runs.
             Ch2Address1Tone1MaskedTextBox.BackColor = Color.Red
             Ch2Address1Tone2MaskedTextBox.BackColor = Color.Red
             Ch2Address2Tone1MaskedTextBox.BackColor = Color.Red
@@ -730,8 +732,8 @@ Partial Public Class Form1
         End Try
         '****************************************************************************************************************************************************************
         If Ch2Address2Tone1MaskedTextBox.Text <> "    ." Then
-            ' From this block on there is no Try. If CSng cannot convert this box's text, the
-            ' exception leaves the method and none of the later checks run. Boxes already turned
+            ' From this block on there is no Try of its own. If CSng cannot convert this box's text,
+            ' the exception ends the checks and none of the later checks run. Boxes already turned
             ' red stay red. The blank placeholder text is caught by the comparison just above, so
             ' it never reaches CSng.
             If CSng(Ch2Address2Tone1MaskedTextBox.Text) <> 0 Then
@@ -2435,6 +2437,11 @@ Partial Public Class Form1
             End If
         End If
   
+        Catch ex As System.InvalidCastException
+            ' A tone box left holding text that does not read as a number stops the checks here.
+            ' It counts as the page's exception error, whichever tone box called this.
+            General2ToneFrequencyExceptionError = True
+        End Try
     End Sub
 
 #End Region

@@ -14,6 +14,7 @@ Partial Public Class Form1
     ''' conflict, not just the first one found.
     ''' </summary>
     Public Sub WholeChannel3ToneFrequencySeparationCheckOk()
+        Try
         'Address 1 check with address 2 to address 10
 
         If Not ToneFrequencyPairNotEqualCheckOK(Ch3Address1Tone1MaskedTextBox.Text, Ch3Address1Tone2MaskedTextBox.Text, Ch3Address2Tone1MaskedTextBox.Text, Ch3Address2Tone2MaskedTextBox.Text) Then
@@ -2423,6 +2424,11 @@ Partial Public Class Form1
         End If
 
 
+        Catch ex As System.InvalidCastException
+            ' A tone box left holding text that does not read as a number stops the checks here.
+            ' It counts as the page's exception error, whichever tone box called this.
+            General3ToneFrequencyExceptionError = True
+        End Try
     End Sub
 
 

@@ -6,7 +6,8 @@ Partial Public Class Form1
     ''' Checks every tone entered for channel 4 in two passes. The first pass makes sure no two of
     ''' addresses 1 to 10 carry the same tone pair. The second makes sure individual tones stand far
     ''' enough apart across addresses 1 to 15. Nothing is returned: the outcome lives only in the
-    ''' BackColor of the fields and in General4ToneFrequencySeparationError. This method only ever
+    ''' BackColor of the fields and in General4ToneFrequencySeparationError, or in
+    ''' General4ToneFrequencyExceptionError when a tone does not convert. This method only ever
     ''' turns fields red and sets the flag to True, and never sets either back. A passing run
     ''' therefore leaves any earlier marks in place, so a caller that wants a fresh result has to
     ''' restore the colours and clear the flag before calling. There is no early exit, so every
@@ -15,6 +16,7 @@ Partial Public Class Form1
     ''' control properties, so it has to run on the thread that owns the form.
     ''' </summary>
     Sub WholeChannel4ToneFrequencySeparationCheckOk()
+        Try
 
         ' Pair pass. Every unordered pair of addresses 1 to 10 is compared once, 10 × 9 / 2 = 45
         ' calls, with the lower-numbered address always passed first. Unlike the single-tone pass,
@@ -401,8 +403,8 @@ Partial Public Class Form1
         ' is exactly four spaces followed by a dot is treated as empty, and all of its comparisons
         ' are skipped. This test has to stay ahead of the CSng below, so CSng only sees text that
         ' is not this pattern. Any other text that CSng cannot read as a number raises
-        ' InvalidCastException. Nothing in this method catches it, so the remaining checks do not
-        ' run and the marks set so far stay as they are.
+        ' InvalidCastException. It is caught only at the end of this method, so the remaining checks
+        ' do not run and the marks set so far stay as they are.
         If Ch4Address1Tone1MaskedTextBox.Text <> "    ." Then
             ' A tone of zero also counts as unused and skips the whole block, including the
             ' comparison between this address's own two tones. When it runs, this block makes 24
@@ -2627,5 +2629,10 @@ Partial Public Class Form1
                 End If
             End If
         End If
+        Catch ex As System.InvalidCastException
+            ' A tone box left holding text that does not read as a number stops the checks here.
+            ' It counts as the page's exception error, whichever tone box called this.
+            General4ToneFrequencyExceptionError = True
+        End Try
     End Sub
 End Class

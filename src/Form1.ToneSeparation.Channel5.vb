@@ -14,6 +14,7 @@ Partial Public Class Form1
     ''' found.
     ''' </summary>
     Sub WholeChannel5ToneFrequencySeparationCheckOk()
+        Try
         'Check separation between frequencies between all addresses
 
         If Module1.ToneFrequencyPairNotEqualCheckOK(Ch5Address1Tone1MaskedTextBox.Text, Ch5Address1Tone2MaskedTextBox.Text, _
@@ -605,9 +606,9 @@ Partial Public Class Form1
         ' it) counts as not entered, and all its tests are skipped. AndAlso keeps CSng from
         ' running on that blank text at all. The CSng value is then used as a Boolean, so 0 reads
         ' as False. A tone of 0 is therefore skipped like a blank one, and any other number runs
-        ' the tests. Text that CSng cannot convert raises an exception that nothing here catches.
-        ' That ends the method, and the red marks and the flag set up to that point stay as they
-        ' are. If the mask layout changes, this literal has to change with it.
+        ' the tests. Text that CSng cannot convert raises an exception that is caught only at the
+        ' end of the method. That ends the checks, and the red marks and the flag set up to that
+        ' point stay as they are. If the mask layout changes, this literal has to change with it.
         If Ch5Address1Tone2MaskedTextBox.Text <> "    ." AndAlso CSng(Ch5Address1Tone2MaskedTextBox.Text) Then
             'Address 1 to address 2
             If ToneFrequencySeparationCheckOK(Ch5Address1Tone2MaskedTextBox.Text, Ch5Address2Tone1MaskedTextBox.Text) = False Then
@@ -2284,6 +2285,11 @@ Partial Public Class Form1
             End If
         End If
 
+        Catch ex As System.InvalidCastException
+            ' A tone box left holding text that does not read as a number stops the checks here.
+            ' It counts as the page's exception error, whichever tone box called this.
+            General5ToneFrequencyExceptionError = True
+        End Try
     End Sub
 
 End Class

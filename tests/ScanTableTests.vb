@@ -48,4 +48,13 @@ Public Class ScanTableTests
         Assert.True(Main.Ch1Address1TextBox.ReadOnly)
         Assert.Equal(Color.LightGray, Main.Ch1Address1TextBox.BackColor)
     End Sub
+
+    <Fact>
+    Public Sub AToneLeftUnreadableInOneBoxIsFlaggedWhenAnotherToneOfItsChannelIsChecked()
+        Dim Main As Form1 = Start(False)
+        Main.Ch3Address1Tone1MaskedTextBox.Text = "1 2 ."
+        Main.WholeChannel3ToneFrequencySeparationCheckOk()
+        Assert.True(Main.General3ToneFrequencyExceptionError)
+    End Sub
+
 End Class

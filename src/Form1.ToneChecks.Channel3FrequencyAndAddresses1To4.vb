@@ -229,13 +229,13 @@ FrequencyError:      Me.TabControl2.SelectedTab = Me.General3TabPage : Me.Ch3Fre
         ' Formatting runs for zero, in-range and out-of-range values alike. Only a parse failure
         ' skips it.
         Ch3Address1Tone1MaskedTextBox.Text = ToneFormat(Ch3Address1Tone1MaskedTextBox.Text)
-' Any one of the three flags is enough to send the user back to the General 3 page with the tone
-' error message.
-ToneErrorCheck:      If General3ToneFrequencyExceptionError = True Or General3ToneFrequencySeparationError = True Or General3ToneFrequencyRangeError = True Then
-            ' Setting SelectedTab raises TabControl2.Deselecting on the current page. Detaching
-            ' the handler keeps TabControl2_Deselecting from acting on this forced switch or while
-            ' the message box is open.
-            RemoveHandler TabControl2.Deselecting, New System.Windows.Forms.TabControlCancelEventHandler(AddressOf Me.TabControl2_Deselecting)
+' Setting SelectedTab raises TabControl2.Deselecting on the current page. Detaching the handler
+' keeps TabControl2_Deselecting from acting on the forced switch below or while the message box is
+' open, and leaves tab changes free once the entry is put right.
+ToneErrorCheck:      RemoveHandler TabControl2.Deselecting, New System.Windows.Forms.TabControlCancelEventHandler(AddressOf Me.TabControl2_Deselecting)
+        ' Any one of the three flags is enough to send the user back to the General 3 page with the
+        ' tone error message.
+        If General3ToneFrequencyExceptionError = True Or General3ToneFrequencySeparationError = True Or General3ToneFrequencyRangeError = True Then
             Beep()
             TabControl2.SelectedTab = General3TabPage
             MsgBox(ToneFrequencyErrorMessage, , ToneFrequencyErrorTitle)
@@ -280,8 +280,8 @@ ToneErrorCheck:      If General3ToneFrequencyExceptionError = True Or General3To
             Call WholeChannel3ToneFrequencySeparationCheckOk()
         End If
         Ch3Address1Tone2MaskedTextBox.Text = ToneFormat(Ch3Address1Tone2MaskedTextBox.Text)
-ToneErrorCheck:      If General3ToneFrequencyExceptionError = True Or General3ToneFrequencySeparationError = True Or General3ToneFrequencyRangeError = True Then
-            RemoveHandler TabControl2.Deselecting, New System.Windows.Forms.TabControlCancelEventHandler(AddressOf Me.TabControl2_Deselecting)
+ToneErrorCheck:      RemoveHandler TabControl2.Deselecting, New System.Windows.Forms.TabControlCancelEventHandler(AddressOf Me.TabControl2_Deselecting)
+        If General3ToneFrequencyExceptionError = True Or General3ToneFrequencySeparationError = True Or General3ToneFrequencyRangeError = True Then
             Beep()
             TabControl2.SelectedTab = General3TabPage
             MsgBox(ToneFrequencyErrorMessage, , ToneFrequencyErrorTitle)
@@ -323,8 +323,8 @@ ToneErrorCheck:      If General3ToneFrequencyExceptionError = True Or General3To
             Call WholeChannel3ToneFrequencySeparationCheckOk()
         End If
         Ch3Address2Tone1MaskedTextBox.Text = ToneFormat(Ch3Address2Tone1MaskedTextBox.Text)
-ToneErrorCheck:      If General3ToneFrequencyExceptionError = True Or General3ToneFrequencySeparationError = True Or General3ToneFrequencyRangeError = True Then
-            RemoveHandler TabControl2.Deselecting, New System.Windows.Forms.TabControlCancelEventHandler(AddressOf Me.TabControl2_Deselecting)
+ToneErrorCheck:      RemoveHandler TabControl2.Deselecting, New System.Windows.Forms.TabControlCancelEventHandler(AddressOf Me.TabControl2_Deselecting)
+        If General3ToneFrequencyExceptionError = True Or General3ToneFrequencySeparationError = True Or General3ToneFrequencyRangeError = True Then
             Beep()
             TabControl2.SelectedTab = General3TabPage
             MsgBox(ToneFrequencyErrorMessage, , ToneFrequencyErrorTitle)
@@ -366,8 +366,8 @@ ToneErrorCheck:      If General3ToneFrequencyExceptionError = True Or General3To
             Call WholeChannel3ToneFrequencySeparationCheckOk()
         End If
         Ch3Address2Tone2MaskedTextBox.Text = ToneFormat(Ch3Address2Tone2MaskedTextBox.Text)
-ToneErrorCheck:      If General3ToneFrequencyExceptionError = True Or General3ToneFrequencySeparationError = True Or General3ToneFrequencyRangeError = True Then
-            RemoveHandler TabControl2.Deselecting, New System.Windows.Forms.TabControlCancelEventHandler(AddressOf Me.TabControl2_Deselecting)
+ToneErrorCheck:      RemoveHandler TabControl2.Deselecting, New System.Windows.Forms.TabControlCancelEventHandler(AddressOf Me.TabControl2_Deselecting)
+        If General3ToneFrequencyExceptionError = True Or General3ToneFrequencySeparationError = True Or General3ToneFrequencyRangeError = True Then
             Beep()
             TabControl2.SelectedTab = General3TabPage
             MsgBox(ToneFrequencyErrorMessage, , ToneFrequencyErrorTitle)
@@ -409,8 +409,8 @@ ToneErrorCheck:      If General3ToneFrequencyExceptionError = True Or General3To
             Call WholeChannel3ToneFrequencySeparationCheckOk()
         End If
         Ch3Address3Tone1MaskedTextBox.Text = ToneFormat(Ch3Address3Tone1MaskedTextBox.Text)
-ToneErrorCheck:      If General3ToneFrequencyExceptionError = True Or General3ToneFrequencySeparationError = True Or General3ToneFrequencyRangeError = True Then
-            RemoveHandler TabControl2.Deselecting, New System.Windows.Forms.TabControlCancelEventHandler(AddressOf Me.TabControl2_Deselecting)
+ToneErrorCheck:      RemoveHandler TabControl2.Deselecting, New System.Windows.Forms.TabControlCancelEventHandler(AddressOf Me.TabControl2_Deselecting)
+        If General3ToneFrequencyExceptionError = True Or General3ToneFrequencySeparationError = True Or General3ToneFrequencyRangeError = True Then
             Beep()
             TabControl2.SelectedTab = General3TabPage
             MsgBox(ToneFrequencyErrorMessage, , ToneFrequencyErrorTitle)
@@ -452,8 +452,8 @@ ToneErrorCheck:      If General3ToneFrequencyExceptionError = True Or General3To
             Call WholeChannel3ToneFrequencySeparationCheckOk()
         End If
         Ch3Address3Tone2MaskedTextBox.Text = ToneFormat(Ch3Address3Tone2MaskedTextBox.Text)
-ToneErrorCheck:      If General3ToneFrequencyExceptionError = True Or General3ToneFrequencySeparationError = True Or General3ToneFrequencyRangeError = True Then
-            RemoveHandler TabControl2.Deselecting, New System.Windows.Forms.TabControlCancelEventHandler(AddressOf Me.TabControl2_Deselecting)
+ToneErrorCheck:      RemoveHandler TabControl2.Deselecting, New System.Windows.Forms.TabControlCancelEventHandler(AddressOf Me.TabControl2_Deselecting)
+        If General3ToneFrequencyExceptionError = True Or General3ToneFrequencySeparationError = True Or General3ToneFrequencyRangeError = True Then
             Beep()
             TabControl2.SelectedTab = General3TabPage
             MsgBox(ToneFrequencyErrorMessage, , ToneFrequencyErrorTitle)
@@ -495,8 +495,8 @@ ToneErrorCheck:      If General3ToneFrequencyExceptionError = True Or General3To
             Call WholeChannel3ToneFrequencySeparationCheckOk()
         End If
         Ch3Address4Tone1MaskedTextBox.Text = ToneFormat(Ch3Address4Tone1MaskedTextBox.Text)
-ToneErrorCheck:      If General3ToneFrequencyExceptionError = True Or General3ToneFrequencySeparationError = True Or General3ToneFrequencyRangeError = True Then
-            RemoveHandler TabControl2.Deselecting, New System.Windows.Forms.TabControlCancelEventHandler(AddressOf Me.TabControl2_Deselecting)
+ToneErrorCheck:      RemoveHandler TabControl2.Deselecting, New System.Windows.Forms.TabControlCancelEventHandler(AddressOf Me.TabControl2_Deselecting)
+        If General3ToneFrequencyExceptionError = True Or General3ToneFrequencySeparationError = True Or General3ToneFrequencyRangeError = True Then
             Beep()
             TabControl2.SelectedTab = General3TabPage
             MsgBox(ToneFrequencyErrorMessage, , ToneFrequencyErrorTitle)

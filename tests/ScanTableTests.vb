@@ -57,4 +57,14 @@ Public Class ScanTableTests
         Assert.True(Main.General3ToneFrequencyExceptionError)
     End Sub
 
+    <Fact>
+    Public Sub PuttingAToneRightAfterAnErrorLeavesTheTabsFree()
+        Dim Main As Form1 = Start(False)
+        Main.TabControl2.SelectedTab = Main.General3TabPage
+        ' As an error message leaves it: the handler that cancels every tab change is attached.
+        AddHandler Main.TabControl2.Deselecting, CType([Delegate].CreateDelegate(GetType(TabControlCancelEventHandler), Main, "TabControl2_Deselecting"), TabControlCancelEventHandler)
+        Run(Main, "Ch3Address1Tone1MaskedTextBox_Validated", Main.Ch3Address1Tone1MaskedTextBox, EventArgs.Empty)
+        Main.TabControl2.SelectedTab = Main.General2TabPage
+        Assert.Same(Main.General2TabPage, Main.TabControl2.SelectedTab)
+    End Sub
 End Class
